@@ -1,0 +1,91 @@
+''' <summary>The click-test tool (001 mcb6clk.exe) and its second start module (002 MultiClickApp.exe).</summary>
+Public Class ClickTestToolTests
+    Private Const Title As String = "6\.0\.0\.00\.a"      'the window title holds z1AppVer
+
+    <Fact>
+    Public Sub WithoutTheArgumentMcb6BothProgramsEndWithoutAWindow()
+        For Each qExe In {"mcb6clk.exe", "MultiClickApp.exe"}
+            Using p = StartProgram(qExe, "mcb6x")
+                Assert.True(p.WaitForExit(20000), qExe & " kept running")
+                Assert.Equal(0, p.ExitCode)
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub WithMcb6BothProgramsOpenTheClickTestWindow()
+        For Each qExe In {"mcb6clk.exe", "MultiClickApp.exe"}
+            Using p = StartProgram(qExe, "mcb6")
+                Try
+                    Assert.True(Pump(20000, Function() WindowShown(Title)), qExe & " showed no window")
+                Finally
+                    p.Kill()
+                    p.WaitForExit()
+                End Try
+            End Using
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ClickTestWindowCountsEachClickWithItsKindAndPlace()
+        Using f As New mcb6clk.MainForm() With {.Cursor = Cursors.WaitCursor}
+            f.Show()
+            Pump(500)
+            Assert.Equal(Cursors.Default, f.Cursor)
+            Assert.Equal(mcb6clk.Startup.BackgroundColor, f.BackColor)
+            Dim oPnt = f.PointToScreen(New Point(60, 120))
+            Dim oLst = f.Controls.OfType(Of ListBox)().Single()
+            XClick(oPnt, 1) : Pump(800)
+            XClick(oPnt, 1, 2) : Pump(800)
+            XClick(oPnt, 1, 3) : Pump(800)
+            XClick(oPnt, 3) : Pump(2000, Function() oLst.Items.Count >= 7)
+            Dim qWhere = $"（{oPnt.X}, {oPnt.Y}）"
+            Dim qKnd = {"クリック", "クリック", "ダブルクリック", "クリック", "ダブルクリック", "トリプルクリック", "右クリック"}
+            Assert.Equal(qKnd.Length, oLst.Items.Count)
+            For i = 0 To qKnd.Length - 1
+                Assert.StartsWith($"{i + 1}：{qKnd(i)}{qWhere}", CStr(oLst.Items(i)))
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SecondCopyIsRefusedWhileTheFirstRunsAndStartsOnceItIsGone()
+        Using p1 = StartProgram("mcb6clk.exe", "mcb6")
+            Assert.True(Pump(20000, Function() WindowShown(Title)))
+            Using p2 = StartProgram("mcb6clk.exe", "mcb6")
+                Assert.True(p2.WaitForExit(60000), "the second copy was not refused")
+            End Using
+            Assert.False(p1.HasExited)
+            p1.Kill()
+            p1.WaitForExit()
+        End Using
+        Using p3 = StartProgram("mcb6clk.exe", "mcb6")
+            Try
+                Assert.False(p3.WaitForExit(5000), "a new copy did not start after the first was gone")
+            Finally
+                p3.Kill()
+                p3.WaitForExit()
+            End Try
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub SingleCopyLockRefusesUntilItsHolderReleasesIt()
+        Assert.True(mcb6clk.CommonUtil.b_AppOne("stt", "mcb6clk", mcb6clk.Startup.z1AppNme, False))
+        Try
+            Using p = StartProgram("mcb6clk.exe", "mcb6")
+                Assert.True(p.WaitForExit(60000), "the lock held here did not refuse the program")
+            End Using
+        Finally
+            Assert.True(mcb6clk.CommonUtil.b_AppOne("end", "mcb6clk", mcb6clk.Startup.z1AppNme, False))
+        End Try
+        Using p = StartProgram("mcb6clk.exe", "mcb6")
+            Try
+                Assert.False(p.WaitForExit(5000), "the released lock still refused the program")
+            Finally
+                p.Kill()
+                p.WaitForExit()
+            End Try
+        End Using
+    End Sub
+End Class
