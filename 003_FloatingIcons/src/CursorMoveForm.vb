@@ -213,7 +213,7 @@ Public Class CursorMoveForm
         '********************************
         '非公開ラベル設定処理
         '********************************
-        NoticeLabel.Visible = Not ClickHelpers.ActiveFunctions.bMve
+        NoticeLabel.Visible = Not ClickHelpers.ActiveFunctions.IsMoveEnabled
         '********************************
         'ウインドウを最前面へ移動
         '********************************
@@ -302,7 +302,7 @@ Public Class CursorMoveForm
             '********************************
             '無効項目の設定
             '********************************
-            If ClickHelpers.ActiveFunctions.bMve = False Then
+            If ClickHelpers.ActiveFunctions.IsMoveEnabled = False Then
                 ' Without the feature the three check rows are forced off and locked. Because
                 ' events are off, this alone does not set the change flag.
                 For ii As Integer = 1 To 3
@@ -392,7 +392,7 @@ Public Class CursorMoveForm
             Cursor.Position = New Point(nCooX, nCooY)
 
             ' The pause uses the saved click-wait setting, not anything on this form.
-            CommonUtil.a_Sleep(ClickHelpers.GetMouseWait(PatternPersistence.o1Set.nCboWaitClk))
+            CommonUtil.a_Sleep(ClickHelpers.sZzc_Wait(PatternPersistence.o1Set.nCboWaitClk))
 
             ' Each target becomes the start of the next move.
             nOldX = nCooX

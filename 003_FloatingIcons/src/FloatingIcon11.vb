@@ -35,7 +35,7 @@ Public Class FloatingIcon11
 
     Private Sub aMfx_Prp()
         Me.Width = 24 : Me.Height = 24
-        Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.nCboMfxBak)    'Back color
+        Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.MfxBackupCombo)    'Back color
         Me.TopMost = True                                       'Always on top
         Me.Left = ClickHelpers.FrameCoordinates(z2Knd).nCooX : Me.Top = ClickHelpers.FrameCoordinates(z2Knd).nCooY     'Feizhu coordinates
         Call ClickHelpers.ApplyMfxOpacity(Me)                               'Set opacity

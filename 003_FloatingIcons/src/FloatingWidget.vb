@@ -42,7 +42,7 @@ Public Class FloatingWidget
     Me.Width = 24
     Me.Height = 24
 
-    Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.nCboMfxBak)
+    Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.MfxBackupCombo)
 
 
     Me.TopMost = True

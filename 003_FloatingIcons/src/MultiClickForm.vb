@@ -171,6 +171,10 @@ Public Class MultiClickForm
 
     End Sub
 
+    Private Sub BtnBuy1_Click(sender As Object, e As EventArgs) Handles BtnBuy1.Click
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.shop.example/mcb6/McbBuy.html")
+    End Sub
+
     '-----------------------------------------
     ' 記録済みの連打数、座標のクリア - 開始
     '-----------------------------------------
@@ -409,7 +413,7 @@ Public Class MultiClickForm
                         nRptMfx)
 
                     ' 矢印移動
-                    If ClickHelpers.ActiveFunctions.bMve And PatternPersistence.o1Set.MoveAar Then
+                    If ClickHelpers.ActiveFunctions.IsMoveEnabled And PatternPersistence.o1Set.MoveAar Then
                         ' nCooXPrv and nCooYPrv start at 0, so the first move of a run starts from
                         ' 0,0. They are updated only while movement is on.
                         ClickHelpers.SmoothMoveCursor(
@@ -470,7 +474,7 @@ Public Class MultiClickForm
                     End Select
 
                     ' 矢印前回位置記録
-                    If ClickHelpers.ActiveFunctions.bMve And PatternPersistence.o1Set.MoveAar Then
+                    If ClickHelpers.ActiveFunctions.IsMoveEnabled And PatternPersistence.o1Set.MoveAar Then
                         nCooXPrv = nCooX
                         nCooYPrv = nCooY
                     End If
@@ -532,17 +536,17 @@ Public Class MultiClickForm
                 With ClickHelpers.FrameCoordinates(nRow)
 
                     ' マウスフォームの座標取得
-                    .X = SpreadHelper.nXss_GetNum(MouseFormSpread, 1, nRow)
-                    .Y = SpreadHelper.nXss_GetNum(MouseFormSpread, 2, nRow)
+                    .nCooX = SpreadHelper.nXss_GetNum(MouseFormSpread, 1, nRow)
+                    .nCooY = SpreadHelper.nXss_GetNum(MouseFormSpread, 2, nRow)
                     ' 座標が設定されていない場合
-                    If .X <= 0 And .Y <= 0 Then
+                    If .nCooX <= 0 And .nCooY <= 0 Then
 
                         ' マウスフォームの座標初期設定
-                        .X = MainModule.CoordinateFirst
-                        .Y = MainModule.CoordinateFirst
+                        .nCooX = MainModule.CoordinateFirst
+                        .nCooY = MainModule.CoordinateFirst
 
-                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)
-                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
+                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 1, nRow, .nCooX.ToString)
+                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 2, nRow, .nCooY.ToString)
 
                     End If
 
@@ -621,8 +625,8 @@ Public Class MultiClickForm
                             SpreadHelper.aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)
                             SpreadHelper.aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
                             ' マウスフォーム記録
-                            ClickHelpers.FrameCoordinates(nRow).X = .X
-                            ClickHelpers.FrameCoordinates(nRow).Y = .Y
+                            ClickHelpers.FrameCoordinates(nRow).nCooX = .X
+                            ClickHelpers.FrameCoordinates(nRow).nCooY = .Y
 
                             ' カーソル移動
                             ClickHelpers.MoveMacroFrame(nRow)
@@ -962,7 +966,7 @@ Public Class MultiClickForm
 
         ' Without bKye the key buttons stay disabled as designed, and LblKeyE keeps its
         ' no-key-function text. With it, key execution starts off.
-        If ClickHelpers.ActiveFunctions.bKye Then
+        If ClickHelpers.ActiveFunctions.IsKeyEnabled Then
             'キー実行ボタンは黒文字
             LblKeyE.ForeColor = Color.Black
 
@@ -1111,8 +1115,8 @@ Public Class MultiClickForm
 
                             ' マウスフォーム座標設定
                             With ClickHelpers.FrameCoordinates(nRowMfx)
-                                .X = nCooX
-                                .Y = nCooY
+                                .nCooX = nCooX
+                                .nCooY = nCooY
                             End With
 
                             ' マウスフォーム移動
@@ -1136,8 +1140,8 @@ Public Class MultiClickForm
 
                             ' マウスフォーム座標設定　初期値
                             With ClickHelpers.FrameCoordinates(nRowMfx)
-                                .X = MainModule.CoordinateFirst
-                                .Y = MainModule.CoordinateFirst
+                                .nCooX = MainModule.CoordinateFirst
+                                .nCooY = MainModule.CoordinateFirst
                             End With
 
                             ' マウスフォーム移動　初期値

@@ -272,7 +272,7 @@ Public Class MultiClickForm2
                     i1Clk = CInt(.GetValue(i1Flw - 1, 5) + 1)                                                       'クリック種類
 
                     ' For the first shown row the previous position passed in is still 0, 0.
-                    If ActiveFunctions.bMve And o1Set.MoveAas Then
+                    If ActiveFunctions.IsMoveEnabled And o1Set.MoveAas Then
                         SmoothMoveCursor(i1Col, i1Row, i1MveCol, i1MveRow)                                          'マウスカーソル移動
                     End If
 
@@ -321,7 +321,7 @@ Public Class MultiClickForm2
                     ' This wait follows every shown row, whatever its click type.
                     a_Sleep(d1Wt2)                                                                                  '待機　ミリ秒       一連の動作間の待ち時間
 
-                    If ActiveFunctions.bMve And o1Set.MoveAas Then
+                    If ActiveFunctions.IsMoveEnabled And o1Set.MoveAas Then
                         i1MveCol = i1Col                                                                            'マウスフォームの 列
                         i1MveRow = i1Row                                                                            'マウスフォームの 行
                     End If
@@ -352,15 +352,15 @@ Public Class MultiClickForm2
         Select Case nCol
             Case 3                                                              '表示ボタン
                 With FrameCoordinates(nRow)
-                    .X = nXss_GetNum(MouseFormSpread, 1, nRow)                  '選択されたマウスフォームに座標セット
-                    .Y = nXss_GetNum(MouseFormSpread, 2, nRow)
+                    .nCooX = nXss_GetNum(MouseFormSpread, 1, nRow)                  '選択されたマウスフォームに座標セット
+                    .nCooY = nXss_GetNum(MouseFormSpread, 2, nRow)
                     ' The fallback to CoordinateFirst applies only when both coordinates are 0 or
                     ' less; a row with one positive value keeps it.
-                    If .X <= 0 And .Y <= 0 Then
-                        .X = MainModule.CoordinateFirst
-                        .Y = MainModule.CoordinateFirst
-                        aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)      '選択されたマウスフォームに座標セット
-                        aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
+                    If .nCooX <= 0 And .nCooY <= 0 Then
+                        .nCooX = MainModule.CoordinateFirst
+                        .nCooY = MainModule.CoordinateFirst
+                        aXss_SetTxt(MouseFormSpread, 1, nRow, .nCooX.ToString)      '選択されたマウスフォームに座標セット
+                        aXss_SetTxt(MouseFormSpread, 2, nRow, .nCooY.ToString)
                     End If
                     MoveMacroFrame(nRow)                                        'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                     ToolLauncher.LaunchTool("mfx", nRow, True)                  'マウスフォーム フォームを表示
@@ -401,8 +401,8 @@ Public Class MultiClickForm2
                     If .IsEntered Then
                         aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)      '選択されたマウスフォームに座標セット
                         aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
-                        FrameCoordinates(nRow).X = .X
-                        FrameCoordinates(nRow).Y = .Y
+                        FrameCoordinates(nRow).nCooX = .X
+                        FrameCoordinates(nRow).nCooY = .Y
                         MoveMacroFrame(nRow)                                    'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                     End If
                 End With
@@ -560,7 +560,7 @@ Public Class MultiClickForm2
 
         ' The key buttons stay disabled unless the feature is available; when it is, the form
         ' starts with it off.
-        If ActiveFunctions.bKye = True Then                                                         'キー押下実行機能
+        If ActiveFunctions.IsKeyEnabled = True Then                                                         'キー押下実行機能
             LblKeyE.ForeColor = System.Drawing.Color.Black
             BtnKey1.Enabled = True
             BtnKey2.Enabled = True
@@ -632,8 +632,8 @@ Public Class MultiClickForm2
                         ' color.
                         If x1X > 0 And y1X > 0 Then
                             With FrameCoordinates(i1Row)                    '選択されたマウスフォームに座標セット
-                                .X = x1X
-                                .Y = y1X
+                                .nCooX = x1X
+                                .nCooY = y1X
                             End With
                             MoveMacroFrame(i1Row)                           'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                             ToolLauncher.LaunchTool("mfx", i1Row, True)     'マウスフォーム フォームを表示
@@ -641,8 +641,8 @@ Public Class MultiClickForm2
                             aXss_Clr(MouseFormSpread, 2, i1Row, MainModule.ForeColor, MainModule.BackColor)
                         Else
                             With FrameCoordinates(i1Row)                    '選択されたマウスフォームに座標セット
-                                .X = MainModule.CoordinateFirst
-                                .Y = MainModule.CoordinateFirst
+                                .nCooX = MainModule.CoordinateFirst
+                                .nCooY = MainModule.CoordinateFirst
                             End With
                             MoveMacroFrame(i1Row)                           'マウスフォーム 座標格納位置にマウスフォームを移動
                             ToolLauncher.LaunchTool("mfx", i1Row, False)    'マウスフォーム フォームを非表示

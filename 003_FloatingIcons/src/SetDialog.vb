@@ -261,7 +261,7 @@ Public Class SetDialog
         ' The buttons start disabled in the designer and are enabled only when the matching
         ' function flag is set. LblP101 is only ever switched to the on state here.
         CommonUtil.b0Evt = False
-        If ClickHelpers.ActiveFunctions.bP10 Then
+        If ClickHelpers.ActiveFunctions.IsP10 Then
             With LblP101
                 .Text = "10パターン拡張オン"
                 .BackColor = Color.PaleGreen
@@ -269,8 +269,8 @@ Public Class SetDialog
             End With
         End If
         BtnRnd1.Enabled = ClickHelpers.ActiveFunctions.bRnd
-        BtnKye1.Enabled = ClickHelpers.ActiveFunctions.bKye
-        BtnMve1.Enabled = ClickHelpers.ActiveFunctions.bMve
+        BtnKye1.Enabled = ClickHelpers.ActiveFunctions.IsKeyEnabled
+        BtnMve1.Enabled = ClickHelpers.ActiveFunctions.IsMoveEnabled
         CommonUtil.b0Evt = True
     End Sub
 
@@ -288,7 +288,7 @@ Public Class SetDialog
         Const sTtl As String = "■ カーソル移動 ■"
         ' Without bMve the user must confirm a test run; only a response of 1 continues to the
         ' launch.
-        If ClickHelpers.ActiveFunctions.bMve = False Then
+        If ClickHelpers.ActiveFunctions.IsMoveEnabled = False Then
             CommonUtil.q0Msg = sNotPaid
             CommonUtil.q0Ttl = sTtl
             If MessageForm.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub

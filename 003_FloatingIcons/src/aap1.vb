@@ -375,7 +375,7 @@ Public Class aap1
                     ' value as a single click.
                     nClk = .GetValue(i1 - 1, 8) + 1 'クリック種類
                     'カーソル移動
-                    If ActiveFunctions.bMve = True And o1Set.MoveAap = True Then SmoothMoveCursor(nNxtX, nNxtY, n2OldX, n2OldY)
+                    If ActiveFunctions.IsMoveEnabled = True And o1Set.MoveAap = True Then SmoothMoveCursor(nNxtX, nNxtY, n2OldX, n2OldY)
                     '選択時のランダム
                     Select Case o1Set.bRndAap
                         Case B1
@@ -412,7 +412,7 @@ Public Class aap1
                     'クリック後ウェイト（秒）
                     a_Sleep(nWt2)
                     'カーソル移動
-                    If ActiveFunctions.bMve = True And o1Set.MoveAap = True Then
+                    If ActiveFunctions.IsMoveEnabled = True And o1Set.MoveAap = True Then
                         ' The previous position is tracked only while moves are enabled. aAax_Stp
                         ' resets it to 0.
                         n2OldX = nNxtX
@@ -448,15 +448,15 @@ Public Class aap1
             Case 3   'マウスフォーム 表示
                 '座標取得
                 With FrameCoordinates(nRow)
-                    .X = nXss_GetNum(XssAax1, 1, nRow)
-                    .Y = nXss_GetNum(XssAax1, 2, nRow)
+                    .nCooX = nXss_GetNum(XssAax1, 1, nRow)
+                    .nCooY = nXss_GetNum(XssAax1, 2, nRow)
                     ' Only when both are 0 or less is the row reset to CoordinateFirst. The value
                     ' is written back so saving keeps it.
-                    If .X <= 0 And .Y <= 0 Then
-                        .X = CoordinateFirst
-                        .Y = CoordinateFirst
-                        aXss_SetTxt(XssAax1, 1, nRow, .X.ToString)
-                        aXss_SetTxt(XssAax1, 2, nRow, .Y.ToString)
+                    If .nCooX <= 0 And .nCooY <= 0 Then
+                        .nCooX = CoordinateFirst
+                        .nCooY = CoordinateFirst
+                        aXss_SetTxt(XssAax1, 1, nRow, .nCooX.ToString)
+                        aXss_SetTxt(XssAax1, 2, nRow, .nCooY.ToString)
                     End If
                 End With
                 'フォーム処理
@@ -496,8 +496,8 @@ Public Class aap1
                     '座標再設定
                     aXss_SetTxt(XssAax1, 1, nRow, CursorState.X.ToString)
                     aXss_SetTxt(XssAax1, 2, nRow, CursorState.Y.ToString)
-                    FrameCoordinates(nRow).X = CursorState.X
-                    FrameCoordinates(nRow).Y = CursorState.Y
+                    FrameCoordinates(nRow).nCooX = CursorState.X
+                    FrameCoordinates(nRow).nCooY = CursorState.Y
                     MoveMacroFrame(nRow)
                 End If
         End Select
@@ -598,7 +598,7 @@ Public Class aap1
                 ' PnlExe1 visibility is also the running flag that aap1_KeyDown reads.
                 PnlExe1.Visible = True
                 'キー押下実行中の場合
-                If ActiveFunctions.bKye = True Then
+                If ActiveFunctions.IsKeyEnabled = True Then
                     BtnKey1.Enabled = False
                     BtnKey2.Enabled = False
                     LblKeyE.Visible = False
@@ -616,7 +616,7 @@ Public Class aap1
                 XssTme1.Enabled = True
                 PnlExe1.Visible = False
                 'キー押下実行中の場合
-                If ActiveFunctions.bKye = True Then
+                If ActiveFunctions.IsKeyEnabled = True Then
                     BtnKey1.Enabled = True
                     BtnKey2.Enabled = True
                     LblKeyE.Visible = True
@@ -744,7 +744,7 @@ Public Class aap1
         aXss_Clr(XssAax1, 1, -1, MainModule.ForeColor, MainModule.BackColor)
         aXss_Clr(XssAax1, 2, -1, MainModule.ForeColor, MainModule.BackColor)
         'キー押下実行
-        If ActiveFunctions.bKye = True Then
+        If ActiveFunctions.IsKeyEnabled = True Then
             LblKeyE.ForeColor = Color.Black
             BtnKey1.Enabled = True
             BtnKey2.Enabled = True
@@ -836,8 +836,8 @@ Public Class aap1
                         If nCooX > 0 And nCooY > 0 Then
                             'クリック座標設定
                             With FrameCoordinates(i1)
-                                .X = nCooX
-                                .Y = nCooY
+                                .nCooX = nCooX
+                                .nCooY = nCooY
                             End With
                             MoveMacroFrame(i1)
                             'フォーム：編集中の色付け
@@ -847,8 +847,8 @@ Public Class aap1
                         Else
                             'クリック座標設定
                             With FrameCoordinates(i1)
-                                .X = CoordinateFirst
-                                .Y = CoordinateFirst
+                                .nCooX = CoordinateFirst
+                                .nCooY = CoordinateFirst
                             End With
                             MoveMacroFrame(i1)
                             'フォーム：編集中の色なし
