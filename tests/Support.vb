@@ -1,5 +1,7 @@
 Imports System.Diagnostics
 Imports System.IO
+Imports System.Reflection
+Imports FloatingIcons
 
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
@@ -47,4 +49,101 @@ Public Module Support
             Return qOut.Trim() <> ""
         End Using
     End Function
+    '--------------------------------------------------------------------------------------------------------------
+    ' The main program in-process
+    '--------------------------------------------------------------------------------------------------------------
+
+    ''' <summary>A fresh copy of the vendor-site stand-in (stubs/site) in a temp folder; MCB6_SITE points at it.</summary>
+    Public Function NewSite() As String
+        Dim qSrc = Path.GetFullPath(Path.Combine(BinDir, "..", "stubs", "site"))
+        Dim qSit = Path.Combine(Path.GetTempPath(), "site" & Guid.NewGuid().ToString("N"))
+        For Each qFil In Directory.GetFiles(qSrc, "*", SearchOption.AllDirectories)
+            Dim qDst = Path.Combine(qSit, qFil.Substring(qSrc.Length + 1))
+            Directory.CreateDirectory(Path.GetDirectoryName(qDst))
+            File.Copy(qFil, qDst)
+        Next
+        Environment.SetEnvironmentVariable("MCB6_SITE", qSit)
+        Return qSit
+    End Function
+
+    ''' <summary>
+    ''' Sets the main program up as MainModule.Main does before its first window, through its own steps (the private
+    ''' ones by reflection): defaults, empty data and temp folders, settings and keys, the site addresses (a fresh copy
+    ''' of stubs/site, returned), the edition limits, the markers' positions and the three mode windows.
+    ''' nPaid 1 is the state the paid path reaches.
+    ''' </summary>
+    Public Function StartProgramState(Optional nPaid As Integer = 0) As String
+        Dim qSit = NewSite()
+        Priv("aZza_Ini1")
+        MainModule.ClipboardKey = ""
+        With CommonUtil.o0App
+            If Directory.Exists(.qFolDatE) Then Directory.Delete(.qFolDatE, True)
+            CommonUtil.b_FolMak(.qFolDatE, 0, "")
+            CommonUtil.a_FolDelMak(.qFolTmp)
+        End With
+        PatternPersistence.TryLoad("set", "", 0, "")
+        PatternPersistence.TryLoad("kye", "", 0, "")
+        ClickHelpers.SavePatternText()
+        CloudService.aSky_SetBas(MainModule.FtpProductFolder, MainModule.z1FtpMcb6Aco, MainModule.z1FtpMcb6Log, MainModule.z1FtpMcb6Aco, MainModule.z1FtpMcb6Log, "<ftp-login>", "<ftp-password>", MainModule.z1UrlMcb6Rot, MainModule.z1UrlMcb6Aco, MainModule.z1UrlMcb6Aco, MainModule.FileHeader, "", False)
+        CloudService.aSky_SetApp(True, MainModule.FileHeader, 0, 1, MainModule.z1AppNme, MainModule.z1AppVer, MainModule.EncryptionPassword, Environment.MachineName, CommonUtil.q_MacAdr(), MainModule.z1AdrFrom, MainModule.z1NmeFrom, MainModule.SmtpServer, MainModule.SmtpPort, MainModule.CredentialUser, MainModule.CredentialPassword, CommonUtil.o0App.mUseS)
+        CloudService.o0SksA = New CloudService.SksStr(CommonUtil.o0App.nSvrS + 1) {}
+        CloudService.aSky_SetEch(1, "", MainModule.z1FtpMcb6Bak01, "", MainModule.FtpBackupLogin, MainModule.FtpBackupPassword)
+        CommonUtil.o0App.nKndPaid = nPaid
+        Priv("aZza_Ini2")
+        ClickHelpers.InitFramePositions()
+        'a closed mode window is only hidden: the earlier test's ones go, or their free-edition timers run on
+        For Each f In {ToolLauncher.AapForm, ToolLauncher.AarForm, ToolLauncher.AasForm}
+            If f IsNot Nothing Then f.Dispose()
+        Next
+        ClickHelpers.aZzc_FrmSet()
+        Return qSit
+    End Function
+
+    ''' <summary>Calls one of MainModule's private steps.</summary>
+    Public Sub Priv(qName As String)
+        GetType(MainModule).GetMethod(qName, BindingFlags.NonPublic Or BindingFlags.Static).Invoke(Nothing, Nothing)
+    End Sub
+
+    ''' <summary>
+    ''' Runs launch (which shows a modal window, e.g. ToolLauncher.LaunchTool) and, once a visible form of type T is up,
+    ''' runs act on it inside that window's message loop. A failure inside act closes that form and is rethrown here.
+    ''' act must make the form close (or leave that to the form), else launch never returns.
+    ''' </summary>
+    Public Sub Modal(Of T As Form)(launch As Action, act As Action(Of T))
+        Dim oErr As Exception = Nothing
+        Dim oTmr As New Timer With {.Interval = 100}
+        AddHandler oTmr.Tick, Sub()
+                                  Dim f = Application.OpenForms.OfType(Of T)().FirstOrDefault(Function(x) x.Visible)
+                                  If f Is Nothing Then Return
+                                  oTmr.Stop()
+                                  Try
+                                      act(f)
+                                  Catch ex As Exception
+                                      oErr = ex
+                                      If Not f.IsDisposed Then f.Close()
+                                  End Try
+                              End Sub
+        oTmr.Start()
+        Try
+            launch()
+        Finally
+            oTmr.Stop()
+            oTmr.Dispose()
+        End Try
+        If oErr IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(oErr).Throw()
+    End Sub
+
+    ''' <summary>Answers the program's message dialog (ErrorDialog) with the button of that text; returns its message.</summary>
+    Public Function Answer(d As ErrorDialog, qBtn As String) As String
+        Dim qMsg = String.Join(vbLf, d.Controls.OfType(Of Label)().Select(Function(l) l.Text))
+        d.Controls.OfType(Of Button)().Single(Function(b) b.Text = qBtn).PerformClick()
+        Return qMsg
+    End Function
+
+    ''' <summary>A real left click (xdotool) on cell (r, c), 0-based, of a grid: the way the user presses a grid button.</summary>
+    Public Sub ClickCell(sp As FarPoint.Win.Spread.FpSpread, r As Integer, c As Integer, Optional nBtn As Integer = 1)
+        Dim rc = DirectCast(GetType(FarPoint.Win.Spread.FpSpread).GetMethod("oCelRct", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(sp, New Object() {r, c}), Rectangle)
+        XClick(sp.PointToScreen(New Point(rc.Left + rc.Width \ 2, rc.Top + rc.Height \ 2)), nBtn)
+        Pump(300)
+    End Sub
 End Module

@@ -62,10 +62,11 @@ Public Class ErrorDialog
                 .n2Sec = nSec
 
                 Dim oPic As New PictureBox With {.Image = oIcn.ToBitmap, .Location = New Point(16, 16), .Size = New Size(32, 32)}
-                Dim oLbl As New Label With {.AutoSize = True, .MaximumSize = New Size(480, 0), .Location = New Point(64, 20), .Text = qMsg}
+                Dim oLbl As New Label With {.MaximumSize = New Size(480, 0), .Location = New Point(64, 20), .Text = qMsg}
                 .Controls.Add(oPic)
                 .Controls.Add(oLbl)
                 Dim sLbl As Size = oLbl.GetPreferredSize(New Size(480, 0))
+                oLbl.Size = sLbl                                'Mono の AutoSize は日本語を折り返さないため、測った大きさにする
                 Dim nTop As Integer = Math.Max(sLbl.Height + 20, 48) + 20
                 Dim nWid As Integer = Math.Max(64 + sLbl.Width + 24, qBtn.Length * 100 + 24)
                 .ClientSize = New Size(nWid, nTop + 28 + 16)

@@ -132,6 +132,7 @@ Public Class KeyPressForm
 		If n2PtnS = 5 Then
 			Me.Height = 312
 			PatternSpread.Height = 172
+			BottomPanel.Visible = False
 		End If
 	End Sub
 	
