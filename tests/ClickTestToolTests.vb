@@ -1,6 +1,7 @@
 ''' <summary>The click-test tool (001 mcb6clk.exe) and its second start module (002 MultiClickApp.exe).</summary>
 Public Class ClickTestToolTests
-    Private Const Title As String = "6\.0\.0\.00\.a"      'the window title holds z1AppVer
+    'the window's title holds z1AppVer
+    Private Shared ReadOnly Shown As Func(Of String, Boolean) = Function(n) n.Contains(mcb6clk.Startup.z1AppVer)
 
     <Fact>
     Public Sub WithoutTheArgumentMcb6BothProgramsEndWithoutAWindow()
@@ -17,7 +18,7 @@ Public Class ClickTestToolTests
         For Each qExe In {"mcb6clk.exe", "MultiClickApp.exe"}
             Using p = StartProgram(qExe, "mcb6")
                 Try
-                    Assert.True(Pump(20000, Function() WindowShown(Title)), qExe & " showed no window")
+                    Assert.True(WaitWindow(Shown), qExe & " showed no window")
                 Finally
                     p.Kill()
                     p.WaitForExit()
@@ -51,9 +52,11 @@ Public Class ClickTestToolTests
     <Fact>
     Public Sub SecondCopyIsRefusedWhileTheFirstRunsAndStartsOnceItIsGone()
         Using p1 = StartProgram("mcb6clk.exe", "mcb6")
-            Assert.True(Pump(20000, Function() WindowShown(Title)))
+            Assert.True(WaitWindow(Shown))
             Using p2 = StartProgram("mcb6clk.exe", "mcb6")
-                Assert.True(p2.WaitForExit(60000), "the second copy was not refused")
+                Assert.True(WaitWindow(Function(n) n = "■ 二重起動 ■"), "the second copy was not refused")
+                ClickWindow("OK")
+                Assert.True(p2.WaitForExit(10000), "the refused copy did not end")
             End Using
             Assert.False(p1.HasExited)
             p1.Kill()
@@ -74,7 +77,9 @@ Public Class ClickTestToolTests
         Assert.True(mcb6clk.CommonUtil.b_AppOne("stt", "mcb6clk", mcb6clk.Startup.z1AppNme, False))
         Try
             Using p = StartProgram("mcb6clk.exe", "mcb6")
-                Assert.True(p.WaitForExit(60000), "the lock held here did not refuse the program")
+                Assert.True(WaitWindow(Function(n) n = "■ 二重起動 ■"), "the lock held here did not refuse the program")
+                ClickWindow("OK")
+                Assert.True(p.WaitForExit(10000), "the refused program did not end")
             End Using
         Finally
             Assert.True(mcb6clk.CommonUtil.b_AppOne("end", "mcb6clk", mcb6clk.Startup.z1AppNme, False))

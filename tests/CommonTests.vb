@@ -52,7 +52,7 @@ Public Class CommonTests
         File.WriteAllText(qFil, "damaged")
         MainModule.ClipboardKey = "old"
         Dim bRet = True
-        Dim qMsg = Dialogs(Sub() bRet = PatternPersistence.TryLoad("kye", "", 0, ""), "キャンセル")
+        Dim qMsg = Answers(Sub() bRet = PatternPersistence.TryLoad("kye", "", 0, ""), "キャンセル")
         Assert.False(bRet)
         Assert.Equal("old", MainModule.ClipboardKey)
         Assert.StartsWith("■ ファイルエラー ■", Assert.Single(qMsg))
@@ -154,7 +154,7 @@ Public Class CommonTests
         File.WriteAllLines(CommonUtil.o0App.qFolDatE & MainModule.z1FilSet, qLin, Text.Encoding.GetEncoding("shift_jis"))
         Priv("aZza_Ini1")
         Dim bRet = False
-        Assert.Empty(Dialogs(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, "")))
+        Assert.Empty(Answers(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, "")))
         Assert.True(bRet)
         Assert.Equal(12, PatternPersistence.o1Set.nRndLft)        'read before the bad line
         Assert.Equal(5, PatternPersistence.o1Set.nCboMveCurveX)   'after it: the default stays
@@ -167,10 +167,10 @@ Public Class CommonTests
         qLin(12) = "99999999999"                           'too big for an Integer
         File.WriteAllLines(CommonUtil.o0App.qFolDatE & MainModule.z1FilSet, qLin, Text.Encoding.GetEncoding("shift_jis"))
         Dim bRet = False
-        Dim qMsg = Dialogs(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, ""), "OK")
+        Dim qMsg = Answers(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, ""), "OK")
         Assert.True(bRet)
         Assert.Contains("軽微なファイルエラー", Assert.Single(qMsg))
-        qMsg = Dialogs(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, ""), "キャンセル", "キャンセル")
+        qMsg = Answers(Sub() bRet = PatternPersistence.TryLoad("set", "", 0, ""), "キャンセル", "キャンセル")
         Assert.False(bRet)
         Assert.Equal(2, qMsg.Count)
         Assert.StartsWith("■ ファイルエラー ■", qMsg(1))
@@ -324,73 +324,6 @@ Public Class CommonTests
         Assert.True(PatternPersistence.TrySave("set", "", 0, ""))
         Return File.ReadAllLines(CommonUtil.o0App.qFolDatE & MainModule.z1FilSet, Text.Encoding.GetEncoding("shift_jis"))
     End Function
-
-    ''' <summary>
-    ''' Runs act and answers each ErrorDialog it opens, in turn, with the button of that text (beyond them: the last
-    ''' button); returns each dialog's title and message.
-    ''' </summary>
-    Private Shared Function Dialogs(act As Action, ParamArray qBtn() As String) As List(Of String)
-        Dim qMsg As New List(Of String)
-        Dim oDon As New HashSet(Of Form)
-        Dim oErr As Exception = Nothing
-        Dim oTmr As New Timer With {.Interval = 100}
-        AddHandler oTmr.Tick,
-            Sub()
-                Dim d = Application.OpenForms.OfType(Of ErrorDialog)().FirstOrDefault(Function(x) x.Visible AndAlso Not oDon.Contains(x))
-                If d Is Nothing Then Return
-                oDon.Add(d)
-                Try
-                    Dim qB = If(qMsg.Count < qBtn.Length, qBtn(qMsg.Count), d.Controls.OfType(Of Button)().Last().Text)
-                    qMsg.Add(d.Text & vbLf & Answer(d, qB))
-                Catch ex As Exception
-                    oErr = ex
-                    d.Close()
-                End Try
-            End Sub
-        oTmr.Start()
-        Try
-            act()
-        Finally
-            oTmr.Stop()
-            oTmr.Dispose()
-        End Try
-        If oErr IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(oErr).Throw()
-        Return qMsg
-    End Function
-
-    ''' <summary>
-    ''' The visible X windows whose name passes bName. Mono gives every control its own window, named by its text;
-    ''' xdotool's name search takes no Japanese pattern, so the names are read one by one.
-    ''' </summary>
-    Private Shared Function XWindows(bName As Func(Of String, Boolean)) As List(Of String)
-        Dim qIds As New List(Of String)
-        For Each qId In XOut("search --onlyvisible --name .").Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
-            Dim qNme = XOut("getwindowname " & qId)
-            If qNme.EndsWith(ChrW(10)) AndAlso bName(qNme.Substring(0, qNme.Length - 1)) Then qIds.Add(qId)
-        Next
-        Return qIds
-    End Function
-
-    Private Shared Function XOut(qArgs As String) As String
-        Using p = Process.Start(New ProcessStartInfo("xdotool", qArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True,
-                .RedirectStandardError = True, .StandardOutputEncoding = Text.Encoding.UTF8})
-            Dim qOut = p.StandardOutput.ReadToEnd()
-            p.StandardError.ReadToEnd()                    'windows that closed meanwhile
-            p.WaitForExit()
-            Return qOut
-        End Using
-    End Function
-
-    ''' <summary>Waits (up to 30 s: the program's start under Mono) for a visible window whose name passes bName.</summary>
-    Private Shared Function WaitWindow(bName As Func(Of String, Boolean)) As Boolean
-        Return Pump(30000, Function() XWindows(bName).Count > 0)
-    End Function
-
-    ''' <summary>A real click on the one visible control named qName (a button of the other process).</summary>
-    Private Shared Sub ClickWindow(qName As String)
-        Assert.True(WaitWindow(Function(n) n = qName), qName & " did not appear")
-        XDo("mousemove --window " & Assert.Single(XWindows(Function(n) n = qName)) & " 20 14 click 1")
-    End Sub
 
     Private Shared Sub Kill(p As Process)
         If Not p.HasExited Then p.Kill()

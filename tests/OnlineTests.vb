@@ -75,7 +75,7 @@ Public Class OnlineTests
                                        p = ChildProcess(qExe)
                                        Return p IsNot Nothing
                                    End Function), qExe & " was not started")
-            Assert.True(Pump(20000, Function() WindowNames().Any(Function(q) q.Contains(qTitle))), qExe & " showed no window")
+            Assert.True(Pump(20000, Function() XWindows(Function(q) q.Contains(qTitle)).Count > 0), qExe & " showed no window")
         Finally
             If p IsNot Nothing AndAlso Not p.HasExited Then
                 p.Kill()
@@ -283,55 +283,6 @@ Public Class OnlineTests
         File.WriteAllText(Path.Combine(qUpx, MainModule.UpdateFileName), "ver=" & qVer & vbCrLf & "file=t8upd.txt" & vbCrLf)
         File.WriteAllText(Path.Combine(qUpx, "t8upd.txt"), qVer)
         Return Path.Combine(BinDir, "t8upd.txt")
-    End Function
-
-    ''' <summary>
-    ''' Runs act and answers, in turn, each dialog it opens: the ErrorDialog's button of that text, or the PasswordDialog's
-    ''' text then OK. Returns the dialogs' messages. A dialog beyond the answers gets its last button (cancel).
-    ''' </summary>
-    Private Function Answers(act As Action, ParamArray qAns() As String) As List(Of String)
-        Dim qMsg As New List(Of String)
-        Dim oDon As New HashSet(Of Form)
-        Dim oErr As Exception = Nothing
-        Dim oTmr As New Timer With {.Interval = 100}
-        AddHandler oTmr.Tick,
-            Sub()
-                Dim d = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso Not oDon.Contains(x) AndAlso (TypeOf x Is ErrorDialog OrElse TypeOf x Is PasswordDialog))
-                If d Is Nothing Then Return
-                oDon.Add(d)
-                Dim qA = If(qMsg.Count < qAns.Length, qAns(qMsg.Count), Nothing)
-                Try
-                    If TypeOf d Is ErrorDialog Then
-                        qMsg.Add(Answer(DirectCast(d, ErrorDialog), If(qA, d.Controls.OfType(Of Button)().Last().Text)))
-                    Else
-                        qMsg.Add(String.Join(vbLf, d.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
-                        d.Controls.OfType(Of TextBox)().Single().Text = qA
-                        d.Controls.OfType(Of Button)().Single(Function(b) b.Text = If(qA Is Nothing, "キャンセル", "OK")).PerformClick()
-                    End If
-                Catch ex As Exception
-                    oErr = ex
-                    d.Close()
-                End Try
-            End Sub
-        oTmr.Start()
-        Try
-            act()
-        Finally
-            oTmr.Stop()
-            oTmr.Dispose()
-        End Try
-        If oErr IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(oErr).Throw()
-        Return qMsg
-    End Function
-
-    ''' <summary>The titles of the visible windows (xdotool's name search takes no Japanese pattern).</summary>
-    Private Function WindowNames() As String()
-        Using p = Process.Start(New ProcessStartInfo("xdotool", "search --onlyvisible --name . getwindowname %@") With {
-                .UseShellExecute = False, .RedirectStandardOutput = True, .StandardOutputEncoding = Text.Encoding.UTF8})
-            Dim qOut = p.StandardOutput.ReadToEnd()
-            p.WaitForExit()
-            Return qOut.Split(ChrW(10))
-        End Using
     End Function
 
     ''' <summary>The process qExe that this test process started (its child), or Nothing.</summary>

@@ -40,15 +40,39 @@ Public Module Support
         XDo($"mousemove {oPnt.X} {oPnt.Y} click --repeat {nCnt} --delay 60 {nBtn}")
     End Sub
 
-    ''' <summary>True when a visible window whose title matches qTitle is on the display.</summary>
-    Public Function WindowShown(qTitle As String) As Boolean
-        Using p = Process.Start(New ProcessStartInfo("xdotool", $"search --onlyvisible --name ""{qTitle}""") With {
-                .UseShellExecute = False, .RedirectStandardOutput = True})
+    ''' <summary>
+    ''' The visible X windows whose name passes bName. Mono gives every control its own window, named by its text;
+    ''' xdotool's name search takes no Japanese pattern, so the names are read one by one.
+    ''' </summary>
+    Public Function XWindows(bName As Func(Of String, Boolean)) As List(Of String)
+        Dim qIds As New List(Of String)
+        For Each qId In XOut("search --onlyvisible --name .").Split({ChrW(10)}, StringSplitOptions.RemoveEmptyEntries)
+            Dim qNme = XOut("getwindowname " & qId)
+            If qNme.EndsWith(ChrW(10)) AndAlso bName(qNme.Substring(0, qNme.Length - 1)) Then qIds.Add(qId)
+        Next
+        Return qIds
+    End Function
+
+    Private Function XOut(qArgs As String) As String
+        Using p = Process.Start(New ProcessStartInfo("xdotool", qArgs) With {.UseShellExecute = False, .RedirectStandardOutput = True,
+                .RedirectStandardError = True, .StandardOutputEncoding = Text.Encoding.UTF8})
             Dim qOut = p.StandardOutput.ReadToEnd()
+            p.StandardError.ReadToEnd()                    'windows that closed meanwhile
             p.WaitForExit()
-            Return qOut.Trim() <> ""
+            Return qOut
         End Using
     End Function
+
+    ''' <summary>Waits (up to 30 s: a program's start under Mono) for a visible window whose name passes bName.</summary>
+    Public Function WaitWindow(bName As Func(Of String, Boolean)) As Boolean
+        Return Pump(30000, Function() XWindows(bName).Count > 0)
+    End Function
+
+    ''' <summary>A real click on the one visible control named qName (e.g. a button of another process).</summary>
+    Public Sub ClickWindow(qName As String)
+        Assert.True(WaitWindow(Function(n) n = qName), qName & " did not appear")
+        XDo("mousemove --window " & Assert.Single(XWindows(Function(n) n = qName)) & " 20 14 click 1")
+    End Sub
     '--------------------------------------------------------------------------------------------------------------
     ' The main program in-process
     '--------------------------------------------------------------------------------------------------------------
@@ -132,6 +156,45 @@ Public Module Support
         End Try
         If oErr IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(oErr).Throw()
     End Sub
+
+    ''' <summary>
+    ''' Runs act and answers, in turn, each dialog it opens: the ErrorDialog's button of that text, or the PasswordDialog's
+    ''' text then OK. Returns each dialog's title and message. A dialog beyond the answers gets its last button (cancel).
+    ''' </summary>
+    Public Function Answers(act As Action, ParamArray qAns() As String) As List(Of String)
+        Dim qMsg As New List(Of String)
+        Dim oDon As New HashSet(Of Form)
+        Dim oErr As Exception = Nothing
+        Dim oTmr As New Timer With {.Interval = 100}
+        AddHandler oTmr.Tick,
+            Sub()
+                Dim d = Application.OpenForms.OfType(Of Form)().FirstOrDefault(Function(x) x.Visible AndAlso Not oDon.Contains(x) AndAlso (TypeOf x Is ErrorDialog OrElse TypeOf x Is PasswordDialog))
+                If d Is Nothing Then Return
+                oDon.Add(d)
+                Dim qA = If(qMsg.Count < qAns.Length, qAns(qMsg.Count), Nothing)
+                Try
+                    If TypeOf d Is ErrorDialog Then
+                        qMsg.Add(d.Text & vbLf & Answer(DirectCast(d, ErrorDialog), If(qA, d.Controls.OfType(Of Button)().Last().Text)))
+                    Else
+                        qMsg.Add(d.Text & vbLf & String.Join(vbLf, d.Controls.OfType(Of Label)().Select(Function(l) l.Text)))
+                        d.Controls.OfType(Of TextBox)().Single().Text = qA
+                        d.Controls.OfType(Of Button)().Single(Function(b) b.Text = If(qA Is Nothing, "キャンセル", "OK")).PerformClick()
+                    End If
+                Catch ex As Exception
+                    oErr = ex
+                    d.Close()
+                End Try
+            End Sub
+        oTmr.Start()
+        Try
+            act()
+        Finally
+            oTmr.Stop()
+            oTmr.Dispose()
+        End Try
+        If oErr IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(oErr).Throw()
+        Return qMsg
+    End Function
 
     ''' <summary>Answers the program's message dialog (ErrorDialog) with the button of that text; returns its message.</summary>
     Public Function Answer(d As ErrorDialog, qBtn As String) As String
