@@ -964,7 +964,7 @@ Public Class MultiClickForm
             MainModule.ForeColor,
             MainModule.BackColor)
 
-        ' Without bKye the key buttons stay disabled as designed, and LblKeyE keeps its
+        ' Without IsKeyEnabled the key buttons stay disabled as designed, and LblKeyE keeps its
         ' no-key-function text. With it, key execution starts off.
         If ClickHelpers.ActiveFunctions.IsKeyEnabled Then
             'キー実行ボタンは黒文字

@@ -286,7 +286,7 @@ Public Class SetDialog
         Const sNotPaid As String = "お客様は カーソル移動の有料サービスをご購入いただいておりませんが、カーソル移動テストはできます。" & vbCrLf & vbCrLf &
                                    "カーソル移動テストをしますか？"
         Const sTtl As String = "■ カーソル移動 ■"
-        ' Without bMve the user must confirm a test run; only a response of 1 continues to the
+        ' Without IsMoveEnabled the user must confirm a test run; only a response of 1 continues to the
         ' launch.
         If ClickHelpers.ActiveFunctions.IsMoveEnabled = False Then
             CommonUtil.q0Msg = sNotPaid
