@@ -21,7 +21,7 @@ Public Class ClickHelpersTests
     '----- jobs ------------------------------------------------------------------------------------------------------
 
     <Fact>
-    Public Sub FreeStartScreenRepeatAndPlanButtonsOpenThoseModeWindows()
+    Public Sub FreeStartScreenModeButtonsOpenThoseModeWindows()
         StartProgramState()
         Modal(Of FreeEditionForm)(Sub() ToolLauncher.LaunchTool("fre1"), Sub(f) Press(f.BtnAar1))
         Assert.Equal("aar", MainModule.FlowCommand)
@@ -40,6 +40,16 @@ Public Class ClickHelpersTests
             Sub(f)
                 Pump(300)
                 Assert.StartsWith("複数計画", f.Text)
+                f.Close()
+            End Sub)
+        Assert.Equal("end", MainModule.FlowCommand)
+
+        Modal(Of FreeEditionForm)(Sub() ToolLauncher.LaunchTool("fre1"), Sub(f) Press(f.BtnAas1))
+        Assert.Equal("aas", MainModule.FlowCommand)
+        Modal(Of MultiClickForm2)(Sub() ToolLauncher.LaunchTool(MainModule.FlowCommand & "1"),
+            Sub(f)
+                Pump(300)
+                Assert.StartsWith("複数同時", f.Text)
                 f.Close()
             End Sub)
         Assert.Equal("end", MainModule.FlowCommand)
