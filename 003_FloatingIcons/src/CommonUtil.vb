@@ -373,26 +373,24 @@ Module CommonUtil
     Public Function b_DiaFilOpn(nKind As Integer, qInitDir As String, qDefName As String, ByRef qRetPath As String, bFlag As Boolean, qTitle As String) As Boolean
         'ファイルを開くダイアログ（キャンセル：False）
         Using oDlg As New OpenFileDialog
-            oDlg.Filter = q_DiaFlt(nKind)
-            oDlg.InitialDirectory = qInitDir
-            oDlg.FileName = qDefName
-            If qTitle <> "" Then oDlg.Title = qTitle
-            If oDlg.ShowDialog() <> DialogResult.OK Then Return False
-            qRetPath = oDlg.FileName
+            Return bDia_Shw(oDlg, nKind, qInitDir, qDefName, qRetPath, qTitle)
         End Using
-        Return True
     End Function
 
     Public Function b_DiaFilSve(nKind As Integer, qInitDir As String, qDefName As String, ByRef qRetPath As String, qTitle As String) As Boolean
         'ファイル保存ダイアログ（キャンセル：False）
         Using oDlg As New SaveFileDialog
-            oDlg.Filter = q_DiaFlt(nKind)
-            oDlg.InitialDirectory = qInitDir
-            oDlg.FileName = qDefName
-            If qTitle <> "" Then oDlg.Title = qTitle
-            If oDlg.ShowDialog() <> DialogResult.OK Then Return False
-            qRetPath = oDlg.FileName
+            Return bDia_Shw(oDlg, nKind, qInitDir, qDefName, qRetPath, qTitle)
         End Using
+    End Function
+
+    Private Function bDia_Shw(oDlg As FileDialog, nKind As Integer, qInitDir As String, qDefName As String, ByRef qRetPath As String, qTitle As String) As Boolean
+        oDlg.Filter = q_DiaFlt(nKind)
+        oDlg.InitialDirectory = qInitDir
+        oDlg.FileName = qDefName
+        If qTitle <> "" Then oDlg.Title = qTitle
+        If oDlg.ShowDialog() <> DialogResult.OK Then Return False
+        qRetPath = oDlg.FileName
         Return True
     End Function
 
