@@ -55,6 +55,21 @@ Public Class ClickHelpersTests
         Assert.Equal("end", MainModule.FlowCommand)
     End Sub
 
+    ''' <summary>複数計画, free edition: 停止 after 実行 gives 設定 back and leaves the mode-switch buttons locked.</summary>
+    <Fact>
+    Public Sub FreePlanStopKeepsTheSwitchButtonsLocked()
+        StartProgramState()
+        Modal(Of aap1)(Sub() ToolLauncher.LaunchTool("aap1"),
+            Sub(f)
+                Pump(300)
+                ClickCell(f.XssPtn1, 0, 2)                                  '実行
+                Assert.True(f.BtnStp1.Enabled)
+                f.BtnStp1.PerformClick()
+                Assert.Equal({False, False, True}, {f.BtnAas1.Enabled, f.BtnAar1.Enabled, f.BtnSet1.Enabled})
+                f.Close()
+            End Sub)
+    End Sub
+
     <Fact>
     Public Sub FreeStartScreenEndButtonEndsTheProgram()
         StartProgramState()

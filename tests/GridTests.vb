@@ -98,31 +98,38 @@ Public Class GridTests
     End Sub
 
     ''' <summary>
-    ''' 複数計画: the start time typed and set by 決定, typed plan seconds (the time is computed) and the click kind
-    ''' come back with their pattern.
+    ''' 複数計画: the start time typed and set by 決定, typed plan seconds (the time is computed, in row 1's HH:mm:ss that
+    ''' the run compares, also in the users' ja-JP culture, whose long time has no leading zero) and the click kind come
+    ''' back with their pattern.
     ''' </summary>
     <Fact>
     Public Sub MultiPlanTimesAreKeptWithTheirPattern()
         StartProgramState(1)
-        Dim qAt = Date.Today.AddHours(9).AddSeconds(90).ToLongTimeString()
-        InMode("aap1",
-            Sub(f, ptn, mfx)
-                Dim tme = DirectCast(f, aap1).XssTme1
-                TypeInto(tme, 0, 0, "09:00:00")
-                ClickCell(tme, 0, 1)                                            '決定
-                ClickCell(mfx, 1, 2)                                            '2: 表示
-                TypeInto(mfx, 1, 5, "90")
-                Pick(mfx, 1, 8, "右クリック")
-                Assert.Equal("09:00:00", qXss_GetTxt(mfx, 8, 1))
-                Assert.Equal($"90|秒後|{qAt}|右クリック", Txt(mfx, 2, 6, 7, 8, 9))
-                ClickCell(ptn, 1, 1)
-                Assert.Equal("0|秒後||何もしない", Txt(mfx, 2, 6, 7, 8, 9))
-                ClickCell(ptn, 0, 1)
-                Assert.Equal("09:00:00", qXss_GetTxt(mfx, 8, 1))
-                Assert.Equal($"1|1|90|秒後|{qAt}|右クリック", Txt(mfx, 2, 1, 2) & "|" & Txt(mfx, 2, 6, 7, 8, 9))
-                Assert.Equal(4, CInt(mfx.ActiveSheet.GetValue(1, 8) + 1))        'the kind as the run reads it: 4 = 右クリック
-                f.Close()
-            End Sub)
+        Dim qAt = "09:01:30"
+        Dim oCul = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("ja-JP")
+        Try
+            InMode("aap1",
+                Sub(f, ptn, mfx)
+                    Dim tme = DirectCast(f, aap1).XssTme1
+                    TypeInto(tme, 0, 0, "09:00:00")
+                    ClickCell(tme, 0, 1)                                            '決定
+                    ClickCell(mfx, 1, 2)                                            '2: 表示
+                    TypeInto(mfx, 1, 5, "90")
+                    Pick(mfx, 1, 8, "右クリック")
+                    Assert.Equal("09:00:00", qXss_GetTxt(mfx, 8, 1))
+                    Assert.Equal($"90|秒後|{qAt}|右クリック", Txt(mfx, 2, 6, 7, 8, 9))
+                    ClickCell(ptn, 1, 1)
+                    Assert.Equal("0|秒後||何もしない", Txt(mfx, 2, 6, 7, 8, 9))
+                    ClickCell(ptn, 0, 1)
+                    Assert.Equal("09:00:00", qXss_GetTxt(mfx, 8, 1))
+                    Assert.Equal($"1|1|90|秒後|{qAt}|右クリック", Txt(mfx, 2, 1, 2) & "|" & Txt(mfx, 2, 6, 7, 8, 9))
+                    Assert.Equal(4, CInt(mfx.ActiveSheet.GetValue(1, 8) + 1))        'the kind as the run reads it: 4 = 右クリック
+                    f.Close()
+                End Sub)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = oCul
+        End Try
     End Sub
 
     ''' <summary>A marker beyond the edition's table (9 of 3) stores its place without writing into the table.</summary>

@@ -349,7 +349,7 @@ Public Class aap1
 
         '処理時刻（秒）
         Dim qDte As Date = Now()
-        Dim qTme As String = qDte.ToLongTimeString
+        Dim qTme As String = qDte.ToString("HH:mm:ss")
         'ウェイト（秒）
         nWt1 = sZzc_Wait(o1Set.nCboWaitClk)
         ' nWt1 separates repeated presses in double and triple clicks. nWt2 is waited after every
@@ -359,7 +359,7 @@ Public Class aap1
         With SpreadLinkState.SpreadAax.ActiveSheet
             For i1 = 1 To MfxLimit
                 qTmeEqu = .GetValue(i1 - 1, 7)    '時刻
-                ' A row fires only when its 処理時刻 text equals the current second's ToLongTimeString
+                ' A row fires only when its 処理時刻 text equals the current second as HH:mm:ss
                 ' exactly, and its marker is shown. A hidden row has the same fore and back colour
                 ' on its X cell. Rows with the same time fire in row order within one tick.
                 If qTmeEqu = qTme _
@@ -604,10 +604,11 @@ Public Class aap1
                     LblKeyE.Visible = False
                 End If
             Case Else  '実行処理中ではない場合
-                BtnSet1.Enabled = True
+                ' 切替 only for the paid edition online, 設定 only online (aAax_PayFre, aAax_Prp).
+                BtnSet1.Enabled = Not o0App.bOfflin
                 BtnCls1.Enabled = True
-                BtnAas1.Enabled = True
-                BtnAar1.Enabled = True
+                BtnAas1.Enabled = o0App.nKndPaid = 1 And Not o0App.bOfflin
+                BtnAar1.Enabled = o0App.nKndPaid = 1 And Not o0App.bOfflin
                 BtnHlp1.Enabled = True
                 BtnStp1.Enabled = False
                 BtnBuy1.Enabled = True
@@ -928,7 +929,7 @@ Public Class aap1
 
     ''' <summary>
     ''' Row 1 column 8 holds the start time. Each later row gets start plus its column 6 seconds,
-    ''' written to its column 8. Example: start 9:00:00 and 90 gives 9:01:30. A value of 0 blanks
+    ''' written to its column 8. Example: start 09:00:00 and 90 gives 09:01:30. A value of 0 blanks
     ''' the row, so it never fires.
     ''' </summary>
     Private Sub aAax_TmeDsp()
@@ -970,9 +971,9 @@ Public Class aap1
                     aXss_SetTxt(XssAax1, 8, i1, "")
                 Else
                     ' Only the time of day is kept, so passing midnight wraps: 23:59:30 plus 60
-                    ' gives 0:00:30. This is the same ToLongTimeString format aAax_Aap compares
-                    ' against.
-                    qLngTme = qDte.AddSeconds(nTme).ToLongTimeString
+                    ' gives 00:00:30. This is the same HH:mm:ss format as row 1 (aAax_BtnTme) and
+                    ' as aAax_Aap compares against.
+                    qLngTme = qDte.AddSeconds(nTme).ToString("HH:mm:ss")
                     aXss_SetTxt(XssAax1, 8, i1, qLngTme)
                 End If
             Next
