@@ -158,6 +158,8 @@ Public Class CommonTests
         Assert.True(bRet)
         Assert.Equal(12, PatternPersistence.o1Set.nRndLft)        'read before the bad line
         Assert.Equal(5, PatternPersistence.o1Set.nCboMveCurveX)   'after it: the default stays
+        Assert.Empty(Answers(Sub() bRet = PatternPersistence.TrySave("set", "", 0, "")))   'the read let go of the file
+        Assert.True(bRet)
     End Sub
 
     <Fact>

@@ -54,6 +54,43 @@ Public Class InputTests
         Assert.Equal({"Left 1 {X=99,Y=99}", "Left 1 {X=199,Y=99}", "Left 2 {X=199,Y=99}", "Right 1 {X=149,Y=179}"}, oGot)
     End Sub
 
+    ''' <summary>
+    ''' 複数計画 (paid state): each shown row clicks once, also when its second gets no tick (rows 1 and 2, the program
+    ''' busy) or two ticks (row 3).
+    ''' </summary>
+    <Fact>
+    Public Sub PlanRunClicksEachRowOnceThoughItsSecondGetsNoTickOrTwo()
+        Dim oGot As List(Of String) = Nothing
+        StartProgramState(1)
+        Modal(Of aap1)(Sub() ToolLauncher.LaunchTool("aap1"),
+            Sub(f)
+                Using t As New Target
+                    t.Show()
+                    Pump(300)
+                    For i = 1 To 3
+                        SpreadHelper.aXss_SetTxt(f.XssAax1, 1, i, (50 * i).ToString)
+                        SpreadHelper.aXss_SetTxt(f.XssAax1, 2, i, "100")
+                        SpreadHelper.aXss_SetTxt(f.XssAax1, 9, i, "0")                      'クリック
+                        ClickCell(f.XssAax1, i - 1, 2)                                      '表示
+                    Next
+                    ClickCell(f.XssPtn1, PatternPersistence.o1Set.PatternAap - 1, 2)        '実行
+                    Dim dAt = Date.Today.AddSeconds(Math.Floor(Now.TimeOfDay.TotalSeconds) + 2)
+                    For i = 1 To 3
+                        SpreadHelper.aXss_SetTxt(f.XssAax1, 8, i, dAt.AddSeconds({0, 1, 3}(i - 1)).ToString("HH:mm:ss"))
+                    Next
+                    Threading.Thread.Sleep(dAt.AddSeconds(2.3) - Now)
+                    Pump(3000, Function() Now >= dAt.AddSeconds(3))
+                    Dim oTick = GetType(aap1).GetMethod("TmrAax1_Tick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    oTick.Invoke(f, {f, EventArgs.Empty})
+                    oTick.Invoke(f, {f, EventArgs.Empty})
+                    Pump(1000)
+                    oGot = New List(Of String)(t.Got)
+                End Using
+                f.Close()
+            End Sub)
+        Assert.Equal({"Left 1 {X=49,Y=99}", "Left 1 {X=99,Y=99}", "Left 1 {X=149,Y=99}"}, oGot)
+    End Sub
+
     <Fact>
     Public Sub RowWhoseMarkerIsHiddenSendsNothing()
         Dim oGot = Run({(100, 100, "0"), (200, 150, "0")}, {1}, 1)

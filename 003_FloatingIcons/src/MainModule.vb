@@ -239,7 +239,8 @@ MEN_rtn:
                             LaunchTool("aap1", 0, False)
                     End Select
 
-                    If o0App.bOfflin = True Then GoTo END_rtn
+                    ' Offline runs one mode window only, but still saves the settings and, at EXT_rtn, the registry.
+                    If o0App.bOfflin = True Then FlowCommand = "end"
 
                     b0Dmy = TrySave("set", "", 0, "")
 

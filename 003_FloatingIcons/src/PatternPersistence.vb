@@ -171,10 +171,11 @@ Friend Module PatternPersistence
             bOK = True
             Return bOK
         End If
+        Dim oSR As IO.StreamReader = Nothing
         Try
             ' Shift_JIS must match the encoding TrySaveSettings uses, since the clipboard
             ' pattern lines are free text.
-            Dim oSR As New IO.StreamReader(q1Fil, System.Text.Encoding.GetEncoding("shift_jis"))
+            oSR = New IO.StreamReader(q1Fil, System.Text.Encoding.GetEncoding("shift_jis"))
             ' Each line holds one field in the order TrySaveSettings writes them. Adding,
             ' removing or reordering a field must change both methods, or existing files load
             ' into the wrong fields.
@@ -212,6 +213,8 @@ Friend Module PatternPersistence
             oSR.Dispose()
             oSR = Nothing
         Catch ex As Exception
+            ' A read that stops early still lets go of the file, so the next save can write it.
+            If oSR IsNot Nothing Then oSR.Close()
             ' Error 13 is a type mismatch. A line CInt or CBool cannot convert ends the read
             ' early but counts as success: fields already read keep their new values, the rest
             ' keep their old ones.

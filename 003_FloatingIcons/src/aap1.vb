@@ -15,6 +15,8 @@ Public Class aap1
     'クリック
     Private n2OldX As Integer = 0
     Private n2OldY As Integer = 0
+    '実行 処理済みの時刻（秒）
+    Private q2TmeLst As String = ""
 
     '===============================================================================
     '   フォーム
@@ -350,6 +352,10 @@ Public Class aap1
         '処理時刻（秒）
         Dim qDte As Date = Now()
         Dim qTme As String = qDte.ToString("HH:mm:ss")
+        ' The seconds after the last tick's, up to this one, are due (qLst above qTme: midnight
+        ' has passed), so a second that gets no tick or two ticks neither loses nor repeats a row.
+        Dim qLst As String = q2TmeLst
+        q2TmeLst = qTme
         'ウェイト（秒）
         nWt1 = sZzc_Wait(o1Set.nCboWaitClk)
         ' nWt1 separates repeated presses in double and triple clicks. nWt2 is waited after every
@@ -359,10 +365,10 @@ Public Class aap1
         With SpreadLinkState.SpreadAax.ActiveSheet
             For i1 = 1 To MfxLimit
                 qTmeEqu = .GetValue(i1 - 1, 7)    '時刻
-                ' A row fires only when its 処理時刻 text equals the current second as HH:mm:ss
-                ' exactly, and its marker is shown. A hidden row has the same fore and back colour
-                ' on its X cell. Rows with the same time fire in row order within one tick.
-                If qTmeEqu = qTme _
+                ' A row fires once, on the first tick at or after its 処理時刻 (HH:mm:ss), and only
+                ' while its marker is shown. A hidden row has the same fore and back colour on its
+                ' X cell. Rows due on the same tick fire in row order.
+                If qTmeEqu <> "" AndAlso If(qLst <= qTme, qTmeEqu > qLst AndAlso qTmeEqu <= qTme, qTmeEqu > qLst OrElse qTmeEqu <= qTme) _
                     AndAlso .Cells(i1 - 1, 0).ForeColor = MainModule.ForeColor Then
                     '--------------------------------------------------
                     '　表示の場合：マウスフォームが非表示の場合は除く
@@ -769,8 +775,9 @@ Public Class aap1
         'タイマ.実行開始
         With TmrAax1
             ' The interval is just under one second so that each wall-clock second normally gets a
-            ' tick. Matching is by exact second, so a second with no tick misses every row planned
-            ' for it.
+            ' tick. A second with no tick is taken by the next one: the run starts with the second
+            ' before the start as handled, so rows from the start second on are due.
+            q2TmeLst = Now.AddSeconds(-1).ToString("HH:mm:ss")
             .Interval = 999
             .Enabled = True
         End With
