@@ -1,8 +1,8 @@
 Module CommonUtil
     '=========================================================
-    '　モジュール名：CommonUtil（AppState／LaunchHelper 別名）
+    '　モジュール名：CommonUtil（AppState 別名）
     '　処理　　　　：共通（レジストリ、変換、ファイル、画面、起動）
-    '　※003・001 共用。この2ファイル（本体・ErrorDialog）以外を参照しない。
+    '　※mcb6・mcb6clk 共用。この2ファイル（本体・ErrorDialog）以外を参照しない。
     '=========================================================
 
     Public Structure AppStr

@@ -18,14 +18,14 @@ Module Startup
         '----------------------------------------------------------------------
         Application.EnableVisualStyles()
         'Tmp 削除。
-        LaunchHelper.a_DelTmp("C:\ProgramWaTmp\")
+        CommonUtil.a_DelTmp("C:\ProgramWaTmp\")
         ' b_Dev is tested first, so when it is true the single-copy check is skipped and no lock
         ' is taken.
-        If LaunchHelper.b_Dev() OrElse LaunchHelper.b_AppOne("stt", zSbt, z1AppNme, True) Then
+        If CommonUtil.b_Dev() OrElse CommonUtil.b_AppOne("stt", zSbt, z1AppNme, True) Then
             '起動を続行します。
-            If LaunchHelper.b_HddSsd(z1AppNme) Then
+            If CommonUtil.b_HddSsd(z1AppNme) Then
                 ' Set before MainForm opens so relative paths resolve against this folder.
-                Environment.CurrentDirectory = LaunchHelper.q_AppPth(True)
+                Environment.CurrentDirectory = CommonUtil.q_AppPth(True)
                 'プログラム起動時のコマンドライン引数を取得する
                 wLne = Environment.GetCommandLineArgs()
                 ' The first element is the executable path; only an exact match of z1AppId opens
@@ -43,9 +43,9 @@ Module Startup
             End If
         End If
         ' The end call is made whenever b_Dev is false, even when startup stopped early.
-        If LaunchHelper.b_Dev() Then
+        If CommonUtil.b_Dev() Then
         Else
-            LaunchHelper.b0Dmy = LaunchHelper.b_AppOne("end", zSbt, z1AppNme, True)
+            CommonUtil.b0Dmy = CommonUtil.b_AppOne("end", zSbt, z1AppNme, True)
         End If
         Application.Exit()
         End
