@@ -1,4 +1,4 @@
-''' <summary>The click-test tool (mcb6clk.exe) and its second start module (002 MultiClickApp.exe).</summary>
+''' <summary>The click-test tool (mcb6clk.exe) and its second start module (MultiClickApp.exe).</summary>
 Public Class ClickTestToolTests
     'the window's title holds z1AppVer
     Private Shared ReadOnly Shown As Func(Of String, Boolean) = Function(n) n.Contains(mcb6clk.Startup.z1AppVer)
