@@ -43,13 +43,13 @@ Public Class FreeEditionForm
         ' keep the last text shown.
         Call aFre_Inf(True)
 
-        zzc.ShowMaintenanceNotice(MaintenanceLabel, MaintenanceTimer)
+        ClickHelpers.ShowMaintenanceNotice(MaintenanceLabel, MaintenanceTimer)
     End Sub
     Private Sub MaintenanceTimer_Tick(sender As Object, e As EventArgs) Handles MaintenanceTimer.Tick
 
         Call aFre_Inf(False)
 
-        zzc.ShowMaintenanceNotice(MaintenanceLabel, MaintenanceTimer)
+        ClickHelpers.ShowMaintenanceNotice(MaintenanceLabel, MaintenanceTimer)
     End Sub
 
     Private Sub PlanButton_Click(sender As System.Object, e As System.EventArgs) Handles PlanButton.Click
@@ -64,11 +64,11 @@ Public Class FreeEditionForm
 
     Private Sub BtnBuy1_Click(sender As Object, e As EventArgs) Handles BtnBuy1.Click
         '有料版購入 弊社サイトの有料版購入ページへ移動する
-        b0Dmy = zzc.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/McbBuy.html")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/McbBuy.html")
     End Sub
 
     Private Sub BtnClk1_Click(sender As System.Object, e As System.EventArgs) Handles BtnClk1.Click
-        zzc.LaunchClickTest()
+        ClickHelpers.LaunchClickTest()
     End Sub
 
     Private Sub BtnEnd1_Click(sender As System.Object, e As System.EventArgs) Handles BtnEnd1.Click
@@ -77,11 +77,11 @@ Public Class FreeEditionForm
 
     Private Sub BtnFol1_Click(sender As System.Object, e As System.EventArgs) Handles BtnFol1.Click
         '無料版初期 フォルダーボタン
-        zzc.OpenAppFolder(Me, 1)
+        ClickHelpers.OpenAppFolder(Me, 1)
     End Sub
 
     Private Sub HelpButton_Click(sender As System.Object, e As System.EventArgs) Handles HelpButton.Click
-        zzc.ShowTopicHelp(Me, "fre1")
+        ClickHelpers.ShowTopicHelp(Me, "fre1")
     End Sub
 
     Private Sub BtnPay1_Click(sender As Object, e As EventArgs) Handles BtnPay1.Click
@@ -91,35 +91,35 @@ Public Class FreeEditionForm
 
     Private Sub BtnRst1_Click(sender As System.Object, e As System.EventArgs) Handles BtnRst1.Click
         '無料版初期 リセットボタン
-        If zzc.ResetEnvironment() Then
+        If ClickHelpers.ResetEnvironment() Then
             Me.Close()
         End If
     End Sub
 
     Private Sub BtnSitM_Click(sender As Object, e As EventArgs) Handles BtnSitM.Click
         '『マルチクリック番６』サイトを表示する
-        b0Dmy = zzc.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/")
     End Sub
 
     Private Sub BtnSitQ_Click(sender As Object, e As EventArgs) Handles BtnSitQ.Click
         'お問い合わせフォームを表示する
-        b0Dmy = zzc.OpenSiteInBrowser(True, "https://www.vendor.example/qfrm/SslBfr.html")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/qfrm/SslBfr.html")
     End Sub
     Private Sub BtnSitW_Click(sender As Object, e As EventArgs) Handles BtnSitW.Click
         '弊社サイトを表示する
-        b0Dmy = zzc.OpenSiteInBrowser(True, "https://www.vendor.example/")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/")
     End Sub
     Private Sub BtnSitZ_Click(sender As Object, e As EventArgs) Handles BtnSitZ.Click
         '弊社サイト「セキュリティに関する基本的な考え方」を表示する
-        b0Dmy = zzc.OpenSiteInBrowser(True, "https://www.vendor.example/bas/BasSec.html")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/bas/BasSec.html")
     End Sub
 
     Private Sub BtnTme1_Click(sender As System.Object, e As System.EventArgs) Handles BtnTme1.Click
-        zzc.LaunchTimeSync()
+        ClickHelpers.LaunchTimeSync()
     End Sub
 
     Private Sub BtnUpd1_Click(sender As System.Object, e As System.EventArgs) Handles BtnUpd1.Click
-        zzc.ForceUpdate(Me)
+        ClickHelpers.ForceUpdate(Me)
     End Sub
 #End Region
 
@@ -130,7 +130,7 @@ Public Class FreeEditionForm
         Dim l3New As String = "" 'お知らせ一番上の日付
 
         'お知らせを取得
-        If zzc.bZzc_GetInf(l3Inf) Then
+        If ClickHelpers.bZzc_GetInf(l3Inf) Then
             TxtInf1.ForeColor = Color.Black
             TxtInf1.Text = l3Inf
         Else
@@ -146,7 +146,7 @@ Public Class FreeEditionForm
             ' With no stored date yet, this sets a baseline and skips the comparison, so the
             ' new-info label cannot appear on this pass.
             o0App.qInfNew = q_Dte(-1, False, 11)
-        ElseIf zzc.bZzc_GetNew(l3New) Then
+        ElseIf ClickHelpers.bZzc_GetNew(l3New) Then
             '取得できていれば比較
             If l3New > o0App.qInfNew Then
                 o0App.qInfNew = l3New
@@ -160,7 +160,7 @@ Public Class FreeEditionForm
     End Sub
     Private Sub aFre_Nxt(ByVal qKnd As String)
         'パターン数制限モードの、指定の アプリアクションへ
-        o0App.qAppNme = zzc.qZzc_AppNme(False, 1)
+        o0App.qAppNme = ClickHelpers.qZzc_AppNme(False, 1)
         ' This must be set before Close, because the caller reads it once the form is gone.
         FlowCommand = qKnd
         Me.Close()
@@ -213,7 +213,7 @@ Public Class FreeEditionForm
                 .nKndPaid = 1   '有料版
                 .qNbx = l3Nbx   'お客様番号
                 .bOfflin = False '以後オンライン
-                .qAppNme = zzc.qZzc_AppNme(True, .nIstS)
+                .qAppNme = ClickHelpers.qZzc_AppNme(True, .nIstS)
                 .qLicInf = "◆製品名：" & .qAppNme & vbCrLf _
                          & "◇有効期限：" & q_Dte(.nLmt, False, 11)
             End With
@@ -239,7 +239,7 @@ Public Class FreeEditionForm
         Const z2Ing As String = "　最新情報取得中です・・・"
 
         'フォームの主要プロパティを設定
-        zzc.ApplyFormStyle(Me, StatusLabel, z2FrmTtl, z2Ing)
+        ClickHelpers.ApplyFormStyle(Me, StatusLabel, z2FrmTtl, z2Ing)
 
         'ツールチップ
         a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)

@@ -7,17 +7,17 @@ Public Class InitialMenuForm
         ' Any close that does not pass through aFst_Stt leaves "end" here, so the caller ends the
         ' program. Only aFst_Stt replaces it with a mode before closing.
         MainModule.FlowCommand = "end"
-        AppState.a_FrmHid(Me, True)
+        CommonUtil.a_FrmHid(Me, True)
         aFst_Prp()
     End Sub
     Private Sub InitialMenuForm_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown
 
         aFst_SetCon()
 
-        AppState.a_FrmCtr(Me, False)
+        CommonUtil.a_FrmCtr(Me, False)
         ' Focus returns to the button of the last mode ("aar" or "aap"). Any other value,
         ' including a missing one, focuses simultaneous click.
-        Select Case AppState.o0App.qExtDat
+        Select Case CommonUtil.o0App.qExtDat
             Case "aar" : BtnAar1.Focus()
             Case "aap" : MultiPlanButton.Focus()
             Case Else : BtnAas1.Focus()
@@ -65,9 +65,9 @@ Public Class InitialMenuForm
     End Sub
     Private Sub BtnInf1_Click(sender As Object, e As EventArgs) Handles BtnInf1.Click
 
-        AppState.q0Msg = AppState.o0App.qLicInf
-        AppState.q0Ttl = "■ ライセンス情報 ■"
-        AppState.MessageBoxResult = ErrorDialog.n_MsgBox(1, AppState.q0Msg, AppState.q0Ttl, 0, True)
+        CommonUtil.q0Msg = CommonUtil.o0App.qLicInf
+        CommonUtil.q0Ttl = "■ ライセンス情報 ■"
+        CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 0, True)
     End Sub
     Private Sub BtnLix1_Click(sender As Object, e As EventArgs) Handles BtnLix1.Click
         aFst_Lix()
@@ -110,22 +110,22 @@ Public Class InitialMenuForm
 
         ' The current status text is kept so Fnx_Etx can restore it on every exit path.
         qMsg = StatusLabel.Text
-        AppState.q0Msg = "データ紛失回避に備え、このPCの『マルチクリック番６』データを、弊社クラウドサーバーへバックアップします。" + vbCrLf +
+        CommonUtil.q0Msg = "データ紛失回避に備え、このPCの『マルチクリック番６』データを、弊社クラウドサーバーへバックアップします。" + vbCrLf +
                 "（安全性を最優先し、このPCのデータは このPCでしかリストア（復元）できません）" + vbCrLf + vbCrLf +
                 "バックアップしてよろしいですか？"
-        AppState.q0Ttl = "■ バックアップ ■"
-        If ErrorDialog.n_MsgBox(2, AppState.q0Msg, AppState.q0Ttl, 30, True) = vbOK Then
+        CommonUtil.q0Ttl = "■ バックアップ ■"
+        If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) = vbOK Then
 
             Me.Cursor = Cursors.WaitCursor
             StatusLabel.Text = "　弊社クラウドサーバーへのバックアップを実行中です・・・"
             StaStr1.Refresh()
             ' The temp folder is cleared before staging, so leftover files cannot enter the
             ' archive. Fnx_Etx clears it again afterwards.
-            AppState.a_FolDelMak(AppState.o0App.qFolTmp)
+            CommonUtil.a_FolDelMak(CommonUtil.o0App.qFolTmp)
             ' Each step retries itself when the user picks retry. Otherwise GoTo Fnx_Etx skips the
             ' remaining steps but still runs the cleanup.
             Do
-                If Not AppState.b_FilCpyWil(True, AppState.o0App.qFolDatE, "mcb6x*.*", AppState.o0App.qFolTmp, n0Ret, q0Ret) Then
+                If Not CommonUtil.b_FilCpyWil(True, CommonUtil.o0App.qFolDatE, "mcb6x*.*", CommonUtil.o0App.qFolTmp, n0Ret, q0Ret) Then
                     If ErrorDialog.b_ErrRetry(n0Ret, "ファイルエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
                 End If
                 Exit Do
@@ -133,7 +133,7 @@ Public Class InitialMenuForm
             Do
                 ' Names are listed from the data folder but packed from the temp copy. Both calls
                 ' must use the same "mcb6x*.*" pattern so the names match.
-                If Not AppState.b_Dir3(AppState.o0App.qFolDatE + "mcb6x*.*", n0Fil, qDtl, n0Ret, q0Ret) Then
+                If Not CommonUtil.b_Dir3(CommonUtil.o0App.qFolDatE + "mcb6x*.*", n0Fil, qDtl, n0Ret, q0Ret) Then
                     If ErrorDialog.b_ErrRetry(n0Ret, "ファイルエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
                 End If
                 Exit Do
@@ -141,29 +141,29 @@ Public Class InitialMenuForm
             Do
                 ' The archive is named by qMacAdr. The upload name and the restore download name
                 ' are built the same way, so a backup can only be found again from this PC.
-                If Not ZipHelper.bXc1_ZipFilPak(n0Fil, qDtl, AppState.o0App.qFolTmp, "ZIP_PASSWORD_PLACEHOLDER", AppState.o0App.qMacAdr, "", n0Ret, q0Ret) Then
+                If Not ZipHelper.bXc1_ZipFilPak(n0Fil, qDtl, CommonUtil.o0App.qFolTmp, "ZIP_PASSWORD_PLACEHOLDER", CommonUtil.o0App.qMacAdr, "", n0Ret, q0Ret) Then
                     If ErrorDialog.b_ErrRetry(n0Ret, "ファイルエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
                 End If
                 Exit Do
             Loop
 
-            With AppState.o0App
+            With CommonUtil.o0App
                 ' The remote folder is the selected server's backup root, then qNbx, then "/".
                 Dim q0Dnx As String = CloudService.o0SksA(.nSvrNbr).qFtpEvrBak + .qNbx + "/"
                 Dim q0Fil As String = .qMacAdr + ".zip"
                 ' qCldBak is stamped only after a successful upload. A failed upload shows nothing
                 ' here and goes straight to cleanup.
                 If CloudService.bSky_UplFilEch(.nSvrNbr, q0Dnx, .qFolTmp, q0Fil, n0Ret, q0Ret) Then
-                    AppState.o0App.qCldBak = AppState.q_Dte(-1, False, 11)
-                    AppState.q0Msg = "弊社クラウドサーバーへ バックアップを完了いたしました。"
-                    AppState.q0Ttl = "■ バックアップ ■"
-                    AppState.MessageBoxResult = ErrorDialog.n_MsgBox(1, AppState.q0Msg, AppState.q0Ttl, 30, True)
+                    CommonUtil.o0App.qCldBak = CommonUtil.q_Dte(-1, False, 11)
+                    CommonUtil.q0Msg = "弊社クラウドサーバーへ バックアップを完了いたしました。"
+                    CommonUtil.q0Ttl = "■ バックアップ ■"
+                    CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
                 End If
             End With
         End If
 
 Fnx_Etx:
-        AppState.a_FolDelMak(AppState.o0App.qFolTmp)
+        CommonUtil.a_FolDelMak(CommonUtil.o0App.qFolTmp)
         StatusLabel.Text = qMsg
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
@@ -174,31 +174,31 @@ Fnx_Etx:
         Dim qDtl(2) As String
 
         qMsg = StatusLabel.Text
-        AppState.q0Msg = "弊社クラウドサーバーから、バックアップデータをリストア（復元）します。" + vbCrLf +
+        CommonUtil.q0Msg = "弊社クラウドサーバーから、バックアップデータをリストア（復元）します。" + vbCrLf +
                 "（リストアは、既存データがあれば 上書きします）" + vbCrLf + vbCrLf +
                 "※バックアップデータは そのPC固有のデータで、他のPCではリストアできません。" + vbCrLf + vbCrLf +
                 "リストア（復元）してよろしいですか？"
-        AppState.q0Ttl = "■ リストア ■"
-        If ErrorDialog.n_MsgBox(2, AppState.q0Msg, AppState.q0Ttl, 30, True) = vbOK Then
+        CommonUtil.q0Ttl = "■ リストア ■"
+        If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) = vbOK Then
 
             Me.Cursor = Cursors.WaitCursor
             StatusLabel.Text = "　弊社クラウドサーバーからのリストアを実行中です・・・"
             StaStr1.Refresh()
-            AppState.a_FolDelMak(AppState.o0App.qFolTmp)
+            CommonUtil.a_FolDelMak(CommonUtil.o0App.qFolTmp)
 
             Do
-                With AppState.o0App
+                With CommonUtil.o0App
                     Dim q0Dnx As String = CloudService.o0SksA(.nSvrNbr).qFtpEvrBak + .qNbx + "/"
                     qFil = .qMacAdr + ".zip"
                     ' On success the loop is left by jumping to Frp_Exi. Return code 5 means no
                     ' backup exists for this PC and is not offered for retry.
-                    If AppState.b_WebFtpDwl(q0Dnx, CloudService.o0SksA(.nSvrNbr).qFtpLgi, CloudService.o0SksA(.nSvrNbr).qFtpPwd, .qFolTmp, qFil, n0Ret, q0Ret) Then GoTo Frp_Exi
+                    If CommonUtil.b_WebFtpDwl(q0Dnx, CloudService.o0SksA(.nSvrNbr).qFtpLgi, CloudService.o0SksA(.nSvrNbr).qFtpPwd, .qFolTmp, qFil, n0Ret, q0Ret) Then GoTo Frp_Exi
                     If n0Ret = 5 Then
-                        AppState.q0Msg = "このPC固有のバックアップデータが見つかりませんでした。" + vbCrLf +
+                        CommonUtil.q0Msg = "このPC固有のバックアップデータが見つかりませんでした。" + vbCrLf +
                                       "（バックアップデータは そのPC固有のデータで、他のPCではリストアできません）" + vbCrLf + vbCrLf +
                                       "もしおかしいと感じる場合は、弊社までお問い合わせください。"
-                        AppState.q0Ttl = "■ リストア ■"
-                        AppState.MessageBoxResult = ErrorDialog.n_MsgBox(3, AppState.q0Msg, AppState.q0Ttl, 120, True)
+                        CommonUtil.q0Ttl = "■ リストア ■"
+                        CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(3, CommonUtil.q0Msg, CommonUtil.q0Ttl, 120, True)
                         GoTo Fnx_Etx
                     End If
                     If ErrorDialog.b_ErrRetry(n0Ret, "クラウドエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
@@ -208,30 +208,30 @@ Frp_Exi:
 
             Do
                 ' Only index 1 is filled, matching the count of 1 passed to the extract call.
-                qDtl(1) = AppState.o0App.qFolTmp + qFil
-                If Not ZipHelper.bXc1_ZipFilExp(1, qDtl, AppState.o0App.qFolTmp, "ZIP_PASSWORD_PLACEHOLDER", n0Ret, q0Ret) Then
+                qDtl(1) = CommonUtil.o0App.qFolTmp + qFil
+                If Not ZipHelper.bXc1_ZipFilExp(1, qDtl, CommonUtil.o0App.qFolTmp, "ZIP_PASSWORD_PLACEHOLDER", n0Ret, q0Ret) Then
                     If ErrorDialog.b_ErrRetry(n0Ret, "ファイルエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
                 End If
                 Exit Do
             Loop
             Do
-                If Not AppState.b_FilCpyWil(True, AppState.o0App.qFolTmp, "mcb6x*.*", AppState.o0App.qFolDatE, n0Ret, q0Ret) Then
+                If Not CommonUtil.b_FilCpyWil(True, CommonUtil.o0App.qFolTmp, "mcb6x*.*", CommonUtil.o0App.qFolDatE, n0Ret, q0Ret) Then
                     If ErrorDialog.b_ErrRetry(n0Ret, "ファイルエラー", q0Ret) Then Continue Do Else GoTo Fnx_Etx
                 End If
                 Exit Do
             Loop
 
-            AppState.q0Msg = "弊社クラウドサーバーからの リストア（復元）を完了いたしました。" + vbCrLf + vbCrLf +
+            CommonUtil.q0Msg = "弊社クラウドサーバーからの リストア（復元）を完了いたしました。" + vbCrLf + vbCrLf +
             "整合性保持のため、『マルチクリック番６』を終了します。"
-            AppState.q0Ttl = "■ リストア ■"
-            AppState.MessageBoxResult = ErrorDialog.n_MsgBox(1, AppState.q0Msg, AppState.q0Ttl, 30, True)
+            CommonUtil.q0Ttl = "■ リストア ■"
+            CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
             ' FlowCommand is still "end", so closing ends the program. Execution then continues
             ' into Fnx_Etx, which removes the temp files.
             Me.Close()
         End If
 
 Fnx_Etx:
-        AppState.a_FolDelMak(AppState.o0App.qFolTmp)
+        CommonUtil.a_FolDelMak(CommonUtil.o0App.qFolTmp)
         StatusLabel.Text = qMsg
         Me.Cursor = System.Windows.Forms.Cursors.Default
     End Sub
@@ -239,23 +239,23 @@ Fnx_Etx:
 
         Dim n0Ret As Integer = 0, q0Ret As String = ""
 
-        AppState.q0Msg = "現在 登録しているライセンスを 削除します。" + vbCrLf + vbCrLf +
+        CommonUtil.q0Msg = "現在 登録しているライセンスを 削除します。" + vbCrLf + vbCrLf +
                 "一度ライセンスを削除しますと、再度ライセンス登録が必要となります。" + vbCrLf + vbCrLf +
                 "ライセンスを削除しますか？"
-        AppState.q0Ttl = "■ ライセンス削除 ■"
+        CommonUtil.q0Ttl = "■ ライセンス削除 ■"
         ' Only OK acts. Any other dialog result leaves the license untouched.
-        Select Case ErrorDialog.n_MsgBox(2, AppState.q0Msg, AppState.q0Ttl, 30, False)
+        Select Case ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, False)
             Case vbOK
                 If MainModule.bZza_RegLix(n0Ret, q0Ret) Then
-                    AppState.q0Msg = "ライセンスを 削除しました。" + vbCrLf + vbCrLf +
+                    CommonUtil.q0Msg = "ライセンスを 削除しました。" + vbCrLf + vbCrLf +
                                   "ライセンスがないので、『マルチクリック番６』を終了します。"
-                    AppState.q0Ttl = "■ ライセンス削除 ■"
-                    AppState.MessageBoxResult = ErrorDialog.n_MsgBox(1, AppState.q0Msg, AppState.q0Ttl, 30, True)
+                    CommonUtil.q0Ttl = "■ ライセンス削除 ■"
+                    CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
                 Else
-                    AppState.q0Msg = "ライセンス削除処理でエラーがありました。" + vbCrLf + vbCrLf +
+                    CommonUtil.q0Msg = "ライセンス削除処理でエラーがありました。" + vbCrLf + vbCrLf +
                                   "エラー内容(" + n0Ret.ToString + ")： " + q0Ret
-                    AppState.q0Ttl = "■ ライセンス削除 ■"
-                    AppState.MessageBoxResult = ErrorDialog.n_MsgBox(4, AppState.q0Msg, AppState.q0Ttl, 30, True)
+                    CommonUtil.q0Ttl = "■ ライセンス削除 ■"
+                    CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(4, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
                     ' A failed removal keeps the menu open. Only a successful removal reaches
                     ' Close and ends the program.
                     Exit Sub
@@ -266,66 +266,66 @@ Fnx_Etx:
     Private Sub aFst_Prp()
 
         ClickHelpers.ApplyFormStyle(Me, StatusLabel, z2FrmTtl, z2FrmMsg)
-        AppState.a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)
+        CommonUtil.a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)
 
         LblTtl1.Text = "特殊なマウスクリックに対応する、ユーティリティソフト"
-        VersionLabel.Text = "詳細バージョン番号：" + AppState.q_StrLen("6.0.0.01.a", 8)
+        VersionLabel.Text = "詳細バージョン番号：" + CommonUtil.q_StrLen("6.0.0.01.a", 8)
     End Sub
     Private Sub aFst_Pwd()
 
-        AppState.q0Msg = "現在のパスワードを入力してください。"
-        AppState.q0Ttl = "■ パスワード入力 ■"
+        CommonUtil.q0Msg = "現在のパスワードを入力してください。"
+        CommonUtil.q0Ttl = "■ パスワード入力 ■"
         ' An empty entry returns without any message. Only an exact match with qPwd opens the
         ' password change.
-        Select Case PasswordDialog.q_Pwd(AppState.q0Msg, AppState.q0Ttl, "", False)
+        Select Case PasswordDialog.q_Pwd(CommonUtil.q0Msg, CommonUtil.q0Ttl, "", False)
             Case ""
-            Case AppState.o0App.qPwd
+            Case CommonUtil.o0App.qPwd
                 CloudService.aSky_Xpw()
             Case Else
-                AppState.q0Msg = "パスワードが異なります。"
-                AppState.q0Ttl = "■ パスワード不合致 ■"
-                AppState.MessageBoxResult = ErrorDialog.n_MsgBox(3, AppState.q0Msg, AppState.q0Ttl, 30, True)
-                AppState.a_Sleep(3)
+                CommonUtil.q0Msg = "パスワードが異なります。"
+                CommonUtil.q0Ttl = "■ パスワード不合致 ■"
+                CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(3, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
+                CommonUtil.a_Sleep(3)
         End Select
     End Sub
     Private Sub aFst_SetCon()
-        PermittedPcTextBox.Text = AppState.o0App.qMyPc
+        PermittedPcTextBox.Text = CommonUtil.o0App.qMyPc
     End Sub
     Private Sub aFst_Stt(ByVal qKnd As String)
 
         ' Permission is checked before registration or the usage report. A refused PC stays on the
         ' menu with focus on the permission button.
-        If Not CloudService.bSky_Adm(AppState.o0App.qClpXpm, AppState.o0App.nAdmRow) Then
-            AppState.q0Msg = "現在ご使用のPCは、使用許可PCでありません。" + vbCrLf + vbCrLf +
+        If Not CloudService.bSky_Adm(CommonUtil.o0App.qClpXpm, CommonUtil.o0App.nAdmRow) Then
+            CommonUtil.q0Msg = "現在ご使用のPCは、使用許可PCでありません。" + vbCrLf + vbCrLf +
                           "ウインドウの使用許可枠で、使用許可PCに設定してください。"
-            AppState.q0Ttl = "■ 使用未許可PC ■"
-            AppState.MessageBoxResult = ErrorDialog.n_MsgBox(3, AppState.q0Msg, AppState.q0Ttl, 30, True)
+            CommonUtil.q0Ttl = "■ 使用未許可PC ■"
+            CommonUtil.MessageBoxResult = ErrorDialog.n_MsgBox(3, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
             PermissionButton.Focus()
             Exit Sub
         End If
         ' The registration prompt appears only while qUsrReg is empty.
-        If AppState.o0App.qUsrReg = "" Then aFst_UsrReg()
+        If CommonUtil.o0App.qUsrReg = "" Then aFst_UsrReg()
 
         ' The usage-report result goes to a dummy, so the mode starts even if reporting fails. The
         ' version text must match the one shown in aFst_Prp.
-        AppState.b0Dmy = CloudService.bSky_UseSttEnd2(2, "6.0.0.01.a", AppState.o0App.qNbx, 0, 0, AppState.o0App.qClpXpm, 0, "")
+        CommonUtil.b0Dmy = CloudService.bSky_UseSttEnd2(2, "6.0.0.01.a", CommonUtil.o0App.qNbx, 0, 0, CommonUtil.o0App.qClpXpm, 0, "")
         ' This must be set before Close, because the caller reads it once the form closes.
         MainModule.FlowCommand = qKnd
         Me.Close()
     End Sub
     Private Sub aFst_UsrReg()
 
-        AppState.q0Msg = "最初の起動ですので、「製品ユーザー登録」ページを表示するため ブラウザーを起動します。" + vbCrLf + vbCrLf +
+        CommonUtil.q0Msg = "最初の起動ですので、「製品ユーザー登録」ページを表示するため ブラウザーを起動します。" + vbCrLf + vbCrLf +
                       "（すでに 『マルチクリック番６』製品のユーザー登録済みの場合は、登録をスキップしてください）" + vbCrLf + vbCrLf +
                       "ブラウザーを起動してよろしいですか？"
-        AppState.q0Ttl = "■ ブラウザー起動 ■"
-        If ErrorDialog.n_MsgBox(2, AppState.q0Msg, AppState.q0Ttl, 30, True) = vbOK Then
-            AppState.b0Dmy = ClickHelpers.OpenSiteInBrowser(False, "https://www.vendor.example/qfrm/SslReg.html")
-            AppState.a_Sleep(3)
+        CommonUtil.q0Ttl = "■ ブラウザー起動 ■"
+        If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) = vbOK Then
+            CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(False, "https://www.vendor.example/qfrm/SslReg.html")
+            CommonUtil.a_Sleep(3)
         End If
         ' qUsrReg is stamped whether or not the browser was opened, so the prompt is shown at most
         ' once.
-        AppState.o0App.qUsrReg = AppState.q_Dte(-1, False, 11) + " " + AppState.q_Tme(-1)
+        CommonUtil.o0App.qUsrReg = CommonUtil.q_Dte(-1, False, 11) + " " + CommonUtil.q_Tme(-1)
         MainModule.aZza_RegSet()
     End Sub
 End Class

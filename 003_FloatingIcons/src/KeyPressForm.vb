@@ -21,7 +21,7 @@ Public Class KeyPressForm
 		'-----------------------------------------------------------
 		' フォーム終了
 		'-----------------------------------------------------------
-		Select Case MessageForm.n_UnloadCnf(b2Chg, "保存")
+		Select Case ErrorDialog.n_UnloadCnf(b2Chg, "保存")
 			' -1 saves before closing and cancels the close if saving fails; 0 cancels; any other
 			' result closes and drops unsaved edits.
 			Case -1
@@ -166,7 +166,7 @@ Public Class KeyPressForm
 			b2Chg = False
 			q0Msg = "保存しました。"
 			q0Ttl = "■ ファイル保存 ■"
-			MessageBoxResult = MessageForm.n_MsgBox(1, q0Msg, q0Ttl, 10, True)
+			MessageBoxResult = ErrorDialog.n_MsgBox(1, q0Msg, q0Ttl, 10, True)
 			bKye_Sve = True
 		End If
 	End Function

@@ -1,9 +1,5 @@
 Option Explicit On
 
-Imports AppState
-Imports CloudService
-Imports VersionChecker
-
 Module MainModule
     '=========================================================
     '　モジュール名：MainModule

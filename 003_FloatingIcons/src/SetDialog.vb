@@ -23,7 +23,7 @@ Public Class SetDialog
         Me.Focus()
         ' -1 means save first, and the close is cancelled if that save fails. 0 cancels the close.
         ' Any other value closes without saving.
-        Select Case MessageForm.n_UnloadCnf(b2Chg, "保存")
+        Select Case ErrorDialog.n_UnloadCnf(b2Chg, "保存")
             Case -1 : If bSet_Sve() = False Then e.Cancel = True : Exit Sub
             Case 0 : e.Cancel = True : Exit Sub
         End Select
@@ -291,7 +291,7 @@ Public Class SetDialog
         If ClickHelpers.ActiveFunctions.IsMoveEnabled = False Then
             CommonUtil.q0Msg = sNotPaid
             CommonUtil.q0Ttl = sTtl
-            If MessageForm.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
+            If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
         End If
         ToolLauncher.LaunchTool("mve1", 0, False)
     End Sub
@@ -331,13 +331,13 @@ Public Class SetDialog
         CommonUtil.q0Msg = "外部ファイルから パターン名を インポート（データ入力）します。" & vbCrLf & vbCrLf &
                       "実行しますか？"
         CommonUtil.q0Ttl = sTtl
-        If MessageForm.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
+        If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
         If CommonUtil.b_DiaFilOpn(11, qPath, "", qFlNm, False, "") = False Then Exit Sub
 
         ' Repeats the read until it succeeds or the user declines the retry.
         Do
             If CommonUtil.b_FilDioI(qFlNm, qTxt, nFlNo, qMsg) Then Exit Do
-            If MessageForm.b_ErrRetry(nFlNo, "ファイルエラー", qMsg) = False Then Exit Sub
+            If ErrorDialog.b_ErrRetry(nFlNo, "ファイルエラー", qMsg) = False Then Exit Sub
         Loop
         ' qClp is filled from index 1; index 0 is not read.
         CommonUtil.a_ClpAryRow(qTxt, nRow, qClp)
@@ -355,7 +355,7 @@ Public Class SetDialog
         Next ii
         CommonUtil.q0Msg = "インポート（データ入力）しました。"
         CommonUtil.q0Ttl = sTtl
-        CommonUtil.n0Dmy = MessageForm.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
+        CommonUtil.n0Dmy = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
     End Sub
 
     ''' <summary>
@@ -382,7 +382,7 @@ Public Class SetDialog
         CommonUtil.q0Msg = "すべてのパターン名を エクスポート（ファイル出力）します。" & vbCrLf & vbCrLf &
                       "実行しますか？"
         CommonUtil.q0Ttl = sTtl
-        If MessageForm.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
+        If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) <> 1 Then Exit Sub
         ' qFlPth receives the chosen full path, which the success message shows.
         If CommonUtil.b_DiaFilSve(11, qPath, qFlNm, qFlPth, "") = False Then Exit Sub
 
@@ -397,12 +397,12 @@ Public Class SetDialog
         ' Repeats the write until it succeeds or the user declines the retry.
         Do
             If CommonUtil.b_FilDioO(qFlPth, qTxt, nFlNo, qMsg) Then Exit Do
-            If MessageForm.b_ErrRetry(nFlNo, "ファイルエラー", qMsg) = False Then Exit Sub
+            If ErrorDialog.b_ErrRetry(nFlNo, "ファイルエラー", qMsg) = False Then Exit Sub
         Loop
         CommonUtil.q0Msg = "エクスポート（ファイル出力）しました。" & vbCrLf & vbCrLf &
                       "出力ファイル名： 「" & qFlPth & "」"
         CommonUtil.q0Ttl = sTtl
-        CommonUtil.n0Dmy = MessageForm.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
+        CommonUtil.n0Dmy = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
     End Sub
 
     ''' <summary>
@@ -467,7 +467,7 @@ Public Class SetDialog
             b2Chg = False
             CommonUtil.q0Msg = "保存しました。"
             CommonUtil.q0Ttl = "■ ファイル保存 ■"
-            CommonUtil.n0Dmy = MessageForm.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
+            CommonUtil.n0Dmy = ErrorDialog.n_MsgBox(1, CommonUtil.q0Msg, CommonUtil.q0Ttl, 10, True)
             bSet_Sve = True
         End If
     End Function
