@@ -271,7 +271,7 @@ Public Class ClickHelpersTests
                                                                   nMinX As Integer, nMinY As Integer, nMaxX As Integer, nMaxY As Integer)
         StartProgramState()
         With PatternPersistence.o1Set
-            .nRndLft = nLft : .nRndTop = nTop : .nRndRit = nRit : .RandomBottom = nBtm
+            .nRndLft = nLft : .nRndTop = nTop : .nRndRit = nRit : .nRndBtm = nBtm
         End With
         Dim nLoX = Integer.MaxValue, nHiX = Integer.MinValue, nLoY = Integer.MaxValue, nHiY = Integer.MinValue
         For i = 1 To 3000
@@ -298,7 +298,7 @@ Public Class ClickHelpersTests
     <InlineData(10, KnownColor.Yellow)>
     Public Sub MarkerTakesTheBackColourChosenInTheSettings(idx As Integer, clr As KnownColor)
         StartProgramState()
-        PatternPersistence.o1Set.MfxBackupCombo = idx
+        PatternPersistence.o1Set.nCboMfxBak = idx
         Using m As New FloatingIcon1
             m.Show()
             Pump(100)

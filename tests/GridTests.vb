@@ -180,7 +180,7 @@ Public Class GridTests
         Dim qNme = "＜複数同時－1＞" & vbTab & "Morning" & vbTab & "＜複数同時－3＞" & vbTab
         For Each bFil In {False, True}
             If bFil Then o1Set = New PatternPersistence.SetStr() : Assert.True(PatternPersistence.TryLoad("set", "", 0, ""))
-            Assert.Equal({10, 10, 2, 10, 1}, {o1Set.OpacityComboAax, o1Set.OpacityComboMfx, o1Set.MfxBackupCombo, o1Set.nCboWaitClk, o1Set.nCboWaitNxt})
+            Assert.Equal({10, 10, 2, 10, 1}, {o1Set.nCboOpaAax, o1Set.nCboOpaMfx, o1Set.nCboMfxBak, o1Set.nCboWaitClk, o1Set.nCboWaitNxt})
             Assert.StartsWith(qNme, o1Set.ClipPatternAas)
         Next
     End Sub
@@ -231,7 +231,7 @@ Public Class GridTests
             End Sub)
         With o1Set
             Assert.Equal({True, True, False}, { .bRndAas, .bRndAar, .bRndAap})
-            Assert.Equal({64, 5, 0, 0}, { .nRndLft, .nRndTop, .nRndRit, .RandomBottom})
+            Assert.Equal({64, 5, 0, 0}, { .nRndLft, .nRndTop, .nRndRit, .nRndBtm})
         End With
     End Sub
 
@@ -247,7 +247,7 @@ Public Class GridTests
                 Modal(Of ErrorDialog)(Sub() f.BtnSve1.PerformClick(), Sub(d) Answer(d, "OK"))
                 f.Close()
             End Sub)
-        Assert.Equal({1, 5, 3}, {o1Set.MoveAdjustTimeCombo, o1Set.nCboMveCurveX, o1Set.nCboMveCurveY})
+        Assert.Equal({1, 5, 3}, {o1Set.nCboMveAdjTme, o1Set.nCboMveCurveX, o1Set.nCboMveCurveY})
     End Sub
 
     '--------------------------------------------------------------------------------------------------------------

@@ -9,7 +9,7 @@ Module ClickHelpers
     '表（マウスフォーム座標）との連携
     Public Structure XssLnkStr
         Public SpreadAax As FarPoint.Win.Spread.FpSpread    'マウスフォームの表
-        Public Left As Integer                              'X 座標の列
+        Public nCooLft As Integer                           'X 座標の列
         Public nCooTop As Integer                           'Y 座標の列
     End Structure
 
@@ -225,12 +225,12 @@ Module ClickHelpers
 
     Public Sub ApplyMfxOpacity(f As Form)
         'マウスフォーム不透明度（10～100%）
-        f.Opacity = Math.Min(Math.Max(o1Set.OpacityComboMfx, 1), 10) / 10
+        f.Opacity = Math.Min(Math.Max(o1Set.nCboOpaMfx, 1), 10) / 10
     End Sub
 
     Public Sub ApplyAaxOpacity(f As Form)
         'メインウインドウ不透明度（10～100%）
-        f.Opacity = Math.Min(Math.Max(o1Set.OpacityComboAax, 1), 10) / 10
+        f.Opacity = Math.Min(Math.Max(o1Set.nCboOpaAax, 1), 10) / 10
     End Sub
 
 #End Region
@@ -254,7 +254,7 @@ Module ClickHelpers
         'フォームからのランダム座標をもとめてカーソル座標に設定
         With o1Set
             Dim nX As Integer = nCooX - 1 + o2Rnd.Next(-nZzc_Rng(.nRndLft), nZzc_Rng(.nRndRit) + 1)
-            Dim nY As Integer = nCooY - 1 + o2Rnd.Next(-nZzc_Rng(.nRndTop), nZzc_Rng(.RandomBottom) + 1)
+            Dim nY As Integer = nCooY - 1 + o2Rnd.Next(-nZzc_Rng(.nRndTop), nZzc_Rng(.nRndBtm) + 1)
             Cursor.Position = New Point(nX, nY)
         End With
     End Sub
@@ -287,7 +287,7 @@ Module ClickHelpers
         '前回位置から目的座標へ、クセ付きで移動（前回 0,0 は直接）
         Dim nAdjTmeS, nCurveX, nCurveY As Integer
         With o1Set
-            aZzc_MveGet(.MoveAdjustTimeCombo, .nCboMveCurveX, .nCboMveCurveY, nAdjTmeS, nCurveX, nCurveY)
+            aZzc_MveGet(.nCboMveAdjTme, .nCboMveCurveX, .nCboMveCurveY, nAdjTmeS, nCurveX, nCurveY)
         End With
         If Not (nPrvX = 0 And nPrvY = 0) Then
             Dim nMveTme As Integer = ComputeMoveDuration(nAdjTmeS, nCooX, nCooY, nPrvX, nPrvY)

@@ -295,7 +295,7 @@ Public Class CursorMoveForm
                 SpreadHelper.aXss_SetChk(CursorSpread, 1, 1, .MoveAas)
                 SpreadHelper.aXss_SetChk(CursorSpread, 1, 2, .MoveAar)
                 SpreadHelper.aXss_SetChk(CursorSpread, 1, 3, .MoveAap)
-                SpreadHelper.aXss_SetCboIdx(CursorSpread, 1, 4, .MoveAdjustTimeCombo)
+                SpreadHelper.aXss_SetCboIdx(CursorSpread, 1, 4, .nCboMveAdjTme)
                 SpreadHelper.aXss_SetCboIdx(CursorSpread, 1, 5, .nCboMveCurveX)
                 SpreadHelper.aXss_SetCboIdx(CursorSpread, 1, 6, .nCboMveCurveY)
             End With
@@ -346,7 +346,7 @@ Public Class CursorMoveForm
             .MoveAas = SpreadHelper.bXss_GetChk(CursorSpread, 1, 1)
             .MoveAar = SpreadHelper.bXss_GetChk(CursorSpread, 1, 2)
             .MoveAap = SpreadHelper.bXss_GetChk(CursorSpread, 1, 3)
-            .MoveAdjustTimeCombo = SpreadHelper.nXss_GetCboIdx(CursorSpread, 1, 4)
+            .nCboMveAdjTme = SpreadHelper.nXss_GetCboIdx(CursorSpread, 1, 4)
             .nCboMveCurveX = SpreadHelper.nXss_GetCboIdx(CursorSpread, 1, 5)
             .nCboMveCurveY = SpreadHelper.nXss_GetCboIdx(CursorSpread, 1, 6)
         End With

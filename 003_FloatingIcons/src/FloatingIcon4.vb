@@ -35,9 +35,9 @@ Public Class FloatingIcon4
 
     Private Sub aMfx_Prp()
         Me.Width = 24 : Me.Height = 24
-        Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.MfxBackupCombo)    'Back color
+        Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.nCboMfxBak)    'Back color
         Me.TopMost = True                                       'Always on top
-        Me.Left = ClickHelpers.FrameCoordinates(z2Knd).nCooX : Me.Top = ClickHelpers.FrameCoordinates(z2Knd).nCooY     'Feizhu coordinates
+        Me.Left = ClickHelpers.FrameCoordinates(z2Knd).nCooX : Me.Top = ClickHelpers.FrameCoordinates(z2Knd).nCooY     'Icon coordinates
         Call ClickHelpers.ApplyMfxOpacity(Me)                               'Set opacity
     End Sub
 
@@ -46,10 +46,9 @@ Public Class FloatingIcon4
         ' stored as 1.
         If Me.Left < 1 Then Me.Left = 1
         If Me.Top < 1 Then Me.Top = 1
-        ClickHelpers.FrameCoordinates(z2Knd).nCooX = Me.Left : ClickHelpers.FrameCoordinates(z2Knd).nCooY = Me.Top          'Feizhu coordinates
+        ClickHelpers.FrameCoordinates(z2Knd).nCooX = Me.Left : ClickHelpers.FrameCoordinates(z2Knd).nCooY = Me.Top          'Icon coordinates
         With ClickHelpers.SpreadLinkState
-            ' Inside the With, .Left is a member of SpreadLinkState, not the form's Left.
-            Call SpreadHelper.aXss_SetTxt(.SpreadAax, .Left, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooX.ToString)
+            Call SpreadHelper.aXss_SetTxt(.SpreadAax, .nCooLft, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooX.ToString)
             Call SpreadHelper.aXss_SetTxt(.SpreadAax, .nCooTop, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooY.ToString)
         End With
     End Sub

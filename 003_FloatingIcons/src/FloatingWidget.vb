@@ -42,7 +42,7 @@ Public Class FloatingWidget
     Me.Width = 24
     Me.Height = 24
 
-    Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.MfxBackupCombo)
+    Me.BackColor = ClickHelpers.GetMacroFrameBackColor(PatternPersistence.o1Set.nCboMfxBak)
 
 
     Me.TopMost = True
@@ -66,7 +66,7 @@ Public Class FloatingWidget
     ClickHelpers.FrameCoordinates(z2Knd).nCooY = Me.Top
 
     With ClickHelpers.SpreadLinkState
-      SpreadHelper.aXss_SetTxt(.SpreadAax, .Left, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooX.ToString)
+      SpreadHelper.aXss_SetTxt(.SpreadAax, .nCooLft, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooX.ToString)
       SpreadHelper.aXss_SetTxt(.SpreadAax, .nCooTop, z2Knd, ClickHelpers.FrameCoordinates(z2Knd).nCooY.ToString)
     End With
 

@@ -399,9 +399,9 @@ END_rtn:
         End With
 
         With o1Set
-            .OpacityComboAax = 10   'マウスオーバー時の不透明度（マウス移動対象）
-            .OpacityComboMfx = 10   '起動マウスオーバー時の不透明度
-            .MfxBackupCombo = 1
+            .nCboOpaAax = 10   'マウスオーバー時の不透明度（マウス移動対象）
+            .nCboOpaMfx = 10   '起動マウスオーバー時の不透明度
+            .nCboMfxBak = 1
             .nCboWaitClk = 10       'クリックウェイト時間(マイクロ秒)
             .nCboWaitNxt = 1        '次パターン実行間時の間隔（秒）
             .ClipPatternAas = ""    '複数同時パターンクリップボード情報
@@ -420,21 +420,21 @@ END_rtn:
             .nRndLft = 0            'ランダム範囲－左（現幅より縮小設定時のみ有）
             .nRndTop = 0            'ランダム範囲－上（現高より縮小設定時のみ有）
             .nRndRit = 0            'ランダム範囲－右（現幅より縮小設定時のみ有）
-            .RandomBottom = 0       'ランダム範囲－下（現高より縮小設定時のみ有）
+            .nRndBtm = 0       'ランダム範囲－下（現高より縮小設定時のみ有）
             .MoveAas = False        '複数同時操作時マウスオーバー動作
             .MoveAar = False        '複数連打操作時マウスオーバー動作
             .MoveAap = False        '複数計画操作時マウスオーバー動作
-            .MoveAdjustTimeCombo = 4    '動作時間調整秒数
+            .nCboMveAdjTme = 4    '動作時間調整秒数
             .nCboMveCurveX = 5      '接線Ｘ軸交点数
             .nCboMveCurveY = 3      '接線Ｙ軸交点数
             .PatternAas = 1         '複数同時選択中パターン
             .PatternAar = 1         '複数連打選択中パターン
             .PatternAap = 1         '複数計画選択中パターン
-            .AasLeft = 0            '複数同時枠位置左
+            .nAasLft = 0            '複数同時枠位置左
             .nAasTop = 0            '複数同時枠位置高
-            .AarLeft = 0            '複数連打枠位置左
+            .nAarLft = 0            '複数連打枠位置左
             .nAarTop = 0            '複数連打枠位置高
-            .AapLeft = 0            '複数計画枠位置左
+            .nAapLft = 0            '複数計画枠位置左
             .nAapTop = 0            '複数計画枠位置高
         End With
 

@@ -29,7 +29,7 @@ Public Class MultiClickForm
         ClickHelpers.CloseMacroFrames()
 
         ' 10905 座標と状態設定
-        PatternPersistence.o1Set.AarLeft = Me.Left
+        PatternPersistence.o1Set.nAarLft = Me.Left
         PatternPersistence.o1Set.nAarTop = Me.Top
 
     End Sub
@@ -81,9 +81,8 @@ Public Class MultiClickForm
 
         ' 20170414 シートタイトル Y行追加
         With ClickHelpers.SpreadLinkState
-            ' Left 1 and nCooTop 2 match the 1-based columns this form reads as X and Y.
-            .Left = 1
-            .nCooTop = 2
+            .nCooLft = z1AarColLft
+            .nCooTop = z1AarColTop
             .SpreadAax = MouseFormSpread
         End With
 
@@ -709,12 +708,12 @@ Public Class MultiClickForm
 
         ' Both values at 0 or less means no position was stored yet, so the window is centred. A
         ' window closed at 0,0 is also centred next time.
-        If PatternPersistence.o1Set.AarLeft <= 0 And PatternPersistence.o1Set.nAarTop <= 0 Then
+        If PatternPersistence.o1Set.nAarLft <= 0 And PatternPersistence.o1Set.nAarTop <= 0 Then
             'はじめては中央へ
             CommonUtil.a_FrmCtr(Me, False)
         Else
             ' 前回の終了位置へ
-            Me.Left = PatternPersistence.o1Set.AarLeft
+            Me.Left = PatternPersistence.o1Set.nAarLft
             Me.Top = PatternPersistence.o1Set.nAarTop
         End If
 

@@ -27,7 +27,7 @@ Public Class MultiClickForm2
         CloseMacroFrames()                                                                                          'マウスフォーム 全閉じ
 
         With o1Set
-            .AasLeft = Left                                                                                         '左位置
+            .nAasLft = Left                                                                                         '左位置
             .nAasTop = Top                                                                                          '上位置
         End With
 
@@ -61,8 +61,8 @@ Public Class MultiClickForm2
         MainModule.FlowCommand = "end"                                          'フロー
 
         With SpreadLinkState
-            .Left = 1                                                           '座標 開始 列 位置
-            .nCooTop = 2                                                        '座標 開始 行 位置
+            .nCooLft = z1AasColLft                                              'X座標の列
+            .nCooTop = z1AasColTop                                              'Y座標の列
             .SpreadAax = MouseFormSpread                                        'マウスフォーム Xss
         End With
 
@@ -443,10 +443,10 @@ Public Class MultiClickForm2
 
         ' When both values are 0 or less there is no saved position, so the form is centred.
         ' Otherwise the saved values are used even if one of them is 0 or less.
-        If o1Set.AasLeft <= 0 And o1Set.nAasTop <= 0 Then
+        If o1Set.nAasLft <= 0 And o1Set.nAasTop <= 0 Then
             a_FrmCtr(Me, False)
         Else
-            Left = o1Set.AasLeft
+            Left = o1Set.nAasLft
             Top = o1Set.nAasTop
         End If
         TopMost = True                                                      '必ず最前列にもってくる

@@ -10,9 +10,9 @@ Friend Module PatternPersistence
     ''' Field order here matches the line order of the settings file.
     ''' </summary>
     Public Structure SetStr
-        Public OpacityComboAax As Integer
-        Public OpacityComboMfx As Integer
-        Public MfxBackupCombo As Integer
+        Public nCboOpaAax As Integer
+        Public nCboOpaMfx As Integer
+        Public nCboMfxBak As Integer
         Public nCboWaitClk As Integer
         Public nCboWaitNxt As Integer
         Public ClipPatternAas As String
@@ -24,21 +24,21 @@ Friend Module PatternPersistence
         Public nRndLft As Integer
         Public nRndTop As Integer
         Public nRndRit As Integer
-        Public RandomBottom As Integer
+        Public nRndBtm As Integer
         Public MoveAas As Boolean
         Public MoveAar As Boolean
         Public MoveAap As Boolean
-        Public MoveAdjustTimeCombo As Integer
+        Public nCboMveAdjTme As Integer
         Public nCboMveCurveX As Integer
         Public nCboMveCurveY As Integer
         Public PatternAas As Integer
         Public PatternAar As Integer
         Public PatternAap As Integer
-        Public AasLeft As Integer
+        Public nAasLft As Integer
         Public nAasTop As Integer
-        Public AarLeft As Integer
+        Public nAarLft As Integer
         Public nAarTop As Integer
-        Public AapLeft As Integer
+        Public nAapLft As Integer
         Public nAapTop As Integer
     End Structure
 
@@ -179,9 +179,9 @@ Friend Module PatternPersistence
             ' Each line holds one field in the order TrySaveSettings writes them. Adding,
             ' removing or reordering a field must change both methods, or existing files load
             ' into the wrong fields.
-            o1Set.OpacityComboAax = CInt(oSR.ReadLine())
-            o1Set.OpacityComboMfx = CInt(oSR.ReadLine())
-            o1Set.MfxBackupCombo = CInt(oSR.ReadLine())
+            o1Set.nCboOpaAax = CInt(oSR.ReadLine())
+            o1Set.nCboOpaMfx = CInt(oSR.ReadLine())
+            o1Set.nCboMfxBak = CInt(oSR.ReadLine())
             o1Set.nCboWaitClk = CInt(oSR.ReadLine())
             o1Set.nCboWaitNxt = CInt(oSR.ReadLine())
             o1Set.ClipPatternAas = oSR.ReadLine()
@@ -193,21 +193,21 @@ Friend Module PatternPersistence
             o1Set.nRndLft = CInt(oSR.ReadLine())
             o1Set.nRndTop = CInt(oSR.ReadLine())
             o1Set.nRndRit = CInt(oSR.ReadLine())
-            o1Set.RandomBottom = CInt(oSR.ReadLine())
+            o1Set.nRndBtm = CInt(oSR.ReadLine())
             o1Set.MoveAas = CBool(oSR.ReadLine())
             o1Set.MoveAar = CBool(oSR.ReadLine())
             o1Set.MoveAap = CBool(oSR.ReadLine())
-            o1Set.MoveAdjustTimeCombo = CInt(oSR.ReadLine())
+            o1Set.nCboMveAdjTme = CInt(oSR.ReadLine())
             o1Set.nCboMveCurveX = CInt(oSR.ReadLine())
             o1Set.nCboMveCurveY = CInt(oSR.ReadLine())
             o1Set.PatternAas = CInt(oSR.ReadLine())
             o1Set.PatternAar = CInt(oSR.ReadLine())
             o1Set.PatternAap = CInt(oSR.ReadLine())
-            o1Set.AasLeft = CInt(oSR.ReadLine())
+            o1Set.nAasLft = CInt(oSR.ReadLine())
             o1Set.nAasTop = CInt(oSR.ReadLine())
-            o1Set.AarLeft = CInt(oSR.ReadLine())
+            o1Set.nAarLft = CInt(oSR.ReadLine())
             o1Set.nAarTop = CInt(oSR.ReadLine())
-            o1Set.AapLeft = CInt(oSR.ReadLine())
+            o1Set.nAapLft = CInt(oSR.ReadLine())
             o1Set.nAapTop = CInt(oSR.ReadLine())
             oSR.Close()
             oSR.Dispose()
@@ -308,9 +308,9 @@ Friend Module PatternPersistence
             ' False overwrites rather than appends, so the values always start on the first
             ' line TryLoadSettings reads.
             Dim oSW As New IO.StreamWriter(q1Fil, False, System.Text.Encoding.GetEncoding("shift_jis"))
-            oSW.WriteLine(o1Set.OpacityComboAax)
-            oSW.WriteLine(o1Set.OpacityComboMfx)
-            oSW.WriteLine(o1Set.MfxBackupCombo)
+            oSW.WriteLine(o1Set.nCboOpaAax)
+            oSW.WriteLine(o1Set.nCboOpaMfx)
+            oSW.WriteLine(o1Set.nCboMfxBak)
             oSW.WriteLine(o1Set.nCboWaitClk)
             oSW.WriteLine(o1Set.nCboWaitNxt)
             oSW.WriteLine(o1Set.ClipPatternAas)
@@ -322,21 +322,21 @@ Friend Module PatternPersistence
             oSW.WriteLine(o1Set.nRndLft)
             oSW.WriteLine(o1Set.nRndTop)
             oSW.WriteLine(o1Set.nRndRit)
-            oSW.WriteLine(o1Set.RandomBottom)
+            oSW.WriteLine(o1Set.nRndBtm)
             oSW.WriteLine(o1Set.MoveAas)
             oSW.WriteLine(o1Set.MoveAar)
             oSW.WriteLine(o1Set.MoveAap)
-            oSW.WriteLine(o1Set.MoveAdjustTimeCombo)
+            oSW.WriteLine(o1Set.nCboMveAdjTme)
             oSW.WriteLine(o1Set.nCboMveCurveX)
             oSW.WriteLine(o1Set.nCboMveCurveY)
             oSW.WriteLine(o1Set.PatternAas)
             oSW.WriteLine(o1Set.PatternAar)
             oSW.WriteLine(o1Set.PatternAap)
-            oSW.WriteLine(o1Set.AasLeft)
+            oSW.WriteLine(o1Set.nAasLft)
             oSW.WriteLine(o1Set.nAasTop)
-            oSW.WriteLine(o1Set.AarLeft)
+            oSW.WriteLine(o1Set.nAarLft)
             oSW.WriteLine(o1Set.nAarTop)
-            oSW.WriteLine(o1Set.AapLeft)
+            oSW.WriteLine(o1Set.nAapLft)
             oSW.WriteLine(o1Set.nAapTop)
             oSW.Close()
             oSW.Dispose()

@@ -126,7 +126,7 @@ Public Class RandomClickForm
                 aXss_SetTxt(XssRnd1, 1, 4, .nRndLft.ToString)       '   左
                 aXss_SetTxt(XssRnd1, 1, 5, .nRndTop.ToString)       '   上
                 aXss_SetTxt(XssRnd1, 1, 6, .nRndRit.ToString)       '   右
-                aXss_SetTxt(XssRnd1, 1, 7, .RandomBottom.ToString)       '   下
+                aXss_SetTxt(XssRnd1, 1, 7, .nRndBtm.ToString)       '   下
             End With
 
             .ResumeLayout()
@@ -145,7 +145,7 @@ Public Class RandomClickForm
             .nRndLft = nXss_GetNum(XssRnd1, 1, 4)
             .nRndTop = nXss_GetNum(XssRnd1, 1, 5)
             .nRndRit = nXss_GetNum(XssRnd1, 1, 6)
-            .RandomBottom = nXss_GetNum(XssRnd1, 1, 7)
+            .nRndBtm = nXss_GetNum(XssRnd1, 1, 7)
         End With
     End Sub
 

@@ -425,9 +425,9 @@ Public Class SetDialog
             ' Rows 1 to 5 map to designer rows 0 to 4. The stored values are positions in the
             ' designer Items lists, because EditorValue is Index. Reordering those lists changes
             ' what saved settings mean.
-            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 1, .OpacityComboAax)
-            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 2, .OpacityComboMfx)
-            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 3, .MfxBackupCombo)
+            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 1, .nCboOpaAax)
+            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 2, .nCboOpaMfx)
+            SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 3, .nCboMfxBak)
             SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 4, .nCboWaitClk)
             SpreadHelper.aXss_SetCboIdx(XssGen1, 1, 5, .nCboWaitNxt)
         End With
@@ -445,9 +445,9 @@ Public Class SetDialog
 
     Private Sub aSet_SetDat()
         With PatternPersistence.o1Set
-            .OpacityComboAax = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 1)
-            .OpacityComboMfx = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 2)
-            .MfxBackupCombo = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 3)
+            .nCboOpaAax = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 1)
+            .nCboOpaMfx = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 2)
+            .nCboMfxBak = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 3)
             .nCboWaitClk = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 4)
             .nCboWaitNxt = SpreadHelper.nXss_GetCboIdx(XssGen1, 1, 5)
             .ClipPatternAas = CommonUtil.q_ClpCrlfTab(1, SpreadHelper.qXss_GetClp(XssAas1, 1, 1, 1, AasPatternLimit, False))

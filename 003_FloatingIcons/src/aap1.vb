@@ -34,7 +34,7 @@ Public Class aap1
         'フォーム位置更新
         With o1Set
             ' aAax_FrmDsp reuses these values the next time the form opens.
-            .AapLeft = Me.Left  'フォームの左座標.
+            .nAapLft = Me.Left  'フォームの左座標.
             .nAapTop = Me.Top  'フォームの上座標.
         End With
     End Sub
@@ -81,8 +81,8 @@ Public Class aap1
         FlowCommand = "end"
         With SpreadLinkState
             ' These are 1-based column numbers of the X and Y cells.
-            .Left = 1    'クリック座標左座標の列
-            .nCooTop = 2    '　　　　　　上座標の列
+            .nCooLft = z1AapColLft    'クリック座標左座標の列
+            .nCooTop = z1AapColTop    '　　　　　　上座標の列
             .SpreadAax = XssAax1
         End With
         'フォーム非表示
@@ -635,10 +635,10 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         '   フォームの表示と点滅
         '------------------------------------------------------------------------------------------------------------------------
-        If o1Set.AapLeft <= 0 And o1Set.nAapTop <= 0 Then
+        If o1Set.nAapLft <= 0 And o1Set.nAapTop <= 0 Then
             a_FrmCtr(Me, False)
         Else
-            Me.Left = o1Set.AapLeft
+            Me.Left = o1Set.nAapLft
             Me.Top = o1Set.nAapTop
         End If
         Me.TopMost = True
