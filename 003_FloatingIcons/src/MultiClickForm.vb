@@ -302,18 +302,18 @@ Public Class MultiClickForm
         ' These are the Win32 mouse flags for left down, left up, right down and right up. Type 0
         ' is a mouse input, and with no move flag DeltaX and DeltaY are ignored, so each click
         ' lands wherever the cursor is.
-        Const n2BtnLft = &H2
-        Const n4BtnLft = &H4
-        Const o2BtnRit = &H8
-        Const n4BtnRit = &H10
+        Const zLftDwn = &H2
+        Const zLftUp = &H4
+        Const zRitDwn = &H8
+        Const zRitUp = &H10
 
         ' Each array holds a button-down followed by its button-up, passed to SendInput with a
         ' count of 2 so one call makes one click.
-        Dim aInp1(0 To 1) As ClickHelpers.INPUT
-        Dim aInp2(0 To 1) As ClickHelpers.INPUT
+        Dim oInpLft(0 To 1) As ClickHelpers.INPUT
+        Dim oInpRit(0 To 1) As ClickHelpers.INPUT
         ' Used from 1 to MfxLimit to mark the markers handed to "mfx" during the run, so the loop
         ' after the table calls it again with True for exactly those.
-        Dim aSig(0 To MainModule.MfxLimit + 1) As Boolean
+        Dim bRnd(0 To MainModule.MfxLimit + 1) As Boolean
 
         Dim pCoo As Point
 
@@ -324,16 +324,16 @@ Public Class MultiClickForm
         Dim nCooXPrv As Integer
         Dim nCooYPrv As Integer
 
-        Dim nBknDef As Integer
-        Dim nBkn As Integer
-        Dim nRptMfx As Integer
-        Dim oWai As Single
+        Dim nRpt As Integer
+        Dim nRptS As Integer
+        Dim nRowMfx As Integer
+        Dim sWaiNxt As Single
 
 
-        With aInp1(0)
+        With oInpLft(0)
             .type = 0
             With .MouseInput
-                .dwFlags = n2BtnLft
+                .dwFlags = zLftDwn
                 .DeltaX = 0
                 .DeltaY = 0
                 .mouseData = 0
@@ -342,10 +342,10 @@ Public Class MultiClickForm
             End With
         End With
 
-        With aInp1(1)
+        With oInpLft(1)
             .type = 0
             With .MouseInput
-                .dwFlags = n4BtnLft
+                .dwFlags = zLftUp
                 .DeltaX = 0
                 .DeltaY = 0
                 .mouseData = 0
@@ -355,10 +355,10 @@ Public Class MultiClickForm
 
         End With
 
-        With aInp2(0)
+        With oInpRit(0)
             .type = 0
             With .MouseInput
-                .dwFlags = o2BtnRit
+                .dwFlags = zRitDwn
                 .DeltaX = 0
                 .DeltaY = 0
                 .mouseData = 0
@@ -367,10 +367,10 @@ Public Class MultiClickForm
             End With
         End With
 
-        With aInp2(1)
+        With oInpRit(1)
             .type = 0
             With .MouseInput
-                .dwFlags = n4BtnRit
+                .dwFlags = zRitUp
                 .DeltaX = 0
                 .DeltaY = 0
                 .mouseData = 0
@@ -390,26 +390,26 @@ Public Class MultiClickForm
         End With
 
         '連打間隔
-        oWai = ClickHelpers.sZzc_Wait(PatternPersistence.o1Set.nCboWaitNxt)
+        sWaiNxt = ClickHelpers.sZzc_Wait(PatternPersistence.o1Set.nCboWaitNxt)
 
         With ClickHelpers.SpreadLinkState.SpreadAax.ActiveSheet
 
             ' 連打数設定判断
-            For nRptMfx = 1 To MainModule.MfxLimit
+            For nRowMfx = 1 To MainModule.MfxLimit
                 ' A row takes part only when its left-coordinate cell is painted
                 ' MainModule.ForeColor. Hiding a row paints it BackColor on BackColor, so the cell
                 ' colour is the selection flag that saving and editing also test.
-                If .Cells(nRptMfx - 1, 0).ForeColor = MainModule.ForeColor Then
+                If .Cells(nRowMfx - 1, 0).ForeColor = MainModule.ForeColor Then
 
                     'マウスフォームの座標,連打数,個別を取得
-                    nCooX = .GetValue(nRptMfx - 1, 0)
-                    nCooY = .GetValue(nRptMfx - 1, 1)
+                    nCooX = .GetValue(nRowMfx - 1, 0)
+                    nCooY = .GetValue(nRowMfx - 1, 1)
                     ' The repeat count comes from column 6. A count of 0 makes the inner loops
                     ' skip the row.
-                    nBkn = SpreadHelper.nXss_GetNum(
+                    nRptS = SpreadHelper.nXss_GetNum(
                         ClickHelpers.SpreadLinkState.SpreadAax,
                         6,
-                        nRptMfx)
+                        nRowMfx)
 
                     ' 矢印移動
                     If ClickHelpers.ActiveFunctions.IsMoveEnabled And PatternPersistence.o1Set.MoveAar Then
@@ -427,13 +427,13 @@ Public Class MultiClickForm
                         '順番連打
                         Case Is = True
                             ' 順番選択
-                            ToolLauncher.LaunchTool("mfx", nRptMfx, False)
+                            ToolLauncher.LaunchTool("mfx", nRowMfx, False)
 
                             ' マウスフォーム選択記録
-                            aSig(nRptMfx) = True
+                            bRnd(nRowMfx) = True
 
                             'マウスフォームの連打数分繰り返す
-                            For nBknDef = 1 To nBkn
+                            For nRpt = 1 To nRptS
                                 'フォームからのランダム座標をもとめてカーソル座標に設定
                                 ClickHelpers.aZzc_RndPos(
                                     nCooX,
@@ -441,12 +441,12 @@ Public Class MultiClickForm
 
                                 ClickHelpers.SendInput(
                                     2,
-                                    aInp1(0),
+                                    oInpLft(0),
                                     Marshal.SizeOf(
-                                        aInp1(0)))
+                                        oInpLft(0)))
 
                                 ' 連打間隔
-                                CommonUtil.a_Sleep(oWai)
+                                CommonUtil.a_Sleep(sWaiNxt)
                             Next
 
                         ' The cursor is placed once and every click of the row lands on that
@@ -457,16 +457,16 @@ Public Class MultiClickForm
                                 nCooX - 1,
                                 nCooY - 1)
 
-                            For nBknDef = 1 To nBkn
+                            For nRpt = 1 To nRptS
 
                                 ClickHelpers.SendInput(
                                     2,
-                                    aInp1(0),
+                                    oInpLft(0),
                                     Marshal.SizeOf(
-                                        aInp1(0)))
+                                        oInpLft(0)))
 
                                 ' 連打間隔
-                                CommonUtil.a_Sleep(oWai)
+                                CommonUtil.a_Sleep(sWaiNxt)
 
                             Next
 
@@ -487,12 +487,12 @@ Public Class MultiClickForm
         Select Case PatternPersistence.o1Set.bRndAar
             Case Is = True
                 '順番連打
-                For nRptMfx = 1 To MainModule.MfxLimit
-                    If aSig(nRptMfx) Then
+                For nRowMfx = 1 To MainModule.MfxLimit
+                    If bRnd(nRowMfx) Then
                         ' 順番選択解除
                         ToolLauncher.LaunchTool(
                             "mfx",
-                            nRptMfx,
+                            nRowMfx,
                             True)
                     End If
                 Next
@@ -510,8 +510,8 @@ Public Class MultiClickForm
         ' are sent there.
         ClickHelpers.SendInput(
             2,
-            aInp2(0),
-            Marshal.SizeOf(aInp2(0)))
+            oInpRit(0),
+            Marshal.SizeOf(oInpRit(0)))
 
     End Sub
 
@@ -602,11 +602,11 @@ Public Class MultiClickForm
                     MouseFormSpread,
                     1,
                     nRow,
-                    oClrBak,
-                    oClrFor)
+                    oClrFor,
+                    oClrBak)
                 ' A foreground equal to the background marks a hidden row, so editing is refused
                 ' with a message instead of opening the coordinate tool.
-                If oClrBak = oClrFor Then
+                If oClrFor = oClrBak Then
                     CommonUtil.q0Msg = "マウスフォームが非表示です。"
                     CommonUtil.q0Ttl = "■ マウスフォーム非表示 ■"
                     CommonUtil.n0Dmy = My.Forms.ErrorDialog.n_MsgBox(3, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
@@ -1220,19 +1220,14 @@ Public Class MultiClickForm
     ' パターン名設定
     Private Sub aAax_SetPtnNme()
 
-        Dim qClp As String
-
-        qClp = ""
         ' Clp設定
-        qClp = CommonUtil.q_ClpCrlfTab(2, PatternPersistence.o1Set.ClipPatternAar)
-
         SpreadHelper.aXss_SetClp(
             PatternSpread,
             1,
             1,
             1,
             MainModule.AarPatternLimit,
-            qClp,
+            CommonUtil.q_ClpCrlfTab(2, PatternPersistence.o1Set.ClipPatternAar),
             False,
             True)
 

@@ -72,7 +72,7 @@ Partial Class MultiClickForm2
         Me.ToolStripStatusLabel1 = New System.Windows.Forms.ToolStripStatusLabel()
         Me.PnlTop1 = New System.Windows.Forms.Panel()
         Me.OfflineIcon = New System.Windows.Forms.PictureBox()
-        Me.PatternModeButton = New System.Windows.Forms.Button()
+        Me.SwitchToMultiPlanButton = New System.Windows.Forms.Button()
         Me.BtnAar1 = New System.Windows.Forms.Button()
         Me.BtnSet1 = New System.Windows.Forms.Button()
         Me.TitleLabel = New System.Windows.Forms.Label()
@@ -280,7 +280,7 @@ Partial Class MultiClickForm2
         'PnlTop1
         '
         Me.PnlTop1.Controls.Add(Me.OfflineIcon)
-        Me.PnlTop1.Controls.Add(Me.PatternModeButton)
+        Me.PnlTop1.Controls.Add(Me.SwitchToMultiPlanButton)
         Me.PnlTop1.Controls.Add(Me.BtnAar1)
         Me.PnlTop1.Controls.Add(Me.BtnSet1)
         Me.PnlTop1.Controls.Add(Me.TitleLabel)
@@ -304,17 +304,17 @@ Partial Class MultiClickForm2
         Me.OfflineIcon.TabStop = False
         Me.OfflineIcon.Visible = False
         '
-        'PatternModeButton
+        'SwitchToMultiPlanButton
         '
-        Me.PatternModeButton.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
-        Me.PatternModeButton.ForeColor = System.Drawing.Color.Black
-        Me.PatternModeButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
-        Me.PatternModeButton.Location = New System.Drawing.Point(513, 32)
-        Me.PatternModeButton.Name = "BtnAap1"
-        Me.PatternModeButton.Size = New System.Drawing.Size(104, 26)
-        Me.PatternModeButton.TabIndex = 62
-        Me.PatternModeButton.Text = "複数計画に切替"
-        Me.PatternModeButton.UseVisualStyleBackColor = True
+        Me.SwitchToMultiPlanButton.Font = New System.Drawing.Font("メイリオ", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(128, Byte))
+        Me.SwitchToMultiPlanButton.ForeColor = System.Drawing.Color.Black
+        Me.SwitchToMultiPlanButton.ImageAlign = System.Drawing.ContentAlignment.MiddleLeft
+        Me.SwitchToMultiPlanButton.Location = New System.Drawing.Point(513, 32)
+        Me.SwitchToMultiPlanButton.Name = "BtnAap1"
+        Me.SwitchToMultiPlanButton.Size = New System.Drawing.Size(104, 26)
+        Me.SwitchToMultiPlanButton.TabIndex = 62
+        Me.SwitchToMultiPlanButton.Text = "複数計画に切替"
+        Me.SwitchToMultiPlanButton.UseVisualStyleBackColor = True
         '
         'BtnAar1
         '
@@ -956,7 +956,7 @@ Partial Class MultiClickForm2
     Friend WithEvents FreeIcon As System.Windows.Forms.PictureBox
     Friend WithEvents BtnSet1 As System.Windows.Forms.Button
     Friend WithEvents BtnAar1 As System.Windows.Forms.Button
-    Friend WithEvents PatternModeButton As System.Windows.Forms.Button
+    Friend WithEvents SwitchToMultiPlanButton As System.Windows.Forms.Button
     Friend WithEvents OfflineIcon As System.Windows.Forms.PictureBox
     Friend WithEvents BtnKey1 As System.Windows.Forms.Button
     Friend WithEvents LblKeyE As System.Windows.Forms.Label

@@ -49,7 +49,7 @@ Public Class MultiClickForm2
             ' run button, instead.
             aAax_PtnSel(nKey, 0)                                                                                    'ボタンフォーカスは変えない
             aXss_CelMve(PatternSpread, 3, nKey, True, False, False)                                                 'パターン選択 セル移動
-            aAax_Aas()                                                                                              '複数連打 実行
+            aAax_Aas()                                                                                              '複数同時 実行
 
         End If
     End Sub
@@ -66,7 +66,7 @@ Public Class MultiClickForm2
             .SpreadAax = MouseFormSpread                                        'マウスフォーム Xss
         End With
 
-        a_FrmHid(Me, True)                                                      'フォーム表示 
+        a_FrmHid(Me, True)                                                      'フォーム非表示
 
         aAax_Prp()                                                              '開始プロパティー
         aAax_PayFre()                                                           '有料・無料
@@ -93,7 +93,7 @@ Public Class MultiClickForm2
     End Sub
 
     '複数計画に変更
-    Private Sub PatternModeButton_Click(sender As Object, e As EventArgs) Handles PatternModeButton.Click           'ボタン クリック時のイベント
+    Private Sub SwitchToMultiPlanButton_Click(sender As Object, e As EventArgs) Handles SwitchToMultiPlanButton.Click  'ボタン クリック時のイベント
         MainModule.FlowCommand = "aap"                                                                              '複数計画
         Close()                                                                                                     '終了
     End Sub
@@ -192,28 +192,28 @@ Public Class MultiClickForm2
 
 #Region "ユーザー定義プロシージャー"
 
-    '複数 連打
+    '複数 同時
     Private Sub aAax_Aas()
 
         ' Runs every shown row in order, then puts the cursor back where it was.
-        Dim i1Clk As Integer                                                                                        'クリック種類
-        Dim i1Col As Integer                                                                                        '列（キー処理用）
-        Dim i1Row As Integer                                                                                        '行（キー処理用）
-        Dim i1X As Integer                                                                                          'フォーム相対座標 X
-        Dim i1Y As Integer                                                                                          'フォーム相対座標 Y
-        Dim i1MveCol As Integer                                                                                     'マウスカーソル移動 前回の列
-        Dim i1MveRow As Integer                                                                                     'マウスカーソル移動 前回の行
-        Dim i1Flw As Integer                                                                                        'For Next用変数
-        Dim d1Wtm As Single                                                                                         '待機時間 クリック後
-        Dim d1Wt2 As Single                                                                                         '待機時間 一連の動作後
+        Dim nClk As Integer                                                                                         'クリック種類
+        Dim nCooX As Integer                                                                                        'X座標
+        Dim nCooY As Integer                                                                                        'Y座標
+        Dim nCooXDef As Integer                                                                                     'フォーム相対座標 X
+        Dim nCooYDef As Integer                                                                                     'フォーム相対座標 Y
+        Dim nCooXPrv As Integer                                                                                     'マウスカーソル移動 前回のX座標
+        Dim nCooYPrv As Integer                                                                                     'マウスカーソル移動 前回のY座標
+        Dim nRowMfx As Integer                                                                                      'For Next用変数
+        Dim sWaiClk As Single                                                                                       '待機時間 クリック後
+        Dim sWaiNxt As Single                                                                                       '待機時間 一連の動作後
         ' Indexed by row number 1 to MfxLimit; index 0 and the last slot are not used.
-        Dim v1Flg(MainModule.MfxLimit + 1) As Boolean                                                               'フラグ
+        Dim bRnd(MainModule.MfxLimit + 1) As Boolean                                                                'フラグ
         ' Each array holds button down then button up, so one SendInput call with a count of 2
         ' sends a whole click. Type 0 is the Win32 mouse input type.
-        Dim m1Sys(1) As ClickHelpers.INPUT                                                                          '左クリック用
-        Dim m1Rgt(1) As ClickHelpers.INPUT                                                                          '右クリック用
+        Dim oInpLft(1) As ClickHelpers.INPUT                                                                        '左クリック用
+        Dim oInpRit(1) As ClickHelpers.INPUT                                                                        '右クリック用
 
-        With m1Sys(0)
+        With oInpLft(0)
             .type = 0
             .MouseInput.dwFlags = &H2                                                                               '左ボタンダウン
             .MouseInput.DeltaX = 0
@@ -222,7 +222,7 @@ Public Class MultiClickForm2
             .MouseInput.dwExtraInfo = IntPtr.Zero
             .MouseInput.time = 0
         End With
-        With m1Sys(1)
+        With oInpLft(1)
             .type = 0
             .MouseInput.dwFlags = &H4                                                                               '左ボタンアップ
             .MouseInput.DeltaX = 0
@@ -231,7 +231,7 @@ Public Class MultiClickForm2
             .MouseInput.dwExtraInfo = IntPtr.Zero
             .MouseInput.time = 0
         End With
-        With m1Rgt(0)
+        With oInpRit(0)
             .type = 0
             .MouseInput.dwFlags = &H8                                                                               '右ボタンダウン
             .MouseInput.DeltaX = 0
@@ -240,7 +240,7 @@ Public Class MultiClickForm2
             .MouseInput.dwExtraInfo = IntPtr.Zero
             .MouseInput.time = 0
         End With
-        With m1Rgt(1)
+        With oInpRit(1)
             .type = 0
             .MouseInput.dwFlags = &H10                                                                              '右ボタンアップ
             .MouseInput.DeltaX = 0
@@ -251,79 +251,77 @@ Public Class MultiClickForm2
         End With
 
         ' The cursor is saved relative to the form's client area, not the screen.
-        Dim z1PntFrm As System.Drawing.Point = ToolLauncher.AasForm.PointToClient(System.Windows.Forms.Cursor.Position)   '相対座標（左上を0、0とする）に変換
-        i1X = z1PntFrm.X                                                                                            'ユーザー・マウス座標 X
-        i1Y = z1PntFrm.Y                                                                                            'ユーザー・マウス座標 Y
+        Dim pCoo As System.Drawing.Point = ToolLauncher.AasForm.PointToClient(System.Windows.Forms.Cursor.Position)       '相対座標（左上を0、0とする）に変換
+        nCooXDef = pCoo.X                                                                                           'ユーザー・マウス座標 X
+        nCooYDef = pCoo.Y                                                                                           'ユーザー・マウス座標 Y
 
-        d1Wtm = sZzc_Wait(o1Set.nCboWaitClk)                                                                        '待機時間 クリック後
-        d1Wt2 = sZzc_Wait(o1Set.nCboWaitNxt)                                                                        '待機時間 一連の動作後
+        sWaiClk = sZzc_Wait(o1Set.nCboWaitClk)                                                                      '待機時間 クリック後
+        sWaiNxt = sZzc_Wait(o1Set.nCboWaitNxt)                                                                      '待機時間 一連の動作後
 
         With SpreadLinkState.SpreadAax.ActiveSheet
-            For i1Flw = 1 To MainModule.MfxLimit
+            For nRowMfx = 1 To MainModule.MfxLimit
                 ' Only rows drawn in MainModule.ForeColor are run. Hidden markers have fore color
                 ' equal to back color and are skipped.
-                If .Cells(i1Flw - 1, 0).ForeColor = MainModule.ForeColor Then
-                    ' Despite the names, columns 0 and 1 hold the marker's screen left and top
-                    ' coordinates, not grid positions.
-                    i1Col = CInt(.GetValue(i1Flw - 1, 0))                                                           'マウスフォームの 列
-                    i1Row = CInt(.GetValue(i1Flw - 1, 1))                                                           'マウスフォームの 行
+                If .Cells(nRowMfx - 1, 0).ForeColor = MainModule.ForeColor Then
+                    nCooX = CInt(.GetValue(nRowMfx - 1, 0))                                                         'マウスフォームの X座標
+                    nCooY = CInt(.GetValue(nRowMfx - 1, 1))                                                         'マウスフォームの Y座標
                     ' The combo stores a 0-based item index. Adding 1 gives 1 click, 2 double, 3
                     ' triple, 4 right, 5 nothing, so a stored 4 becomes 5 (nothing).
-                    i1Clk = CInt(.GetValue(i1Flw - 1, 5) + 1)                                                       'クリック種類
+                    nClk = CInt(.GetValue(nRowMfx - 1, 5) + 1)                                                      'クリック種類
 
                     ' For the first shown row the previous position passed in is still 0, 0.
                     If ActiveFunctions.IsMoveEnabled And o1Set.MoveAas Then
-                        SmoothMoveCursor(i1Col, i1Row, i1MveCol, i1MveRow)                                          'マウスカーソル移動
+                        SmoothMoveCursor(nCooX, nCooY, nCooXPrv, nCooYPrv)                                          'マウスカーソル移動
                     End If
 
-                    ' In random mode, marker i1Flw is hidden before its click and flagged in
-                    ' v1Flg, so it is shown again after all rows have run.
+                    ' In random mode, marker nRowMfx is hidden before its click and flagged in
+                    ' bRnd, so it is shown again after all rows have run.
                     Select Case o1Set.bRndAas                                                                       '座標を毎回変える場合
                         Case True
-                            ToolLauncher.LaunchTool("mfx", i1Flw, False)                                            'マウスフォーム フォームを非表示
-                            v1Flg(i1Flw) = True                                                                     '表示を元に戻す為
+                            ToolLauncher.LaunchTool("mfx", nRowMfx, False)                                          'マウスフォーム フォームを非表示
+                            bRnd(nRowMfx) = True                                                                    '表示を元に戻す為
 
-                            aZzc_RndPos(i1Col, i1Row)                                                               'マウスフォームの座標をランダムに変えます。
+                            aZzc_RndPos(nCooX, nCooY)                                                               'マウスフォームの座標をランダムに変えます。
 
                         Case Else
                             ' The cursor goes one pixel up and left of the stored point: 100, 200
                             ' puts it at 99, 199.
-                            System.Windows.Forms.Cursor.Position = New Drawing.Point(i1Col - 1, i1Row - 1)          '指定した座標にマウスを移動
+                            System.Windows.Forms.Cursor.Position = New Drawing.Point(nCooX - 1, nCooY - 1)          '指定した座標にマウスを移動
 
                     End Select
 
-                    Select Case i1Clk
+                    Select Case nClk
                         Case 2                                                                                      'ダブルクリック
-                            ' A double click is two down/up pairs with d1Wtm between them; a
+                            ' A double click is two down/up pairs with sWaiClk between them; a
                             ' triple click adds a third pair.
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
-                            a_Sleep(d1Wtm)                                                                          '待機　ミリ秒
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        'ボタンダウン＋アップ
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
+                            a_Sleep(sWaiClk)                                                                        '待機　秒
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    'ボタンダウン＋アップ
 
                         Case 3                                                                                      'トリプルクリック
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
-                            a_Sleep(d1Wtm)                                                                          '待機　ミリ秒
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        'ボタンダウン＋アップ
-                            a_Sleep(d1Wtm)                                                                          '待機　ミリ秒
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        'ボタンダウン＋アップ
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
+                            a_Sleep(sWaiClk)                                                                        '待機　秒
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    'ボタンダウン＋アップ
+                            a_Sleep(sWaiClk)                                                                        '待機　秒
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    'ボタンダウン＋アップ
 
                         Case 4                                                                                      '右クリック
-                            SendInput(2, m1Rgt(0), Marshal.SizeOf(m1Rgt(0)))                                        '右ボタンダウン＋アップ
+                            SendInput(2, oInpRit(0), Marshal.SizeOf(oInpRit(0)))                                    '右ボタンダウン＋アップ
 
                         ' Nothing is sent, but the wait after the row still applies.
                         Case 5                                                                                      '何もしない   
                         ' Index 1 and any value outside 2 to 5 give a single left click.
                         Case Else                                                                                   'クリック
-                            SendInput(2, m1Sys(0), Marshal.SizeOf(m1Sys(0)))                                        '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))                                    '※第一引数は整数を設定 ※第二引数は配列を設定 ※第三引数は固定値 ボタンダウン＋アップ
 
                     End Select
 
                     ' This wait follows every shown row, whatever its click type.
-                    a_Sleep(d1Wt2)                                                                                  '待機　ミリ秒       一連の動作間の待ち時間
+                    a_Sleep(sWaiNxt)                                                                                '待機　秒       一連の動作間の待ち時間
 
                     If ActiveFunctions.IsMoveEnabled And o1Set.MoveAas Then
-                        i1MveCol = i1Col                                                                            'マウスフォームの 列
-                        i1MveRow = i1Row                                                                            'マウスフォームの 行
+                        nCooXPrv = nCooX                                                                            'マウスフォームの X座標
+                        nCooYPrv = nCooY                                                                            'マウスフォームの Y座標
                     End If
                 End If
             Next
@@ -331,18 +329,18 @@ Public Class MultiClickForm2
 
         Select Case o1Set.bRndAas                                                                                   '座標を毎回変える場合
             Case True
-                For i1Flw = 1 To MainModule.MfxLimit
+                For nRowMfx = 1 To MainModule.MfxLimit
                     ' Only markers hidden by this run are shown again.
-                    If v1Flg(i1Flw) Then
-                        ToolLauncher.LaunchTool("mfx", i1Flw, True)                                                 'マウスフォーム フォームを表示
+                    If bRnd(nRowMfx) Then
+                        ToolLauncher.LaunchTool("mfx", nRowMfx, True)                                               'マウスフォーム フォームを表示
                     End If
                 Next
         End Select
 
         ' The saved client point is turned back into screen coordinates, so the cursor returns to
         ' the same spot on the form even if the form has moved.
-        System.Windows.Forms.Cursor.Position = ToolLauncher.AasForm.PointToScreen(New Drawing.Point(i1X, i1Y))      '指定した座標にマウスを移動
-        SendInput(2, m1Rgt(0), Marshal.SizeOf(m1Rgt(0)))                                                            'イベント送信
+        System.Windows.Forms.Cursor.Position = ToolLauncher.AasForm.PointToScreen(New Drawing.Point(nCooXDef, nCooYDef))  '指定した座標にマウスを移動
+        SendInput(2, oInpRit(0), Marshal.SizeOf(oInpRit(0)))                                                        'イベント送信
 
     End Sub
 
@@ -378,12 +376,12 @@ Public Class MultiClickForm2
                 aXss_Clr(MouseFormSpread, 2, nRow, MainModule.BackColor, MainModule.BackColor)
 
             Case 5                                                              '編集ボタン
-                Dim z1ClrFor As System.Drawing.Color
-                Dim z1ClrBak As System.Drawing.Color
+                Dim oClrFor As System.Drawing.Color
+                Dim oClrBak As System.Drawing.Color
 
-                aXss_GetClr(MouseFormSpread, 1, nRow, z1ClrFor, z1ClrBak)       '背景色などを取得
+                aXss_GetClr(MouseFormSpread, 1, nRow, oClrFor, oClrBak)         '背景色などを取得
                 ' Equal colors mean the marker is hidden, so coordinate editing is refused.
-                If z1ClrFor = z1ClrBak Then
+                If oClrFor = oClrBak Then
                     q0Msg = "マウスフォームが非表示です。"
                     q0Ttl = "■ マウスフォーム非表示 ■"
                     MessageBoxResult = ErrorDialog.n_MsgBox(3, q0Msg, q0Ttl, 30, True)
@@ -474,7 +472,7 @@ Public Class MultiClickForm2
 
                 Case Else                                                   '無料
                     BtnAar1.Enabled = False
-                    PatternModeButton.Enabled = False
+                    SwitchToMultiPlanButton.Enabled = False
                     FreeLimitLabel.Visible = True
                     ' The 3 runs a day and 180 seconds here also appear in the count text below,
                     ' so change them together.
@@ -571,7 +569,7 @@ Public Class MultiClickForm2
         If o0App.bOfflin Then                                                                       'オフライン版
             OfflineIcon.Visible = True
             BtnAar1.Enabled = False
-            PatternModeButton.Enabled = False
+            SwitchToMultiPlanButton.Enabled = False
             BtnSet1.Enabled = False
         End If
 
@@ -583,8 +581,8 @@ Public Class MultiClickForm2
         ' Saves the grid under the current pattern, loads nPtn, or both. Callers mark the pattern
         ' row afterwards with aAax_PtnSel.
         Dim i1Row As Integer                                                'For Next用変数
-        Dim x1X As Integer                                                  '座標 X
-        Dim y1X As Integer                                                  '座標 Y
+        Dim nCooX As Integer                                                '座標 X
+        Dim nCooY As Integer                                                '座標 Y
         Dim q1Tsv As String                                                 'TSVデータ
 
         ' Saving always writes to o1Set.PatternAas, the pattern now shown, and never to nPtn; nPtn
@@ -625,15 +623,15 @@ Public Class MultiClickForm2
                     aXss_SetClp(MouseFormSpread, 1, 1, 6, MainModule.MfxLimit, q1Tsv, False, True)  'クリップボード形式で貼付け
                     MouseFormSpread.Refresh()                               'マウスフォーム
                     For i1Row = 1 To MainModule.MfxLimit
-                        x1X = nXss_GetNum(MouseFormSpread, 1, i1Row)
-                        y1X = nXss_GetNum(MouseFormSpread, 2, i1Row)
+                        nCooX = nXss_GetNum(MouseFormSpread, 1, i1Row)
+                        nCooY = nXss_GetNum(MouseFormSpread, 2, i1Row)
                         ' A marker is shown only when both coordinates are above 0. Any other row
                         ' is moved to CoordinateFirst and hidden, with its text drawn in the back
                         ' color.
-                        If x1X > 0 And y1X > 0 Then
+                        If nCooX > 0 And nCooY > 0 Then
                             With FrameCoordinates(i1Row)                    '選択されたマウスフォームに座標セット
-                                .nCooX = x1X
-                                .nCooY = y1X
+                                .nCooX = nCooX
+                                .nCooY = nCooY
                             End With
                             MoveMacroFrame(i1Row)                           'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                             ToolLauncher.LaunchTool("mfx", i1Row, True)     'マウスフォーム フォームを表示
@@ -698,10 +696,8 @@ Public Class MultiClickForm2
     'パターン設定 Excel >> Xss
     Private Sub aAax_SetPtnNme()
 
-        Dim sClp As String = ""                                             'クリップボード
-        sClp = q_ClpCrlfTab(2, o1Set.ClipPatternAas)
         ' Pattern names fill column 1 of rows 1 to AasPatternLimit.
-        aXss_SetClp(PatternSpread, 1, 1, 1, MainModule.AasPatternLimit, sClp, False, True)
+        aXss_SetClp(PatternSpread, 1, 1, 1, MainModule.AasPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAas), False, True)
 
     End Sub
 

@@ -215,11 +215,9 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         '   ボタンクリック
         '------------------------------------------------------------------------------------------------------------------------
-        Dim E1 As EditorNotifyEventArgs = e
-        With E1
+        With e
             aAax_BtnAax(.Column + 1, .Row + 1)
         End With
-        E1 = Nothing
     End Sub
 
     Private Sub XssAax1_Change(sender As Object, e As ChangeEventArgs) Handles XssAax1.Change
@@ -275,22 +273,18 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         '   ボタンクリック
         '------------------------------------------------------------------------------------------------------------------------
-        Dim E1 As EditorNotifyEventArgs = e
-        With E1
+        With e
             aAax_BtnPtn(.Column + 1, .Row + 1)
         End With
-        E1 = Nothing
     End Sub
 
     Private Sub XssTme1_ButtonClicked(sender As Object, e As EditorNotifyEventArgs) Handles XssTme1.ButtonClicked
         '------------------------------------------------------------------------------------------------------------------------
         '   ボタンクリック
         '------------------------------------------------------------------------------------------------------------------------
-        Dim E1 As EditorNotifyEventArgs = e
-        With E1
+        With e
             aAax_BtnTme(.Column + 1)
         End With
-        E1 = Nothing
     End Sub
 
     '===============================================================================
@@ -300,75 +294,73 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         '   実行処理
         '------------------------------------------------------------------------------------------------------------------------
-        Const B1 As Boolean = True
         Dim nNxtX As Integer    'X座標.クリック座標.次
         Dim nNxtY As Integer    'Y座標.クリック座標.次
         ' Sized MfxLimit + 1 so rows can be indexed 1 to MfxLimit. Element 0 stays unused.
         Dim bRnd(MfxLimit + 1) As Boolean  'ランダム時のフラグ
         Dim nClk As Integer     'クリック種類
-        Dim nWt1 As Single      'ウェイト
-        Dim nWt2 As Single      'ウェイト.次
-        Dim qTmeEqu As String
-        Dim x0Fnc As INPUT()
-        Dim xmm As INPUT()
-        x0Fnc = New INPUT(1) {}
+        Dim sWaiClk As Single   'ウェイト
+        Dim sWaiNxt As Single   'ウェイト.次
+        Dim qTmeRow As String
+        Dim oInpLft As INPUT()
+        Dim oInpRit As INPUT()
+        oInpLft = New INPUT(1) {}
         '左クリックの設定
-        x0Fnc(0).type = 0
-        x0Fnc(0).MouseInput.dwFlags = 2     '左ボタン押下
-        x0Fnc(0).MouseInput.DeltaX = 0
-        x0Fnc(0).MouseInput.DeltaY = 0
-        x0Fnc(0).MouseInput.mouseData = 0
-        x0Fnc(0).MouseInput.dwExtraInfo = IntPtr.Zero
-        x0Fnc(0).MouseInput.time = 0
+        oInpLft(0).type = 0
+        oInpLft(0).MouseInput.dwFlags = 2   '左ボタン押下
+        oInpLft(0).MouseInput.DeltaX = 0
+        oInpLft(0).MouseInput.DeltaY = 0
+        oInpLft(0).MouseInput.mouseData = 0
+        oInpLft(0).MouseInput.dwExtraInfo = IntPtr.Zero
+        oInpLft(0).MouseInput.time = 0
 
         '左クリックの設定
-        x0Fnc(1).type = 0
-        x0Fnc(1).MouseInput.dwFlags = 4     '左ボタン解放
-        x0Fnc(1).MouseInput.DeltaX = 0
-        x0Fnc(1).MouseInput.DeltaY = 0
-        x0Fnc(1).MouseInput.mouseData = 0
-        x0Fnc(1).MouseInput.dwExtraInfo = IntPtr.Zero
-        x0Fnc(1).MouseInput.time = 0
+        oInpLft(1).type = 0
+        oInpLft(1).MouseInput.dwFlags = 4   '左ボタン解放
+        oInpLft(1).MouseInput.DeltaX = 0
+        oInpLft(1).MouseInput.DeltaY = 0
+        oInpLft(1).MouseInput.mouseData = 0
+        oInpLft(1).MouseInput.dwExtraInfo = IntPtr.Zero
+        oInpLft(1).MouseInput.time = 0
 
         '右クリックの設定
-        xmm = New INPUT(1) {}
-        xmm(0).type = 0
-        xmm(0).MouseInput.dwFlags = 8       '右ボタン押下
-        xmm(0).MouseInput.DeltaX = 0
-        xmm(0).MouseInput.DeltaY = 0
-        xmm(0).MouseInput.mouseData = 0
-        xmm(0).MouseInput.dwExtraInfo = IntPtr.Zero
-        xmm(0).MouseInput.time = 0
+        oInpRit = New INPUT(1) {}
+        oInpRit(0).type = 0
+        oInpRit(0).MouseInput.dwFlags = 8   '右ボタン押下
+        oInpRit(0).MouseInput.DeltaX = 0
+        oInpRit(0).MouseInput.DeltaY = 0
+        oInpRit(0).MouseInput.mouseData = 0
+        oInpRit(0).MouseInput.dwExtraInfo = IntPtr.Zero
+        oInpRit(0).MouseInput.time = 0
 
         '右クリックの設定
-        xmm(1).type = 0
-        xmm(1).MouseInput.dwFlags = 16      '右ボタン解放
-        xmm(1).MouseInput.DeltaX = 0
-        xmm(1).MouseInput.DeltaY = 0
-        xmm(1).MouseInput.mouseData = 0
-        xmm(1).MouseInput.dwExtraInfo = IntPtr.Zero
-        xmm(1).MouseInput.time = 0
+        oInpRit(1).type = 0
+        oInpRit(1).MouseInput.dwFlags = 16  '右ボタン解放
+        oInpRit(1).MouseInput.DeltaX = 0
+        oInpRit(1).MouseInput.DeltaY = 0
+        oInpRit(1).MouseInput.mouseData = 0
+        oInpRit(1).MouseInput.dwExtraInfo = IntPtr.Zero
+        oInpRit(1).MouseInput.time = 0
 
         '処理時刻（秒）
-        Dim qDte As Date = Now()
-        Dim qTme As String = qDte.ToString("HH:mm:ss")
+        Dim qTme As String = Now.ToString("HH:mm:ss")
         ' The seconds after the last tick's, up to this one, are due (qLst above qTme: midnight
         ' has passed), so a second that gets no tick or two ticks neither loses nor repeats a row.
         Dim qLst As String = q2TmeLst
         q2TmeLst = qTme
         'ウェイト（秒）
-        nWt1 = sZzc_Wait(o1Set.nCboWaitClk)
-        ' nWt1 separates repeated presses in double and triple clicks. nWt2 is waited after every
+        sWaiClk = sZzc_Wait(o1Set.nCboWaitClk)
+        ' sWaiClk separates repeated presses in double and triple clicks. sWaiNxt is waited after every
         ' fired row, including "do nothing".
-        nWt2 = sZzc_Wait(o1Set.nCboWaitNxt)
+        sWaiNxt = sZzc_Wait(o1Set.nCboWaitNxt)
         'フォーム全表示.-------------------------------------------------------------------------------------------------------------
         With SpreadLinkState.SpreadAax.ActiveSheet
             For i1 = 1 To MfxLimit
-                qTmeEqu = .GetValue(i1 - 1, 7)    '時刻
+                qTmeRow = .GetValue(i1 - 1, 7)    '時刻
                 ' A row fires once, on the first tick at or after its 処理時刻 (HH:mm:ss), and only
                 ' while its marker is shown. A hidden row has the same fore and back colour on its
                 ' X cell. Rows due on the same tick fire in row order.
-                If qTmeEqu <> "" AndAlso If(qLst <= qTme, qTmeEqu > qLst AndAlso qTmeEqu <= qTme, qTmeEqu > qLst OrElse qTmeEqu <= qTme) _
+                If qTmeRow <> "" AndAlso If(qLst <= qTme, qTmeRow > qLst AndAlso qTmeRow <= qTme, qTmeRow > qLst OrElse qTmeRow <= qTme) _
                     AndAlso .Cells(i1 - 1, 0).ForeColor = MainModule.ForeColor Then
                     '--------------------------------------------------
                     '　表示の場合：マウスフォームが非表示の場合は除く
@@ -384,7 +376,7 @@ Public Class aap1
                     If ActiveFunctions.IsMoveEnabled = True And o1Set.MoveAap = True Then SmoothMoveCursor(nNxtX, nNxtY, n2OldX, n2OldY)
                     '選択時のランダム
                     Select Case o1Set.bRndAap
-                        Case B1
+                        Case True
                             '選択中色付け.--------------
                             LaunchTool("mfx", i1, False)
                             bRnd(i1) = True
@@ -399,24 +391,24 @@ Public Class aap1
                         Case 2  'ダブルクリック
                             ' A count of 2 sends element 0 and the element after it in one call,
                             ' so each call is a full press and release.
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
-                            a_Sleep(nWt1)
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
+                            a_Sleep(sWaiClk)
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
                         Case 3  'トリプルクリック
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
-                            a_Sleep(nWt1)
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
-                            a_Sleep(nWt1)
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
+                            a_Sleep(sWaiClk)
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
+                            a_Sleep(sWaiClk)
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
                         Case 4  '右クリック
-                            SendInput(2, xmm(0), Marshal.SizeOf(xmm(0)))
+                            SendInput(2, oInpRit(0), Marshal.SizeOf(oInpRit(0)))
                         Case 5  '何もしない
                         Case Else
                             'クリックする
-                            SendInput(2, x0Fnc(0), Marshal.SizeOf(x0Fnc(0)))
+                            SendInput(2, oInpLft(0), Marshal.SizeOf(oInpLft(0)))
                     End Select
                     'クリック後ウェイト（秒）
-                    a_Sleep(nWt2)
+                    a_Sleep(sWaiNxt)
                     'カーソル移動
                     If ActiveFunctions.IsMoveEnabled = True And o1Set.MoveAap = True Then
                         ' The previous position is tracked only while moves are enabled. aAax_Stp
@@ -429,7 +421,7 @@ Public Class aap1
         End With
         '選択中色付け.--------------
         Select Case o1Set.bRndAap
-            Case B1
+            Case True
                 For i1 = 1 To MfxLimit
                     If bRnd(i1) = True Then
                         LaunchTool("mfx", i1, True)
@@ -448,7 +440,7 @@ Public Class aap1
         '   処理ボタン　種別：ボタンクリック
         '   引数：列
         '------------------------------------------------------------------------------------------------------------------------
-        Dim nClrFor, nClrBak As Color
+        Dim oClrFor, oClrBak As Color
         '列判定
         Select Case nCol
             Case 3   'マウスフォーム 表示
@@ -481,9 +473,9 @@ Public Class aap1
                 aXss_Clr(XssAax1, 2, nRow, MainModule.BackColor, MainModule.BackColor)
             Case 5   'マウスフォーム 編集
                 'パターン背景色取得
-                aXss_GetClr(XssAax1, 1, nRow, nClrFor, nClrBak)
+                aXss_GetClr(XssAax1, 1, nRow, oClrFor, oClrBak)
                 ' Editing coordinates needs a shown marker.
-                If nClrFor = nClrBak Then
+                If oClrFor = oClrBak Then
                     q0Msg = "マウスフォームが非表示です。"
                     q0Ttl = "■ マウスフォーム非表示 ■"
                     n0Dmy = My.Forms.ErrorDialog.n_MsgBox(3, q0Msg, q0Ttl, 30, True)
@@ -532,7 +524,6 @@ Public Class aap1
         '   引数：列
         '------------------------------------------------------------------------------------------------------------------------
         Dim qTme As String
-        Dim qDte As Date
         '列判定
         Select Case nCol
             Case z2TmeColEnt    '列：設定
@@ -548,8 +539,7 @@ Public Class aap1
                 qTme = q_StrRit(qTme, 8, 0)
                 aXss_SetTxt(XssTme1, 1, 1, qTme)
             Case z2TmeColPls    '列：＋１分
-                qDte = Now.AddMinutes(1)
-                qTme = qDte.ToString("HH:mm:ss")
+                qTme = Now.AddMinutes(1).ToString("HH:mm:ss")
                 qTme = q_StrRit(qTme, 8, 0)
                 aXss_SetTxt(XssTme1, 1, 1, qTme)
         End Select
@@ -587,10 +577,9 @@ Public Class aap1
         '   入力項目の制御
         ' 入　：実行処理中か（True：中）
         '------------------------------------------------------------------------------------------------------------------------
-        Const B1 As Boolean = True  '実行処理中
         '実行処理中か
         Select Case bExe
-            Case B1     '実行処理中の場合
+            Case True     '実行処理中の場合
                 BtnSet1.Enabled = False
                 BtnCls1.Enabled = False
                 BtnAas1.Enabled = False
@@ -902,11 +891,8 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         '   パターン名セット
         '------------------------------------------------------------------------------------------------------------------------
-        Dim qCopy As String = ""
-        'パターンデータ
-        qCopy = q_ClpCrlfTab(2, o1Set.ClipPatternAap)
-        'セット
-        aXss_SetClp(XssPtn1, 1, 1, 1, AapPatternLimit, qCopy, False, True)
+        'パターンデータをセット
+        aXss_SetClp(XssPtn1, 1, 1, 1, AapPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAap), False, True)
     End Sub
 
     Private Sub aAax_SetCon()
@@ -945,24 +931,22 @@ Public Class aap1
         '------------------------------------------------------------------------------------------------------------------------
         Dim nTme As Integer      '処理時刻（秒）
         Dim qTme As String
-        Dim qDte As Date
-        Const B1 As Boolean = True
+        Dim dDte As Date
         Dim bError As Boolean
-        Dim qLngTme As String
         '開始時刻取得.-------------------------------------------------------------------------------------------------------------
         qTme = qXss_GetTxt(XssAax1, 8, 1) '時刻
         If qTme <> "" Then
             'DateType型へ変換
-            qDte = Date.MinValue
+            dDte = Date.MinValue
             Dim cultjp As New System.Globalization.CultureInfo("ja-JP")
             Try
-                qDte = Date.Parse(qTme, cultjp, System.Globalization.DateTimeStyles.AssumeLocal)
+                dDte = Date.Parse(qTme, cultjp, System.Globalization.DateTimeStyles.AssumeLocal)
             Catch ex As Exception
                 bError = True
             End Try
             ' If the start time does not parse, the plan seconds are cleared. The 処理時刻 cells
             ' already written are left as they were.
-            If bError = B1 Then
+            If bError Then
                 '計画タイムクリア
                 aXss_SetTxt(XssAax1, 6, 2, 6, MfxLimit, "")
                 Exit Sub
@@ -980,8 +964,7 @@ Public Class aap1
                     ' Only the time of day is kept, so passing midnight wraps: 23:59:30 plus 60
                     ' gives 00:00:30. This is the same HH:mm:ss format as row 1 (aAax_BtnTme) and
                     ' as aAax_Aap compares against.
-                    qLngTme = qDte.AddSeconds(nTme).ToString("HH:mm:ss")
-                    aXss_SetTxt(XssAax1, 8, i1, qLngTme)
+                    aXss_SetTxt(XssAax1, 8, i1, dDte.AddSeconds(nTme).ToString("HH:mm:ss"))
                 End If
             Next
         End If
