@@ -6,9 +6,9 @@ Module MainModule
     '　処理　　　　：初期、終了
     '=========================================================
 
-    Public Const PatternNameKind As Integer = 1
-    Public Const PatternSelectKind As Integer = 2
-    Public Const PatternExecuteKind As Integer = 3
+    Public Const z1PtnColNme As Integer = 1
+    Public Const z1PtnColSel As Integer = 2
+    Public Const z1PtnColExe As Integer = 3
 
     Public Const z1AapColLft As Integer = 1
     Public Const z1AapColTop As Integer = 2

@@ -61,7 +61,7 @@ Public Class MultiClickForm
             ' フォーカスセル移動
             SpreadHelper.aXss_CelMve(
                 PatternSpread,
-                3,
+                z1PtnColExe,
                 nPtn,
                 True,
                 False,
@@ -115,7 +115,7 @@ Public Class MultiClickForm
         '前回のパターン番号を選択
         SpreadHelper.aXss_CelMve(
             PatternSpread,
-            2,
+            z1PtnColSel,
             PatternPersistence.o1Set.PatternAar,
             True,
             False,
@@ -124,7 +124,7 @@ Public Class MultiClickForm
         'フォーカスセルをマウスフォーム表の１列目に移動
         SpreadHelper.aXss_CelMve(
             MouseFormSpread,
-            3,
+            z1AarColDsp,
             1,
             False,
             False,
@@ -408,7 +408,7 @@ Public Class MultiClickForm
                     ' skip the row.
                     nRptS = SpreadHelper.nXss_GetNum(
                         ClickHelpers.SpreadLinkState.SpreadAax,
-                        6,
+                        z1AarColNum,
                         nRowMfx)
 
                     ' 矢印移動
@@ -528,15 +528,15 @@ Public Class MultiClickForm
             '--------------
             ' 情報選択
             '--------------
-            Case Is = 3
+            Case Is = z1AarColDsp
                 ' The default is applied only when both values are 0 or less. A row with one
                 ' positive coordinate keeps both as typed, though loading later needs both above
                 ' 0.
                 With ClickHelpers.FrameCoordinates(nRow)
 
                     ' マウスフォームの座標取得
-                    .nCooX = SpreadHelper.nXss_GetNum(MouseFormSpread, 1, nRow)
-                    .nCooY = SpreadHelper.nXss_GetNum(MouseFormSpread, 2, nRow)
+                    .nCooX = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColLft, nRow)
+                    .nCooY = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColTop, nRow)
                     ' 座標が設定されていない場合
                     If .nCooX <= 0 And .nCooY <= 0 Then
 
@@ -544,8 +544,8 @@ Public Class MultiClickForm
                         .nCooX = MainModule.CoordinateFirst
                         .nCooY = MainModule.CoordinateFirst
 
-                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 1, nRow, .nCooX.ToString)
-                        SpreadHelper.aXss_SetTxt(MouseFormSpread, 2, nRow, .nCooY.ToString)
+                        SpreadHelper.aXss_SetTxt(MouseFormSpread, z1AarColLft, nRow, .nCooX.ToString)
+                        SpreadHelper.aXss_SetTxt(MouseFormSpread, z1AarColTop, nRow, .nCooY.ToString)
 
                     End If
 
@@ -558,13 +558,13 @@ Public Class MultiClickForm
                     ' saves.
                     SpreadHelper.aXss_Clr(
                         MouseFormSpread,
-                        1,
+                        z1AarColLft,
                         nRow,
                         MainModule.ForeColor,
                         MainModule.BackColor)
                     SpreadHelper.aXss_Clr(
                         MouseFormSpread,
-                        2,
+                        z1AarColTop,
                         nRow,
                         MainModule.ForeColor,
                         MainModule.BackColor)
@@ -574,18 +574,18 @@ Public Class MultiClickForm
             '--------------------
             ' 情報選択解除
             '--------------------
-            Case Is = 4
+            Case Is = z1AarColHid
                 ' 情報選択解除
                 ToolLauncher.LaunchTool("mfx", nRow, False)
                 SpreadHelper.aXss_Clr(
                     MouseFormSpread,
-                    1,
+                    z1AarColLft,
                     nRow,
                     MainModule.BackColor,
                     MainModule.BackColor)
                 SpreadHelper.aXss_Clr(
                     MouseFormSpread,
-                    2,
+                    z1AarColTop,
                     nRow,
                     MainModule.BackColor,
                     MainModule.BackColor)
@@ -593,14 +593,14 @@ Public Class MultiClickForm
             '-----------------
             ' 座標編集
             '-----------------
-            Case Is = 5
+            Case Is = z1AarColCoo
 
                 Dim oClrFor As Color
                 Dim oClrBak As Color
 
                 SpreadHelper.aXss_GetClr(
                     MouseFormSpread,
-                    1,
+                    z1AarColLft,
                     nRow,
                     oClrFor,
                     oClrBak)
@@ -613,16 +613,16 @@ Public Class MultiClickForm
                 Else
                     ClickHelpers.InitCursorState()
                     With ClickHelpers.CursorState
-                        .X = SpreadHelper.nXss_GetNum(MouseFormSpread, 1, nRow)
-                        .Y = SpreadHelper.nXss_GetNum(MouseFormSpread, 2, nRow)
+                        .X = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColLft, nRow)
+                        .Y = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColTop, nRow)
                         ToolLauncher.LaunchTool("coo1", 0, False)
 
                         ' The table, the frame record and the frame position change only when the
                         ' coordinate tool reports IsEntered. Cancelling leaves them as they were.
                         If .IsEntered Then
                             'マウスフォームの座標設定
-                            SpreadHelper.aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)
-                            SpreadHelper.aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
+                            SpreadHelper.aXss_SetTxt(MouseFormSpread, z1AarColLft, nRow, .X.ToString)
+                            SpreadHelper.aXss_SetTxt(MouseFormSpread, z1AarColTop, nRow, .Y.ToString)
                             ' マウスフォーム記録
                             ClickHelpers.FrameCoordinates(nRow).nCooX = .X
                             ClickHelpers.FrameCoordinates(nRow).nCooY = .Y
@@ -636,10 +636,10 @@ Public Class MultiClickForm
 
                 End If
 
-            Case Is = 7
+            Case Is = z1AarColCls
 
                 '連打数クリア
-                SpreadHelper.aXss_SetTxt(MouseFormSpread, 6, nRow, "")
+                SpreadHelper.aXss_SetTxt(MouseFormSpread, z1AarColNum, nRow, "")
 
         End Select
 
@@ -663,7 +663,7 @@ Public Class MultiClickForm
 
             ' Only 3 runs. Column 2 has already saved, loaded and highlighted the pattern by this
             ' point.
-            Case Is = 3
+            Case Is = z1PtnColExe
 
                 '-------------------------
                 ' パターン連打実行
@@ -695,9 +695,9 @@ Public Class MultiClickForm
         ' 複数連打表 連打数クリア
         SpreadHelper.aXss_SetTxt(
             MouseFormSpread,
-            6,
+            z1AarColNum,
             1,
-            6,
+            z1AarColNum,
             MainModule.MfxLimit,
             "")
 
@@ -897,14 +897,14 @@ Public Class MultiClickForm
         ' 初期化
         SpreadHelper.aXss_FmtLbl(
             PatternSpread,
-            1,
+            z1PtnColNme,
             -1,
             False,
             False,
             Nothing)
         SpreadHelper.aXss_Clr(
             PatternSpread,
-            1,
+            z1PtnColNme,
             -1,
             MainModule.ForeColor,
             MainModule.BackColor)
@@ -922,14 +922,14 @@ Public Class MultiClickForm
         ' 表示
         SpreadHelper.aXss_FmtLbl(
             MouseFormSpread,
-            1,
+            z1AarColLft,
             -1,
             False,
             False,
             Nothing)
         SpreadHelper.aXss_FmtLbl(
             MouseFormSpread,
-            2,
+            z1AarColTop,
             -1,
             False,
             False,
@@ -938,7 +938,7 @@ Public Class MultiClickForm
         ' Column 6, the repeat count, takes numbers from 0 to RepeatLimit.
         SpreadHelper.aXss_FmtNum(
             MouseFormSpread,
-            6,
+            z1AarColNum,
             -1,
             True,
             True,
@@ -952,13 +952,13 @@ Public Class MultiClickForm
 
         SpreadHelper.aXss_Clr(
             MouseFormSpread,
-            1,
+            z1AarColLft,
             -1,
             MainModule.ForeColor,
             MainModule.BackColor)
         SpreadHelper.aXss_Clr(
             MouseFormSpread,
-            2,
+            z1AarColTop,
             -1,
             MainModule.ForeColor,
             MainModule.BackColor)
@@ -1107,8 +1107,8 @@ Public Class MultiClickForm
                     For nRowMfx = 1 To MainModule.MfxLimit
                         ' Only rows with both coordinates above 0 are shown and selected. Every
                         ' other row is reset to CoordinateFirst and hidden.
-                        nCooX = SpreadHelper.nXss_GetNum(MouseFormSpread, 1, nRowMfx)
-                        nCooY = SpreadHelper.nXss_GetNum(MouseFormSpread, 2, nRowMfx)
+                        nCooX = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColLft, nRowMfx)
+                        nCooY = SpreadHelper.nXss_GetNum(MouseFormSpread, z1AarColTop, nRowMfx)
                         ' 座標が設定されている場合
                         If nCooX > 0 And nCooY > 0 Then
 
@@ -1124,13 +1124,13 @@ Public Class MultiClickForm
                             ToolLauncher.LaunchTool("mfx", nRowMfx, True)
                             SpreadHelper.aXss_Clr(
                                 MouseFormSpread,
-                                1,
+                                z1AarColLft,
                                 nRowMfx,
                                 MainModule.ForeColor,
                                 MainModule.BackColor)
                             SpreadHelper.aXss_Clr(
                                 MouseFormSpread,
-                                2,
+                                z1AarColTop,
                                 nRowMfx,
                                 MainModule.ForeColor,
                                 MainModule.BackColor)
@@ -1150,13 +1150,13 @@ Public Class MultiClickForm
                             ToolLauncher.LaunchTool("mfx", nRowMfx, False)
                             SpreadHelper.aXss_Clr(
                                 MouseFormSpread,
-                                1,
+                                z1AarColLft,
                                 nRowMfx,
                                 MainModule.BackColor,
                                 MainModule.BackColor)
                             SpreadHelper.aXss_Clr(
                                 MouseFormSpread,
-                                2,
+                                z1AarColTop,
                                 nRowMfx,
                                 MainModule.BackColor,
                                 MainModule.BackColor)
@@ -1206,7 +1206,7 @@ Public Class MultiClickForm
             If nBtnFoc Then
                 SpreadHelper.aXss_CelMve(
                     PatternSpread,
-                    2,
+                    z1PtnColSel,
                     nRowSel,
                     True,
                     False,
@@ -1223,9 +1223,9 @@ Public Class MultiClickForm
         ' Clp設定
         SpreadHelper.aXss_SetClp(
             PatternSpread,
+            z1PtnColNme,
             1,
-            1,
-            1,
+            z1PtnColNme,
             MainModule.AarPatternLimit,
             CommonUtil.q_ClpCrlfTab(2, PatternPersistence.o1Set.ClipPatternAar),
             False,

@@ -48,7 +48,7 @@ Public Class MultiClickForm2
             ' Passing 0 skips the cell move inside, because the next line moves to column 3, the
             ' run button, instead.
             aAax_PtnSel(nKey, 0)                                                                                    'ボタンフォーカスは変えない
-            aXss_CelMve(PatternSpread, 3, nKey, True, False, False)                                                 'パターン選択 セル移動
+            aXss_CelMve(PatternSpread, z1PtnColExe, nKey, True, False, False)                                                 'パターン選択 セル移動
             aAax_Aas()                                                                                              '複数同時 実行
 
         End If
@@ -77,8 +77,8 @@ Public Class MultiClickForm2
     Private Sub aas_Shown(sender As Object, e As EventArgs) Handles MyBase.Shown   'フォームが最初に表示されたときに発生するイベント
         aAax_SetCon()                                                               'コントロールパラメータ
         aAax_SetPtnNme()                                                            'パターン設定 Excel >> Xss
-        aXss_CelMve(PatternSpread, 2, o1Set.PatternAas, True, False, False)         'パターン選択 セル移動
-        aXss_CelMve(MouseFormSpread, 3, 1, False, False, False)                     '最終行前で止まってしまうため
+        aXss_CelMve(PatternSpread, z1PtnColSel, o1Set.PatternAas, True, False, False)         'パターン選択 セル移動
+        aXss_CelMve(MouseFormSpread, z1AasColDsp, 1, False, False, False)                     '最終行前で止まってしまうため
         ' Passing 0 skips a second cell move, since the select column was already moved to two
         ' lines above.
         aAax_PtnSel(o1Set.PatternAas, 0)                                            'パターン選択
@@ -348,38 +348,38 @@ Public Class MultiClickForm2
     Private Sub aAax_BtnAax(nCol As Integer, nRow As Integer)
 
         Select Case nCol
-            Case 3                                                              '表示ボタン
+            Case z1AasColDsp                                                    '表示ボタン
                 With FrameCoordinates(nRow)
-                    .nCooX = nXss_GetNum(MouseFormSpread, 1, nRow)                  '選択されたマウスフォームに座標セット
-                    .nCooY = nXss_GetNum(MouseFormSpread, 2, nRow)
+                    .nCooX = nXss_GetNum(MouseFormSpread, z1AasColLft, nRow)                  '選択されたマウスフォームに座標セット
+                    .nCooY = nXss_GetNum(MouseFormSpread, z1AasColTop, nRow)
                     ' The fallback to CoordinateFirst applies only when both coordinates are 0 or
                     ' less; a row with one positive value keeps it.
                     If .nCooX <= 0 And .nCooY <= 0 Then
                         .nCooX = MainModule.CoordinateFirst
                         .nCooY = MainModule.CoordinateFirst
-                        aXss_SetTxt(MouseFormSpread, 1, nRow, .nCooX.ToString)      '選択されたマウスフォームに座標セット
-                        aXss_SetTxt(MouseFormSpread, 2, nRow, .nCooY.ToString)
+                        aXss_SetTxt(MouseFormSpread, z1AasColLft, nRow, .nCooX.ToString)      '選択されたマウスフォームに座標セット
+                        aXss_SetTxt(MouseFormSpread, z1AasColTop, nRow, .nCooY.ToString)
                     End If
                     MoveMacroFrame(nRow)                                        'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                     ToolLauncher.LaunchTool("mfx", nRow, True)                  'マウスフォーム フォームを表示
                     ' Drawing columns 1 and 2 in ForeColor marks the row as shown. The run, the
                     ' save and the edit button all test this color.
-                    aXss_Clr(MouseFormSpread, 1, nRow, MainModule.ForeColor, MainModule.BackColor)
-                    aXss_Clr(MouseFormSpread, 2, nRow, MainModule.ForeColor, MainModule.BackColor)
+                    aXss_Clr(MouseFormSpread, z1AasColLft, nRow, MainModule.ForeColor, MainModule.BackColor)
+                    aXss_Clr(MouseFormSpread, z1AasColTop, nRow, MainModule.ForeColor, MainModule.BackColor)
                 End With
 
-            Case 4                                                              '非表示ボタン
+            Case z1AasColHid                                                    '非表示ボタン
                 ToolLauncher.LaunchTool("mfx", nRow, False)                     'マウスフォーム フォームを非表示
                 ' Fore color equal to back color marks the row as hidden, hides its numbers and
                 ' makes the next save blank them.
-                aXss_Clr(MouseFormSpread, 1, nRow, MainModule.BackColor, MainModule.BackColor)
-                aXss_Clr(MouseFormSpread, 2, nRow, MainModule.BackColor, MainModule.BackColor)
+                aXss_Clr(MouseFormSpread, z1AasColLft, nRow, MainModule.BackColor, MainModule.BackColor)
+                aXss_Clr(MouseFormSpread, z1AasColTop, nRow, MainModule.BackColor, MainModule.BackColor)
 
-            Case 5                                                              '編集ボタン
+            Case z1AasColCoo                                                    '編集ボタン
                 Dim oClrFor As System.Drawing.Color
                 Dim oClrBak As System.Drawing.Color
 
-                aXss_GetClr(MouseFormSpread, 1, nRow, oClrFor, oClrBak)         '背景色などを取得
+                aXss_GetClr(MouseFormSpread, z1AasColLft, nRow, oClrFor, oClrBak)         '背景色などを取得
                 ' Equal colors mean the marker is hidden, so coordinate editing is refused.
                 If oClrFor = oClrBak Then
                     q0Msg = "マウスフォームが非表示です。"
@@ -390,15 +390,15 @@ Public Class MultiClickForm2
 
                 InitCursorState()
                 With CursorState
-                    .X = nXss_GetNum(MouseFormSpread, 1, nRow)                  '選択されたマウスフォームに座標セット
-                    .Y = nXss_GetNum(MouseFormSpread, 2, nRow)
+                    .X = nXss_GetNum(MouseFormSpread, z1AasColLft, nRow)                  '選択されたマウスフォームに座標セット
+                    .Y = nXss_GetNum(MouseFormSpread, z1AasColTop, nRow)
                 End With
                 ToolLauncher.LaunchTool("coo1", 0, False)                       '座標編集
                 With CursorState
                     ' The grid and marker are updated only when the editor sets IsEntered.
                     If .IsEntered Then
-                        aXss_SetTxt(MouseFormSpread, 1, nRow, .X.ToString)      '選択されたマウスフォームに座標セット
-                        aXss_SetTxt(MouseFormSpread, 2, nRow, .Y.ToString)
+                        aXss_SetTxt(MouseFormSpread, z1AasColLft, nRow, .X.ToString)      '選択されたマウスフォームに座標セット
+                        aXss_SetTxt(MouseFormSpread, z1AasColTop, nRow, .Y.ToString)
                         FrameCoordinates(nRow).nCooX = .X
                         FrameCoordinates(nRow).nCooY = .Y
                         MoveMacroFrame(nRow)                                    'マウスフォーム 座標格納位置にマウスフォームを移動 表示
@@ -416,7 +416,7 @@ Public Class MultiClickForm2
         ' selects; nCol 3 also runs the clicks.
         aAax_PtnFil(True, True, nRow)                                       'パターン ファイル保存 & 読込
         aAax_PtnSel(nRow, 0)                                                'パターン選択
-        If nCol = 3 Then
+        If nCol = z1PtnColExe Then
             aAax_Aas()
         End If
 
@@ -431,7 +431,7 @@ Public Class MultiClickForm2
         If ErrorDialog.n_MsgBox(2, q0Msg, q0Ttl, 30, True) = 1 Then
             ' Writes index 4 (do nothing) into column 6 of rows 1 to MfxLimit; coordinates and
             ' markers are not touched.
-            aXss_SetTxt(MouseFormSpread, 6, 1, 6, MainModule.MfxLimit, 4.ToString)   '4 = 何もしない
+            aXss_SetTxt(MouseFormSpread, z1AasColClk, 1, z1AasColClk, MainModule.MfxLimit, 4.ToString)   '4 = 何もしない
         End If
 
     End Sub
@@ -541,8 +541,8 @@ Public Class MultiClickForm2
         ' This replaces the designer's 10 pattern rows; every loop over patterns uses
         ' AasPatternLimit.
         PatternSpread.ActiveSheet.RowCount = MainModule.AasPatternLimit                             '行数
-        aXss_FmtLbl(PatternSpread, 1, -1, False, False, Nothing)                                    'フォーマット
-        aXss_Clr(PatternSpread, 1, -1, MainModule.ForeColor, MainModule.BackColor)                  'クリア
+        aXss_FmtLbl(PatternSpread, z1PtnColNme, -1, False, False, Nothing)                                    'フォーマット
+        aXss_Clr(PatternSpread, z1PtnColNme, -1, MainModule.ForeColor, MainModule.BackColor)                  'クリア
 
         With MouseFormSpread
             ' This replaces the designer's 16 rows; MfxLimit also bounds the run, save and load
@@ -550,11 +550,11 @@ Public Class MultiClickForm2
             .ActiveSheet.RowCount = MainModule.MfxLimit                                             '行数
             .Dock = DockStyle.Fill
         End With
-        aXss_FmtLbl(MouseFormSpread, 1, -1, False, False, Nothing)                                  'フォーマット
-        aXss_FmtLbl(MouseFormSpread, 2, -1, False, False, Nothing)
-        aXss_FmtCbo(MouseFormSpread, 6, -1, True)                                                   'タイプコマンド
-        aXss_Clr(MouseFormSpread, 1, -1, MainModule.ForeColor, MainModule.BackColor)                'クリア
-        aXss_Clr(MouseFormSpread, 2, -1, MainModule.ForeColor, MainModule.BackColor)                'クリア
+        aXss_FmtLbl(MouseFormSpread, z1AasColLft, -1, False, False, Nothing)                                  'フォーマット
+        aXss_FmtLbl(MouseFormSpread, z1AasColTop, -1, False, False, Nothing)
+        aXss_FmtCbo(MouseFormSpread, z1AasColClk, -1, True)                                                   'タイプコマンド
+        aXss_Clr(MouseFormSpread, z1AasColLft, -1, MainModule.ForeColor, MainModule.BackColor)                'クリア
+        aXss_Clr(MouseFormSpread, z1AasColTop, -1, MainModule.ForeColor, MainModule.BackColor)                'クリア
 
         ' The key buttons stay disabled unless the feature is available; when it is, the form
         ' starts with it off.
@@ -617,14 +617,14 @@ Public Class MultiClickForm2
                 ' markers; FrameCoordinates keeps its old values.
                 If q1Tsv = "" Then
                     aXss_Cls(MouseFormSpread, 1, 1, 6, MainModule.MfxLimit, True)
-                    aXss_SetTxt(MouseFormSpread, 6, 1, 6, MainModule.MfxLimit, 4.ToString)   '初期値 (1 - 5) 4 
+                    aXss_SetTxt(MouseFormSpread, z1AasColClk, 1, z1AasColClk, MainModule.MfxLimit, 4.ToString)   '初期値 (1 - 5) 4 
                     CloseMacroFrames()
                 Else
                     aXss_SetClp(MouseFormSpread, 1, 1, 6, MainModule.MfxLimit, q1Tsv, False, True)  'クリップボード形式で貼付け
                     MouseFormSpread.Refresh()                               'マウスフォーム
                     For i1Row = 1 To MainModule.MfxLimit
-                        nCooX = nXss_GetNum(MouseFormSpread, 1, i1Row)
-                        nCooY = nXss_GetNum(MouseFormSpread, 2, i1Row)
+                        nCooX = nXss_GetNum(MouseFormSpread, z1AasColLft, i1Row)
+                        nCooY = nXss_GetNum(MouseFormSpread, z1AasColTop, i1Row)
                         ' A marker is shown only when both coordinates are above 0. Any other row
                         ' is moved to CoordinateFirst and hidden, with its text drawn in the back
                         ' color.
@@ -635,8 +635,8 @@ Public Class MultiClickForm2
                             End With
                             MoveMacroFrame(i1Row)                           'マウスフォーム 座標格納位置にマウスフォームを移動 表示
                             ToolLauncher.LaunchTool("mfx", i1Row, True)     'マウスフォーム フォームを表示
-                            aXss_Clr(MouseFormSpread, 1, i1Row, MainModule.ForeColor, MainModule.BackColor)
-                            aXss_Clr(MouseFormSpread, 2, i1Row, MainModule.ForeColor, MainModule.BackColor)
+                            aXss_Clr(MouseFormSpread, z1AasColLft, i1Row, MainModule.ForeColor, MainModule.BackColor)
+                            aXss_Clr(MouseFormSpread, z1AasColTop, i1Row, MainModule.ForeColor, MainModule.BackColor)
                         Else
                             With FrameCoordinates(i1Row)                    '選択されたマウスフォームに座標セット
                                 .nCooX = MainModule.CoordinateFirst
@@ -644,8 +644,8 @@ Public Class MultiClickForm2
                             End With
                             MoveMacroFrame(i1Row)                           'マウスフォーム 座標格納位置にマウスフォームを移動
                             ToolLauncher.LaunchTool("mfx", i1Row, False)    'マウスフォーム フォームを非表示
-                            aXss_Clr(MouseFormSpread, 1, i1Row, MainModule.BackColor, MainModule.BackColor)
-                            aXss_Clr(MouseFormSpread, 2, i1Row, MainModule.BackColor, MainModule.BackColor)
+                            aXss_Clr(MouseFormSpread, z1AasColLft, i1Row, MainModule.BackColor, MainModule.BackColor)
+                            aXss_Clr(MouseFormSpread, z1AasColTop, i1Row, MainModule.BackColor, MainModule.BackColor)
                         End If
                     Next
                 End If
@@ -675,7 +675,7 @@ Public Class MultiClickForm2
             Next
             ' A non-zero value also moves the cell to the select column, 2.
             If nBtnFoc <> 0 Then
-                aXss_CelMve(PatternSpread, 2, nRowSel, True, False, False)  'パターン選択 セル移動
+                aXss_CelMve(PatternSpread, z1PtnColSel, nRowSel, True, False, False)  'パターン選択 セル移動
             End If
         End With
 
@@ -686,7 +686,7 @@ Public Class MultiClickForm2
 
         ' Defaults are written first, so if the load fails every row reads as index 4 (do
         ' nothing).
-        aXss_SetTxt(MouseFormSpread, 6, 1, 6, MainModule.MfxLimit, 4.ToString)   '4 = 何もしない
+        aXss_SetTxt(MouseFormSpread, z1AasColClk, 1, z1AasColClk, MainModule.MfxLimit, 4.ToString)   '4 = 何もしない
         ' Load only. Saving here would write the grid, just reset to defaults, over the stored
         ' current pattern.
         aAax_PtnFil(False, True, o1Set.PatternAas)
@@ -697,7 +697,7 @@ Public Class MultiClickForm2
     Private Sub aAax_SetPtnNme()
 
         ' Pattern names fill column 1 of rows 1 to AasPatternLimit.
-        aXss_SetClp(PatternSpread, 1, 1, 1, MainModule.AasPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAas), False, True)
+        aXss_SetClp(PatternSpread, z1PtnColNme, 1, z1PtnColNme, MainModule.AasPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAas), False, True)
 
     End Sub
 

@@ -61,7 +61,7 @@ Public Class aap1
                 aAax_PtnFil(True, True, nKey)
                 'パターン選択
                 aAax_PtnSel(nKey, 0)
-                aXss_CelMve(XssPtn1, 3, nKey, True, False, False)
+                aXss_CelMve(XssPtn1, z1PtnColExe, nKey, True, False, False)
                 ' Same sequence as the 実行 button: save the current pattern, load, select, then
                 ' start.
                 aAax_PtnExe(nKey)
@@ -105,9 +105,9 @@ Public Class aap1
         'パターン名表示
         aAax_SetPtnNme()
         'フォーカス＞パターン
-        aXss_CelMve(XssPtn1, 2, o1Set.PatternAap, True, False, False)
-        aXss_CelMve(XssAax1, 3, 1, False, False, False)
-        aXss_CelMve(XssTme1, 2, 1, False, False, False)
+        aXss_CelMve(XssPtn1, z1PtnColSel, o1Set.PatternAap, True, False, False)
+        aXss_CelMve(XssAax1, z1AapColDsp, 1, False, False, False)
+        aXss_CelMve(XssTme1, z2TmeColEnt, 1, False, False, False)
         'パターン選択
         aAax_PtnSel(o1Set.PatternAap, 0)
         'フォーム表示と点滅
@@ -227,7 +227,7 @@ Public Class aap1
         Dim nCol As Integer = e.Column + 1
         '列判定
         Select Case nCol
-            Case 6   '列:計画タイム
+            Case z1AapColSec   '列:計画タイム
                 '使用時刻表示
                 aAax_TmeDsp()
         End Select
@@ -443,37 +443,37 @@ Public Class aap1
         Dim oClrFor, oClrBak As Color
         '列判定
         Select Case nCol
-            Case 3   'マウスフォーム 表示
+            Case z1AapColDsp   'マウスフォーム 表示
                 '座標取得
                 With FrameCoordinates(nRow)
-                    .nCooX = nXss_GetNum(XssAax1, 1, nRow)
-                    .nCooY = nXss_GetNum(XssAax1, 2, nRow)
+                    .nCooX = nXss_GetNum(XssAax1, z1AapColLft, nRow)
+                    .nCooY = nXss_GetNum(XssAax1, z1AapColTop, nRow)
                     ' Only when both are 0 or less is the row reset to CoordinateFirst. The value
                     ' is written back so saving keeps it.
                     If .nCooX <= 0 And .nCooY <= 0 Then
                         .nCooX = CoordinateFirst
                         .nCooY = CoordinateFirst
-                        aXss_SetTxt(XssAax1, 1, nRow, .nCooX.ToString)
-                        aXss_SetTxt(XssAax1, 2, nRow, .nCooY.ToString)
+                        aXss_SetTxt(XssAax1, z1AapColLft, nRow, .nCooX.ToString)
+                        aXss_SetTxt(XssAax1, z1AapColTop, nRow, .nCooY.ToString)
                     End If
                 End With
                 'フォーム処理
                 MoveMacroFrame(nRow)
                 '編集中色付け
                 LaunchTool("mfx", nRow, True)
-                aXss_Clr(XssAax1, 1, nRow, MainModule.ForeColor, MainModule.BackColor)
-                aXss_Clr(XssAax1, 2, nRow, MainModule.ForeColor, MainModule.BackColor)
-            Case 4   'マウスフォーム 非表示
+                aXss_Clr(XssAax1, z1AapColLft, nRow, MainModule.ForeColor, MainModule.BackColor)
+                aXss_Clr(XssAax1, z1AapColTop, nRow, MainModule.ForeColor, MainModule.BackColor)
+            Case z1AapColHid   'マウスフォーム 非表示
                 '編集中色なし
                 LaunchTool("mfx", nRow, False)
                 ' A hidden marker is recorded as fore colour equal to back colour on the
                 ' coordinate cells. aAax_Aap, aAax_PtnFil and the edit case below all read it this
                 ' way.
-                aXss_Clr(XssAax1, 1, nRow, MainModule.BackColor, MainModule.BackColor)
-                aXss_Clr(XssAax1, 2, nRow, MainModule.BackColor, MainModule.BackColor)
-            Case 5   'マウスフォーム 編集
+                aXss_Clr(XssAax1, z1AapColLft, nRow, MainModule.BackColor, MainModule.BackColor)
+                aXss_Clr(XssAax1, z1AapColTop, nRow, MainModule.BackColor, MainModule.BackColor)
+            Case z1AapColCoo   'マウスフォーム 編集
                 'パターン背景色取得
-                aXss_GetClr(XssAax1, 1, nRow, oClrFor, oClrBak)
+                aXss_GetClr(XssAax1, z1AapColLft, nRow, oClrFor, oClrBak)
                 ' Editing coordinates needs a shown marker.
                 If oClrFor = oClrBak Then
                     q0Msg = "マウスフォームが非表示です。"
@@ -483,8 +483,8 @@ Public Class aap1
                 End If
                 InitCursorState()
                 With CursorState
-                    .X = nXss_GetNum(XssAax1, 1, nRow)
-                    .Y = nXss_GetNum(XssAax1, 2, nRow)
+                    .X = nXss_GetNum(XssAax1, z1AapColLft, nRow)
+                    .Y = nXss_GetNum(XssAax1, z1AapColTop, nRow)
                 End With
                 'クリック場所の設定
                 LaunchTool("coo1", 0, False)
@@ -492,8 +492,8 @@ Public Class aap1
                 ' row and frame as they were.
                 If CursorState.IsEntered = True Then
                     '座標再設定
-                    aXss_SetTxt(XssAax1, 1, nRow, CursorState.X.ToString)
-                    aXss_SetTxt(XssAax1, 2, nRow, CursorState.Y.ToString)
+                    aXss_SetTxt(XssAax1, z1AapColLft, nRow, CursorState.X.ToString)
+                    aXss_SetTxt(XssAax1, z1AapColTop, nRow, CursorState.Y.ToString)
                     FrameCoordinates(nRow).nCooX = CursorState.X
                     FrameCoordinates(nRow).nCooY = CursorState.Y
                     MoveMacroFrame(nRow)
@@ -511,7 +511,7 @@ Public Class aap1
         'パターン選択
         aAax_PtnSel(nRow, 0)
         '［実行］なら実行処理
-        If nCol = 3 Then aAax_PtnExe(nRow)
+        If nCol = z1PtnColExe Then aAax_PtnExe(nRow)
     End Sub
 
     ''' <summary>
@@ -528,20 +528,20 @@ Public Class aap1
         Select Case nCol
             Case z2TmeColEnt    '列：設定
                 '時刻取得
-                qTme = qXss_GetTxt(XssTme1, 1, 1)
+                qTme = qXss_GetTxt(XssTme1, z2TmeColDsp, 1)
                 qTme = q_StrRit(qTme, 8, 0)
                 'セル表示
-                aXss_SetTxt(XssAax1, 8, 1, qTme)
+                aXss_SetTxt(XssAax1, z1AapColTme, 1, qTme)
                 '使用時刻表示
                 aAax_TmeDsp()
             Case z2TmeColNow    '列：現在
                 qTme = Now.ToString("HH:mm:ss")
                 qTme = q_StrRit(qTme, 8, 0)
-                aXss_SetTxt(XssTme1, 1, 1, qTme)
+                aXss_SetTxt(XssTme1, z2TmeColDsp, 1, qTme)
             Case z2TmeColPls    '列：＋１分
                 qTme = Now.AddMinutes(1).ToString("HH:mm:ss")
                 qTme = q_StrRit(qTme, 8, 0)
-                aXss_SetTxt(XssTme1, 1, 1, qTme)
+                aXss_SetTxt(XssTme1, z2TmeColDsp, 1, qTme)
         End Select
     End Sub
 
@@ -556,15 +556,15 @@ Public Class aap1
         q0Ttl = "■ クリア ■"
         If My.Forms.ErrorDialog.n_MsgBox(2, q0Msg, q0Ttl, 30, True) = 1 Then
             '処理時刻クリア
-            aXss_Cls(XssAax1, 8, 1, 8, MfxLimit, True)
+            aXss_Cls(XssAax1, z1AapColTme, 1, z1AapColTme, MfxLimit, True)
             '開始時刻クリア
-            aXss_Cls(XssTme1, 1, 1, 1, 1, True)
+            aXss_Cls(XssTme1, z2TmeColDsp, 1, z2TmeColDsp, 1, True)
             '計画タイム
-            aXss_SetTxt(XssAax1, 6, 2, 6, MfxLimit, "0")
-            aXss_SetTxt(XssAax1, 7, 2, 7, MfxLimit, "秒後")
+            aXss_SetTxt(XssAax1, z1AapColSec, 2, z1AapColSec, MfxLimit, "0")
+            aXss_SetTxt(XssAax1, z1AapColAft, 2, z1AapColAft, MfxLimit, "秒後")
             ' Index 4 is the last combo item, so cleared rows default to doing nothing (nClk 5 in
             ' aAax_Aap).
-            aXss_SetTxt(XssAax1, 9, 1, 9, MfxLimit, (4).ToString())
+            aXss_SetTxt(XssAax1, z1AapColClk, 1, z1AapColClk, MfxLimit, (4).ToString())
         End If
     End Sub
 
@@ -719,26 +719,26 @@ Public Class aap1
         ApplySpreadColors(XssTme1, 1, 1)
         'パターン
         XssPtn1.ActiveSheet.RowCount = AapPatternLimit
-        aXss_FmtLbl(XssPtn1, 1, -1, False, False, Nothing)
-        aXss_Clr(XssPtn1, 1, -1, MainModule.ForeColor, MainModule.BackColor)
+        aXss_FmtLbl(XssPtn1, z1PtnColNme, -1, False, False, Nothing)
+        aXss_Clr(XssPtn1, z1PtnColNme, -1, MainModule.ForeColor, MainModule.BackColor)
         'マウスフォーム
         With XssAax1
             .ActiveSheet.RowCount = MfxLimit
             .Dock = DockStyle.Fill
         End With
-        aXss_FmtLbl(XssAax1, 1, -1, False, False, Nothing)
-        aXss_FmtLbl(XssAax1, 2, -1, False, False, Nothing)
-        aXss_FmtCbo(XssAax1, 9, -1, True)
+        aXss_FmtLbl(XssAax1, z1AapColLft, -1, False, False, Nothing)
+        aXss_FmtLbl(XssAax1, z1AapColTop, -1, False, False, Nothing)
+        aXss_FmtCbo(XssAax1, z1AapColClk, -1, True)
         ' Plan seconds run from 0 to 86400, up to 24 hours after the start.
-        aXss_FmtNum(XssAax1, 6, -1, False, True, True, True, 0, True, 0, 86400, True)
-        aXss_FmtLbl(XssAax1, 7, -1, False, False, Nothing)
+        aXss_FmtNum(XssAax1, z1AapColSec, -1, False, True, True, True, 0, True, 0, 86400, True)
+        aXss_FmtLbl(XssAax1, z1AapColAft, -1, False, False, Nothing)
         ' Column 8 is computed by aAax_TmeDsp, so it is shown as a label.
-        aXss_FmtLbl(XssAax1, 8, -1, True, False, Color.LightSteelBlue)
+        aXss_FmtLbl(XssAax1, z1AapColTme, -1, True, False, Color.LightSteelBlue)
         ' Row 1 has no plan seconds because it is the start itself.
-        aXss_FmtLbl(XssAax1, 6, 1, True, False, Color.LightSlateGray)
+        aXss_FmtLbl(XssAax1, z1AapColSec, 1, True, False, Color.LightSlateGray)
         'クリア
-        aXss_Clr(XssAax1, 1, -1, MainModule.ForeColor, MainModule.BackColor)
-        aXss_Clr(XssAax1, 2, -1, MainModule.ForeColor, MainModule.BackColor)
+        aXss_Clr(XssAax1, z1AapColLft, -1, MainModule.ForeColor, MainModule.BackColor)
+        aXss_Clr(XssAax1, z1AapColTop, -1, MainModule.ForeColor, MainModule.BackColor)
         'キー押下実行
         If ActiveFunctions.IsKeyEnabled = True Then
             LblKeyE.ForeColor = Color.Black
@@ -813,21 +813,21 @@ Public Class aap1
                 If qTxt = "" Then
                     aXss_Cls(XssAax1, 1, 1, 9, MfxLimit, True)
                     'フォーム.初期設定
-                    aXss_SetTxt(XssAax1, 6, 2, 6, MfxLimit, "0")
-                    aXss_SetTxt(XssAax1, 7, 2, 7, MfxLimit, "秒後")
-                    aXss_SetTxt(XssAax1, 9, 1, 9, MfxLimit, (4).ToString())
+                    aXss_SetTxt(XssAax1, z1AapColSec, 2, z1AapColSec, MfxLimit, "0")
+                    aXss_SetTxt(XssAax1, z1AapColAft, 2, z1AapColAft, MfxLimit, "秒後")
+                    aXss_SetTxt(XssAax1, z1AapColClk, 1, z1AapColClk, MfxLimit, (4).ToString())
                     'フォーム全クリック停止
                     CloseMacroFrames()
                 Else
                     'フォーム
                     aXss_SetClp(XssAax1, 1, 1, 9, MfxLimit, qTxt, False, True)
-                    aXss_SetTxt(XssAax1, 7, 2, 7, MfxLimit, "秒後")
+                    aXss_SetTxt(XssAax1, z1AapColAft, 2, z1AapColAft, MfxLimit, "秒後")
                     '再計算
                     XssAax1.Refresh()
                     'フォーム読込.
                     For i1 = 1 To MfxLimit
-                        nCooX = nXss_GetNum(XssAax1, 1, i1)
-                        nCooY = nXss_GetNum(XssAax1, 2, i1)
+                        nCooX = nXss_GetNum(XssAax1, z1AapColLft, i1)
+                        nCooY = nXss_GetNum(XssAax1, z1AapColTop, i1)
                         ' Both coordinates must be positive to show the marker. Otherwise the
                         ' frame goes to CoordinateFirst and the row is marked hidden.
                         If nCooX > 0 And nCooY > 0 Then
@@ -839,8 +839,8 @@ Public Class aap1
                             MoveMacroFrame(i1)
                             'フォーム：編集中の色付け
                             LaunchTool("mfx", i1, True)
-                            aXss_Clr(XssAax1, 1, i1, MainModule.ForeColor, MainModule.BackColor)
-                            aXss_Clr(XssAax1, 2, i1, MainModule.ForeColor, MainModule.BackColor)
+                            aXss_Clr(XssAax1, z1AapColLft, i1, MainModule.ForeColor, MainModule.BackColor)
+                            aXss_Clr(XssAax1, z1AapColTop, i1, MainModule.ForeColor, MainModule.BackColor)
                         Else
                             'クリック座標設定
                             With FrameCoordinates(i1)
@@ -850,8 +850,8 @@ Public Class aap1
                             MoveMacroFrame(i1)
                             'フォーム：編集中の色なし
                             LaunchTool("mfx", i1, False)
-                            aXss_Clr(XssAax1, 1, i1, MainModule.BackColor, MainModule.BackColor)
-                            aXss_Clr(XssAax1, 2, i1, MainModule.BackColor, MainModule.BackColor)
+                            aXss_Clr(XssAax1, z1AapColLft, i1, MainModule.BackColor, MainModule.BackColor)
+                            aXss_Clr(XssAax1, z1AapColTop, i1, MainModule.BackColor, MainModule.BackColor)
                         End If
                     Next
                 End If
@@ -883,7 +883,7 @@ Public Class aap1
                 oCel = Nothing
             Next
             'ボタンへフォーカスセット
-            If nBtnFoc <> 0 Then aXss_CelMve(XssPtn1, 2, nRowSel, True, False, False)
+            If nBtnFoc <> 0 Then aXss_CelMve(XssPtn1, z1PtnColSel, nRowSel, True, False, False)
         End With
     End Sub
 
@@ -892,7 +892,7 @@ Public Class aap1
         '   パターン名セット
         '------------------------------------------------------------------------------------------------------------------------
         'パターンデータをセット
-        aXss_SetClp(XssPtn1, 1, 1, 1, AapPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAap), False, True)
+        aXss_SetClp(XssPtn1, z1PtnColNme, 1, z1PtnColNme, AapPatternLimit, q_ClpCrlfTab(2, o1Set.ClipPatternAap), False, True)
     End Sub
 
     Private Sub aAax_SetCon()
@@ -900,9 +900,9 @@ Public Class aap1
         '   コントロールの初期設定
         '------------------------------------------------------------------------------------------------------------------------
         'フォーム.初期設定
-        aXss_SetTxt(XssAax1, 6, 2, 6, MfxLimit, "0")
-        aXss_SetTxt(XssAax1, 7, 2, 7, MfxLimit, "秒後")
-        aXss_SetTxt(XssAax1, 9, 1, 9, MfxLimit, (4).ToString())
+        aXss_SetTxt(XssAax1, z1AapColSec, 2, z1AapColSec, MfxLimit, "0")
+        aXss_SetTxt(XssAax1, z1AapColAft, 2, z1AapColAft, MfxLimit, "秒後")
+        aXss_SetTxt(XssAax1, z1AapColClk, 1, z1AapColClk, MfxLimit, (4).ToString())
         'パターン
         aAax_PtnFil(False, True, o1Set.PatternAap)
     End Sub
@@ -934,7 +934,7 @@ Public Class aap1
         Dim dDte As Date
         Dim bError As Boolean
         '開始時刻取得.-------------------------------------------------------------------------------------------------------------
-        qTme = qXss_GetTxt(XssAax1, 8, 1) '時刻
+        qTme = qXss_GetTxt(XssAax1, z1AapColTme, 1) '時刻
         If qTme <> "" Then
             'DateType型へ変換
             dDte = Date.MinValue
@@ -948,7 +948,7 @@ Public Class aap1
             ' already written are left as they were.
             If bError Then
                 '計画タイムクリア
-                aXss_SetTxt(XssAax1, 6, 2, 6, MfxLimit, "")
+                aXss_SetTxt(XssAax1, z1AapColSec, 2, z1AapColSec, MfxLimit, "")
                 Exit Sub
             End If
             ' Row 1 is the start row itself and has no offset. Its column 6 cell is made a label
@@ -957,14 +957,14 @@ Public Class aap1
                 '－－－－－－－－
                 '　＋（プラス）
                 '－－－－－－－－
-                nTme = nXss_GetNum(XssAax1, 6, i1)
+                nTme = nXss_GetNum(XssAax1, z1AapColSec, i1)
                 If nTme = 0 Then
-                    aXss_SetTxt(XssAax1, 8, i1, "")
+                    aXss_SetTxt(XssAax1, z1AapColTme, i1, "")
                 Else
                     ' Only the time of day is kept, so passing midnight wraps: 23:59:30 plus 60
                     ' gives 00:00:30. This is the same HH:mm:ss format as row 1 (aAax_BtnTme) and
                     ' as aAax_Aap compares against.
-                    aXss_SetTxt(XssAax1, 8, i1, dDte.AddSeconds(nTme).ToString("HH:mm:ss"))
+                    aXss_SetTxt(XssAax1, z1AapColTme, i1, dDte.AddSeconds(nTme).ToString("HH:mm:ss"))
                 End If
             Next
         End If
