@@ -73,7 +73,7 @@ Public Class AboutForm
         CopyrightLabel.Text = "Copyright(C) 2013-2025 Northwind Apps."
 
         ' PicImg1_Click passes the same version string; keep both in step.
-        CommonUtil.q0Msg = "　詳細バージョン番号： " & CommonUtil.q_StrLft("6.0.0.01.a", 8, 0)  '第１の書式（翻訳ファイル記述不要）：バージョン番号のみを設定する（a/b無し）
+        CommonUtil.q0Msg = "　詳細バージョン番号： " & CommonUtil.q_StrLft(z1AppVer, 8, 0)  '第１の書式（翻訳ファイル記述不要）：バージョン番号のみを設定する（a/b無し）
         ClickHelpers.ApplyFormStyle(Me, StatusLabel, z2FrmTtl, CommonUtil.q0Msg)  'フォーム：共通設定
 
         Call SpreadHelper.aXss_Ini(SettingsGrid, 2, True, True, True, False, False, False, False, True, True)  'スプレッド：初期設定

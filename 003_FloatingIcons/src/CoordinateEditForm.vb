@@ -16,7 +16,7 @@ Public Class CoordinateEditForm
     '文字定数
     Const z2FrmTtl As String = "座標編集" : Const z2FrmMsg As String = "　座標を編集してください。"
     '数値定数
-    Const d2NumMax As Double = 999999 : Const d2NumMin As Double = 1
+    Const z2NumMax As Double = 999999 : Const z2NumMin As Double = 1
 
     Private Sub CoordinateEditForm_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'フォームの表示を隠す
@@ -96,7 +96,7 @@ Public Class CoordinateEditForm
         With Me : SpreadHelper.aXss_Ini(.XssNum1, 1, True, True, True, False, False, False, False, True, True) : End With   'スプレッドを初期設定する
         With Me : ClickHelpers.ApplySpreadColors(.XssNum1, 1, 1) : End With  '列の色（書式設定）を設定
         ' The limits here must match the range text built in aCoo_SetCon.
-        With Me : SpreadHelper.aXss_FmtNum(.XssNum1, 1, -1, True, True, True, True, 0, True, d2NumMin, d2NumMax, True) : End With    '列の書式を設定する
+        With Me : SpreadHelper.aXss_FmtNum(.XssNum1, 1, -1, True, True, True, True, 0, True, z2NumMin, z2NumMax, True) : End With    '列の書式を設定する
         With Me : SpreadHelper.aXss_FmtLbl(.XssNum1, 2, -1, False, False, Nothing) : End With '行の書式を設定する
     End Sub
     '-------------------------------
@@ -109,7 +109,7 @@ Public Class CoordinateEditForm
     '戻り値    ：なし
     '--------------------------------------------------------------------------------
     Private Sub aCoo_SetCon()
-        Dim zTxt As String
+        Dim qTxt As String
 
         '座標を設定
         With ClickHelpers.CursorState
@@ -119,8 +119,8 @@ Public Class CoordinateEditForm
         End With
 
         '最小値、最大値を示す
-        zTxt = "（" &
-            d2NumMin.ToString & "～" &
-            CommonUtil.q_NumFmt(True, False, 10, 0, CommonUtil.j_Cchg(d2NumMax.ToString)) & "）" : With Me : SpreadHelper.aXss_SetTxt(.XssNum1, 2, 1, zTxt) : End With
+        qTxt = "（" &
+            z2NumMin.ToString & "～" &
+            CommonUtil.q_NumFmt(True, False, 10, 0, CommonUtil.j_Cchg(z2NumMax.ToString)) & "）" : With Me : SpreadHelper.aXss_SetTxt(.XssNum1, 2, 1, qTxt) : End With
     End Sub
 End Class

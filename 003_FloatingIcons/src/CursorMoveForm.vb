@@ -73,7 +73,7 @@ Public Class CursorMoveForm
         Me.Close() : Exit Sub
     End Sub
 
-    Private Sub BtnHlp1_Click(sender As Object, e As EventArgs) Handles HelpButton.Click
+    Private Sub HelpButton_Click(sender As Object, e As EventArgs) Handles HelpButton.Click
         'ヘルプ表示
         ClickHelpers.ShowTopicHelp(Me, "mve1")
     End Sub
@@ -101,7 +101,7 @@ Public Class CursorMoveForm
         CommonUtil.b0Dmy = bMve_Sve()
     End Sub
 
-    Private Sub XssMve1_Change(sender As Object, e As FarPoint.Win.Spread.ChangeEventArgs) Handles CursorSpread.Change
+    Private Sub CursorSpread_Change(sender As Object, e As FarPoint.Win.Spread.ChangeEventArgs) Handles CursorSpread.Change
         '--------------------------------------------------------------------
         '　機能：変更フラグtrue
         '戻り値：なし
@@ -132,7 +132,7 @@ Public Class CursorMoveForm
         '      ：nRetOldY   out 関数開始前のY座標（戻り値）
         '戻り値：なし
         '機能説明：
-        '備　考：ブンデス（人間の被操作感）を考慮して移動
+        '備　考：揺らぎ（人間の被操作感）を考慮して移動
         '－
         '--------------------------------------------------------------------
         Dim nAddX As Integer = 0
@@ -158,7 +158,7 @@ Public Class CursorMoveForm
         ' The loop runs nMveTme-1 steps and none when nMveTme is 1. The last point is left to the
         ' caller.
         For ii = 1 To nMveTme - 1
-            '寄与算
+            '加算
             nRetOldX = nRetOldX + nAddX
             nRetOldY = nRetOldY + nAddY
 

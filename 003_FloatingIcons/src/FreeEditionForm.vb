@@ -98,20 +98,20 @@ Public Class FreeEditionForm
 
     Private Sub BtnSitM_Click(sender As Object, e As EventArgs) Handles BtnSitM.Click
         '『マルチクリック番６』サイトを表示する
-        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, ProductUrl)
     End Sub
 
     Private Sub BtnSitQ_Click(sender As Object, e As EventArgs) Handles BtnSitQ.Click
         'お問い合わせフォームを表示する
-        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/qfrm/SslBfr.html")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, z1UrlBfr)
     End Sub
     Private Sub BtnSitW_Click(sender As Object, e As EventArgs) Handles BtnSitW.Click
         '弊社サイトを表示する
-        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, z1UrlTop)
     End Sub
     Private Sub BtnSitZ_Click(sender As Object, e As EventArgs) Handles BtnSitZ.Click
         '弊社サイト「セキュリティに関する基本的な考え方」を表示する
-        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/bas/BasSec.html")
+        b0Dmy = ClickHelpers.OpenSiteInBrowser(True, z1UrlSec)
     End Sub
 
     Private Sub BtnTme1_Click(sender As System.Object, e As System.EventArgs) Handles BtnTme1.Click
@@ -245,10 +245,10 @@ Public Class FreeEditionForm
         a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)
 
         '見出し設定
-        LblTtl1.Text = "特殊なマウスクリックに対応する、ユーティリティソフト"
+        LblTtl1.Text = z1AppTtl
 
         '見出し設定
-        VersionLabel.Text = "詳細バージョン番号：" & q_StrLen("6.0.0.01.a", 8)
+        VersionLabel.Text = "詳細バージョン番号：" & q_StrLen(z1AppVer, 8)
 
     End Sub
 

@@ -87,7 +87,7 @@ Public Class InitialMenuForm
         ToolLauncher.LaunchTool("set1", 0, False)
     End Sub
     Private Sub BtnSpd1_Click(sender As Object, e As EventArgs) Handles BtnSpd1.Click
-        CloudService.aSky_Spd("mcb6")
+        CloudService.aSky_Spd(z1AppId)
     End Sub
     Private Sub BtnTme1_Click(sender As Object, e As EventArgs) Handles BtnTme1.Click
         ClickHelpers.LaunchTimeSync()
@@ -268,8 +268,8 @@ Fnx_Etx:
         ClickHelpers.ApplyFormStyle(Me, StatusLabel, z2FrmTtl, z2FrmMsg)
         CommonUtil.a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)
 
-        LblTtl1.Text = "特殊なマウスクリックに対応する、ユーティリティソフト"
-        VersionLabel.Text = "詳細バージョン番号：" + CommonUtil.q_StrLen("6.0.0.01.a", 8)
+        LblTtl1.Text = z1AppTtl
+        VersionLabel.Text = "詳細バージョン番号：" + CommonUtil.q_StrLen(z1AppVer, 8)
     End Sub
     Private Sub aFst_Pwd()
 
@@ -306,9 +306,8 @@ Fnx_Etx:
         ' The registration prompt appears only while qUsrReg is empty.
         If CommonUtil.o0App.qUsrReg = "" Then aFst_UsrReg()
 
-        ' The usage-report result goes to a dummy, so the mode starts even if reporting fails. The
-        ' version text must match the one shown in aFst_Prp.
-        CommonUtil.b0Dmy = CloudService.bSky_UseSttEnd2(2, "6.0.0.01.a", CommonUtil.o0App.qNbx, 0, 0, CommonUtil.o0App.qClpXpm, 0, "")
+        ' The usage-report result goes to a dummy, so the mode starts even if reporting fails.
+        CommonUtil.b0Dmy = CloudService.bSky_UseSttEnd2(2, z1AppVer, CommonUtil.o0App.qNbx, 0, 0, CommonUtil.o0App.qClpXpm, 0, "")
         ' This must be set before Close, because the caller reads it once the form closes.
         MainModule.FlowCommand = qKnd
         Me.Close()
@@ -320,7 +319,7 @@ Fnx_Etx:
                       "ブラウザーを起動してよろしいですか？"
         CommonUtil.q0Ttl = "■ ブラウザー起動 ■"
         If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) = vbOK Then
-            CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(False, "https://www.vendor.example/qfrm/SslReg.html")
+            CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(False, z1UrlReg)
             CommonUtil.a_Sleep(3)
         End If
         ' qUsrReg is stamped whether or not the browser was opened, so the prompt is shown at most

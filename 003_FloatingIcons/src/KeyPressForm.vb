@@ -141,12 +141,10 @@ Public Class KeyPressForm
 		' コントロール値設定
 		'-----------------------------------------------------------
 		
-		Dim q1Lbl As String
 		Dim n2Ptn As Integer
 		
 		For n2Ptn = 1 To n2PtnS
-			q1Lbl = "パターン－" & CStr(n2Ptn)
-			Call SpreadHelper.aXss_SetTxt(PatternSpread, 1, n2Ptn, q1Lbl)
+			Call SpreadHelper.aXss_SetTxt(PatternSpread, 1, n2Ptn, "パターン－" & CStr(n2Ptn))
 		Next 
 		
 		' This range must match the one read back in bKye_Sve.

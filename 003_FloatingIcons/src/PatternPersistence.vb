@@ -89,7 +89,7 @@ Friend Module PatternPersistence
         Dim bOK As Boolean
         Dim q1Fil As String
         Dim q1Dat As String
-        q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xkye.lcl"
+        q1Fil = CommonUtil.o0App.qFolDatE & KeyFile
         If CommonUtil.b_Dir1(q1Fil, b2ex, nRetErr, qRetErr) = False Then
             Exit Function
         End If
@@ -126,11 +126,11 @@ Friend Module PatternPersistence
         q2Ptn = CommonUtil.q_StrRit((nPtn + 100).ToString, 2, 0)
         Select Case qKndPtn
             Case "aas"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaas" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AasFile & q2Ptn & LocalFileExtension
             Case "aar"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaar" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AarFile & q2Ptn & LocalFileExtension
             Case "aap"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaap" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AapFile & q2Ptn & LocalFileExtension
             Case Else
                 ' An unknown pattern kind returns False without setting nRetErr or qRetErr.
                 Exit Function
@@ -161,7 +161,7 @@ Friend Module PatternPersistence
         Dim b2ex As Boolean
         Dim bOK As Boolean
         Dim q1Fil As String
-        q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xset.lcl"
+        q1Fil = CommonUtil.o0App.qFolDatE & z1FilSet
         If CommonUtil.b_Dir1(q1Fil, b2ex, nRetErr, qRetErr) = False Then
             Exit Function
         End If
@@ -249,7 +249,7 @@ Friend Module PatternPersistence
         Dim bOK As Boolean
         Dim q1Fil As String
         Dim q1Dat As String
-        q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xkye.lcl"
+        q1Fil = CommonUtil.o0App.qFolDatE & KeyFile
         ' Uses the same mode 2 that TryLoadKey decrypts with. If encoding fails, the file is
         ' not written.
         q1Dat = CommonUtil.q_PwdEnc(2, MainModule.ClipboardKey, b1chk)
@@ -275,11 +275,11 @@ Friend Module PatternPersistence
         q2Ptn = CommonUtil.q_StrRit((nPtn + 100).ToString, 2, 0)
         Select Case qKndPtn
             Case "aas"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaas" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AasFile & q2Ptn & LocalFileExtension
             Case "aar"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaar" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AarFile & q2Ptn & LocalFileExtension
             Case "aap"
-                q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xaap" & q2Ptn & ".lcl"
+                q1Fil = CommonUtil.o0App.qFolDatE & AapFile & q2Ptn & LocalFileExtension
             Case Else
                 Exit Function
         End Select
@@ -303,7 +303,7 @@ Friend Module PatternPersistence
     Private Function TrySaveSettings(Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim bOK As Boolean
         Dim q1Fil As String
-        q1Fil = CommonUtil.o0App.qFolDatE & "mcb6xset.lcl"
+        q1Fil = CommonUtil.o0App.qFolDatE & z1FilSet
         Try
             ' False overwrites rather than appends, so the values always start on the first
             ' line TryLoadSettings reads.

@@ -13,9 +13,7 @@ Public Class RandomClickForm
 
         ' A result of -1 means save before closing and 0 means stay open; any other result closes
         ' without saving.
-        Dim n1Res As Integer = My.Forms.ErrorDialog.n_UnloadCnf(b2Chg, "保存")
-
-        Select Case n1Res
+        Select Case My.Forms.ErrorDialog.n_UnloadCnf(b2Chg, "保存")
             Case -1
                 ' If saving fails the close is cancelled, so edits are not lost silently.
                 If bRnd_Sve() = False Then
@@ -48,7 +46,7 @@ Public Class RandomClickForm
         Me.Close()                            'フォームを閉じる
     End Sub
 
-    Private Sub BtnHlp1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
+    Private Sub HelpButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles HelpButton.Click
         'ヘルプ
         ShowTopicHelp(Me, "rnd1")
     End Sub
@@ -101,12 +99,12 @@ Public Class RandomClickForm
         Next
 
         For i1 = 4 To 7
-            aXss_FmtNum(XssRnd1, 1, i1, True, True, True, True, 0, True, 0, 64, True)
+            aXss_FmtNum(XssRnd1, 1, i1, True, True, True, True, 0, True, 0, z1UltRnd, True)
         Next
 
-        ' The 0 and 64 in this text repeat the limits given to aXss_FmtNum above, so change them
-        ' together. Column 2, row 4 is the merged cell covering rows 4 to 7.
-        aXss_SetTxt(XssRnd1, 2, 4, "（0～" & 64 & "ピクセル）")
+        ' The 0 in this text repeats the lower limit given to aXss_FmtNum above. Column 2, row 4 is
+        ' the merged cell covering rows 4 to 7.
+        aXss_SetTxt(XssRnd1, 2, 4, "（0～" & z1UltRnd & "ピクセル）")
 
         Me.TopMost = True
     End Sub
@@ -135,7 +133,7 @@ Public Class RandomClickForm
         b0Evt = True
     End Sub
 
-    Private Sub aSet_SetDat()
+    Private Sub aRnd_SetDat()
         'スプレッドのデータをメモリの値に設定
 
         With o1Set
@@ -156,7 +154,7 @@ Public Class RandomClickForm
 
         ' The grid values are copied into o1Set first so TrySave writes what is on screen. If the
         ' save fails, o1Set keeps the edited values but b2Chg stays True.
-        aSet_SetDat()                       'データを読込
+        aRnd_SetDat()                       'データを読込
 
         If TrySave("set", "", 0, "") = True Then
             '保存処理が成功した場合

@@ -60,7 +60,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BtnSitU_Click(sender As Object, e As EventArgs) Handles BtnSitU.Click
-        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/McbUpd.html")
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, z1UrlUpd)
     End Sub
 
     ''' <summary>
@@ -68,7 +68,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BtnSitW_Click(sender As Object, e As EventArgs) Handles BtnSitW.Click
-        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/")
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, z1UrlTop)
     End Sub
 
     ''' <summary>
@@ -76,7 +76,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BtnSitM_Click(sender As Object, e As EventArgs) Handles BtnSitM.Click
-        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/mcb6/")
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, ProductUrl)
     End Sub
 
     ''' <summary>
@@ -84,7 +84,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BtnSitQ_Click(sender As Object, e As EventArgs) Handles BtnSitQ.Click
-        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/qfrm/SslUsr.html")
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, QuestionUrl)
     End Sub
 
     ''' <summary>
@@ -92,7 +92,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub BtnPay1_Click(sender As Object, e As EventArgs) Handles BtnPay1.Click
-        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, "https://www.vendor.example/qfrm/SslUsr.html")
+        CommonUtil.b0Dmy = ClickHelpers.OpenSiteInBrowser(True, QuestionUrl)
     End Sub
 
     ''' <summary>
@@ -314,7 +314,7 @@ Public Class SetDialog
     End Sub
 
     ''' <summary>
-    ''' PtnInp トレゾアインポート処理
+    ''' PtnInp パターン名インポート処理
     ''' </summary>
     Private Sub aSet_PtnInp()
         ' The file dialog starts in the user's Documents folder.
@@ -366,7 +366,7 @@ Public Class SetDialog
     End Sub
 
     ''' <summary>
-    ''' PtnExp トレゾアエクスポート処理
+    ''' PtnExp パターン名エクスポート処理
     ''' </summary>
     Private Sub aSet_PtnExp()
         Dim qFlNm As String = "パターン名.txt"

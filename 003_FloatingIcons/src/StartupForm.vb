@@ -245,9 +245,9 @@ Public Class StartupForm
 
         a_TolTip(HelpButton, "表示しているウインドウのヘルプを表示します", 500, 5000)
 
-        LblTtl1.Text = "特殊なマウスクリックに対応する、ユーティリティソフト"
+        LblTtl1.Text = z1AppTtl
 
-        VersionLabel.Text = "詳細バージョン番号：" & q_StrLen("6.0.0.01.a", 8)   'バージョン
+        VersionLabel.Text = "詳細バージョン番号：" & q_StrLen(z1AppVer, 8)   'バージョン
 
         With o0App
 

@@ -468,16 +468,16 @@ Module ToolLauncher
     '*-----------------------------------------------------------------------------
     Private Sub aZzb_ExeClk()
         ' Starts the click-test tool as a separate process and does not wait for it. The argument
-        ' "mcb6" is passed on its command line.
+        ' z1AppId is passed on its command line.
         Dim sArgv As String = ""
         '*************************
         Try                        '
             '*************************
-            sArgv = "mcb6"
+            sArgv = z1AppId
             ' The file name is appended directly to the q_AppPth(True) result, so that result must
             ' already end with a path separator. A missing executable or a refused start throws
             ' here and is handled below.
-            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + "mcb6clk.exe", sArgv)
+            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + ClickExeName, sArgv)
             '*************************
         Catch ex As System.Exception
             '*************************
@@ -502,8 +502,8 @@ Module ToolLauncher
         '*************************
         Try                        '
             '*************************
-            sArgv = "mcb6"
-            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + "mcb6tme.exe", sArgv)
+            sArgv = z1AppId
+            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + TimeExeName, sArgv)
             '*************************
         Catch ex As System.Exception
             '*************************
