@@ -150,8 +150,6 @@ Module MainModule
 
         Dim bFst As Boolean
 
-        Dim bYes As Boolean = True
-
         Application.EnableVisualStyles()
         a_DelTmp("C:\ProgramWaTmp\")
 
@@ -209,7 +207,7 @@ Module MainModule
 
                         aZza_RegSet()
 
-                        If o0App.bOfflin = bYes Then
+                        If o0App.bOfflin = True Then
                             bFst = True
                         Else
                             LaunchTool("fst2", 0, False)
@@ -420,11 +418,11 @@ END_rtn:
             .nRndLft = 0            'ランダム範囲－左（現幅より縮小設定時のみ有）
             .nRndTop = 0            'ランダム範囲－上（現高より縮小設定時のみ有）
             .nRndRit = 0            'ランダム範囲－右（現幅より縮小設定時のみ有）
-            .nRndBtm = 0       'ランダム範囲－下（現高より縮小設定時のみ有）
+            .nRndBtm = 0            'ランダム範囲－下（現高より縮小設定時のみ有）
             .MoveAas = False        '複数同時操作時マウスオーバー動作
             .MoveAar = False        '複数連打操作時マウスオーバー動作
             .MoveAap = False        '複数計画操作時マウスオーバー動作
-            .nCboMveAdjTme = 4    '動作時間調整秒数
+            .nCboMveAdjTme = 4      '動作時間調整秒数
             .nCboMveCurveX = 5      '接線Ｘ軸交点数
             .nCboMveCurveY = 3      '接線Ｙ軸交点数
             .PatternAas = 1         '複数同時選択中パターン

@@ -86,7 +86,6 @@ Friend Module PatternPersistence
     Private Function TryLoadKey(Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim b1chk As Boolean
         Dim b2ex As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         Dim q1Dat As String
         q1Fil = CommonUtil.o0App.qFolDatE & KeyFile
@@ -108,8 +107,7 @@ Friend Module PatternPersistence
             End If
             MainModule.ClipboardKey = q1Dat
         End If
-        bOK = True
-        Return bOK
+        Return True
     End Function
     ''' <summary>
     ''' ■ ファイル読込み（貼付パターン更新）
@@ -117,7 +115,6 @@ Friend Module PatternPersistence
     Private Function TryLoadPattern(qKndPtn As String, nPtn As Integer, ByRef qRetClp As String, Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim b1chk As Boolean
         Dim b2ex As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         Dim q1Dat As String
         Dim q2Ptn As String
@@ -151,15 +148,13 @@ Friend Module PatternPersistence
             End If
             qRetClp = q1Dat
         End If
-        bOK = True
-        Return bOK
+        Return True
     End Function
     ''' <summary>
     ''' ■ ファイル読込み（設定）
     ''' </summary>
     Private Function TryLoadSettings(Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim b2ex As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         q1Fil = CommonUtil.o0App.qFolDatE & z1FilSet
         If CommonUtil.b_Dir1(q1Fil, b2ex, nRetErr, qRetErr) = False Then
@@ -168,8 +163,7 @@ Friend Module PatternPersistence
         ' With no settings file yet, o1Set keeps its current values, which start as 0, Nothing
         ' and False.
         If b2ex = False Then
-            bOK = True
-            Return bOK
+            Return True
         End If
         Dim oSR As IO.StreamReader = Nothing
         Try
@@ -219,8 +213,7 @@ Friend Module PatternPersistence
             ' early but counts as success: fields already read keep their new values, the rest
             ' keep their old ones.
             If Err.Number = 13 Then
-                bOK = True
-                Return bOK
+                Return True
             End If
             CommonUtil.q0Msg = "ご使用PCで、軽微なファイルエラーがありました。" & vbCrLf & vbCrLf &
                           "そのまま無視して続行しても、あまり問題ありません。" & vbCrLf & vbCrLf &
@@ -238,15 +231,13 @@ Friend Module PatternPersistence
                 Exit Function
             End If
         End Try
-        bOK = True
-        Return bOK
+        Return True
     End Function
     ''' <summary>
     ''' ■ ファイル書込み（キー）
     ''' </summary>
     Private Function TrySaveKey(Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim b1chk As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         Dim q1Dat As String
         q1Fil = CommonUtil.o0App.qFolDatE & KeyFile
@@ -261,15 +252,13 @@ Friend Module PatternPersistence
         If CommonUtil.b_FilDioO(q1Fil, q1Dat, nRetErr, qRetErr) = False Then
             Exit Function
         End If
-        bOK = True
-        Return bOK
+        Return True
     End Function
     ''' <summary>
     ''' ■ ファイル書込み（貼付パターン更新）
     ''' </summary>
     Private Function TrySavePattern(qKndPtn As String, nPtn As Integer, qClp As String, Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
         Dim b1chk As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         Dim q2Ptn As String
         q2Ptn = CommonUtil.q_StrRit((nPtn + 100).ToString, 2, 0)
@@ -294,14 +283,12 @@ Friend Module PatternPersistence
         If CommonUtil.b_FilDioO(q1Fil, qClp, nRetErr, qRetErr) = False Then
             Exit Function
         End If
-        bOK = True
-        Return bOK
+        Return True
     End Function
     ''' <summary>
     ''' ■ ファイル書込み（設定）
     ''' </summary>
     Private Function TrySaveSettings(Optional ByRef nRetErr As Integer = 0, Optional ByRef qRetErr As String = "") As Boolean
-        Dim bOK As Boolean
         Dim q1Fil As String
         q1Fil = CommonUtil.o0App.qFolDatE & z1FilSet
         Try
@@ -349,7 +336,6 @@ Friend Module PatternPersistence
             End With
             Exit Function
         End Try
-        bOK = True
-        Return bOK
+        Return True
     End Function
 End Module
