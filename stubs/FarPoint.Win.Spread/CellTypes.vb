@@ -1,5 +1,5 @@
 ' Stand-in for the FarPoint Spread grid control, which can't be had here: the cell types and header renderers that
-' 003's forms and SpreadHelper use. FpSpread.vb paints and edits a cell by its type.
+' the main program's forms and SpreadHelper use. FpSpread.vb paints and edits a cell by its type.
 
 Namespace Global.FarPoint.Win.Spread.CellType
 

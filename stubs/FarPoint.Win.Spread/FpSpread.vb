@@ -1,5 +1,5 @@
 ' Stand-in for the FarPoint Spread grid control, which can't be had here: a small grid control written from this
-' project's callers (003's forms, their designer files and SpreadHelper). It shows the first sheet with plain GDI+
+' project's callers (the main program's forms, their designer files and SpreadHelper). It shows the first sheet with plain GDI+
 ' painting (works under Mono): headers, cells by their type, the active cell and a vertical scroll bar. The user
 ' selects a cell, types into text/number/time cells (a TextBox editor), picks combo items, toggles check boxes and
 ' presses buttons. Change is raised only for such user edits.

@@ -1,5 +1,5 @@
 ' Stand-in for the FarPoint Spread grid control, which can't be had here: the sheet (cell values, cell types,
-' Locked/CanFocus/colours at cell, row and column level, spans, headers, active cell). Written from 003's callers.
+' Locked/CanFocus/colours at cell, row and column level, spans, headers, active cell). Written from the main program's callers.
 ' Indices are 0-based. Every value write raises Models.Data.Changed; the control's Change event is FpSpread's.
 
 Namespace Global.FarPoint.Win.Spread

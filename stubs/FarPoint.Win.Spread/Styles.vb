@@ -1,4 +1,4 @@
-' Stand-in for the FarPoint Spread grid control, which can't be had here: the look-and-feel types that 003's
+' Stand-in for the FarPoint Spread grid control, which can't be had here: the look-and-feel types that the main program's
 ' designer files set (skins, named styles, renderers, enums) and the event arguments. Written from those callers;
 ' the styling classes only keep the values set.
 
