@@ -107,7 +107,7 @@ Public Module Support
         End With
         PatternPersistence.TryLoad("set", "", 0, "")
         PatternPersistence.TryLoad("kye", "", 0, "")
-        ClickHelpers.SavePatternText()
+        ClickHelpers.FillPatternNames()
         CloudService.aSky_SetBas(MainModule.FtpProductFolder, MainModule.z1FtpMcb6Aco, MainModule.z1FtpMcb6Log, MainModule.z1FtpMcb6Aco, MainModule.z1FtpMcb6Log, "<ftp-login>", "<ftp-password>", MainModule.z1UrlMcb6Rot, MainModule.z1UrlMcb6Aco, MainModule.z1UrlMcb6Aco, MainModule.FileHeader, "", False)
         CloudService.aSky_SetApp(True, MainModule.FileHeader, 0, 1, MainModule.z1AppNme, MainModule.z1AppVer, MainModule.EncryptionPassword, Environment.MachineName, CommonUtil.q_MacAdr(), MainModule.z1AdrFrom, MainModule.z1NmeFrom, MainModule.SmtpServer, MainModule.SmtpPort, MainModule.CredentialUser, MainModule.CredentialPassword, CommonUtil.o0App.mUseS)
         CloudService.o0SksA = New CloudService.SksStr(CommonUtil.o0App.nSvrS + 1) {}

@@ -104,7 +104,7 @@ Module ClickHelpers
         ToolLauncher.AasForm = New MultiClickForm2      '複数同時
     End Sub
 
-    Public Sub SavePatternText()
+    Public Sub FillPatternNames()
         'パターン名リストの不足分を初期名で補う（設定画面は使用パターン数分だけ保存するため）
         With o1Set
             .ClipPatternAas = qZzc_PtnLst(.ClipPatternAas, "複数同時")
@@ -279,8 +279,8 @@ Module ClickHelpers
     Public Function ComputeMoveDuration(nAdjTmeS As Integer, nCooX As Integer, nCooY As Integer,
                                         nOldX As Integer, nOldY As Integer) As Integer
         '移動の段数（1段 約5ミリ秒）：距離と経由の多さに比例、1～100
-        Dim dDst As Double = Math.Sqrt(CDbl(nCooX - nOldX) ^ 2 + CDbl(nCooY - nOldY) ^ 2)
-        Return CInt(Math.Min(Math.Max(dDst * nAdjTmeS / 80, 1), 100))
+        Dim jDst As Double = Math.Sqrt(CDbl(nCooX - nOldX) ^ 2 + CDbl(nCooY - nOldY) ^ 2)
+        Return CInt(Math.Min(Math.Max(jDst * nAdjTmeS / 80, 1), 100))
     End Function
 
     Public Sub SmoothMoveCursor(nCooX As Integer, nCooY As Integer, nPrvX As Integer, nPrvY As Integer)

@@ -27,7 +27,7 @@ Module CloudService
     Public o0Sky As SkyStr
     Public o0SksA() As SksStr
 
-    Private Const z3Tmo As Integer = 15000      '通信タイムアウト（ミリ秒）
+    Private Const z1Tmo As Integer = 15000      '通信タイムアウト（ミリ秒）
 
     '/*=========================================================================================*/
     Public Sub aSky_SetBas(qFtpRot As String, qFtpEvrAco As String, qFtpEvrLog As String, qFtpSkyAco As String, qFtpSkyLog As String, qFtpLgi As String, qFtpPwd As String, qUrlRot As String, qUrlEvrAco As String, qUrlSkyAco As String, qFilHdr As String, q12 As String, b13 As Boolean)
@@ -118,7 +118,7 @@ Module CloudService
         qRetErr = ""
         Try
             Dim oReq As Net.WebRequest = Net.WebRequest.Create(qSky_Url(qUrl))
-            oReq.Timeout = z3Tmo
+            oReq.Timeout = z1Tmo
             If oReq.RequestUri.Scheme = Uri.UriSchemeFtp Then oReq.Credentials = New Net.NetworkCredential(o0Sky.qFtpLgi, o0Sky.qFtpPwd)
             Using oRes As Net.WebResponse = oReq.GetResponse(), oStm As IO.Stream = oRes.GetResponseStream(), oMem As New IO.MemoryStream
                 oStm.CopyTo(oMem)
@@ -145,7 +145,7 @@ Module CloudService
                     Try
                         Dim oMkd As Net.WebRequest = Net.WebRequest.Create(New Uri(oUri, "./"))
                         oMkd.Method = Net.WebRequestMethods.Ftp.MakeDirectory
-                        oMkd.Timeout = z3Tmo
+                        oMkd.Timeout = z1Tmo
                         oMkd.Credentials = New Net.NetworkCredential(qLgi, qPwd)
                         oMkd.GetResponse().Close()
                     Catch ex As Net.WebException      '既存フォルダー
@@ -153,7 +153,7 @@ Module CloudService
             End Select
 
             Dim oReq As Net.WebRequest = Net.WebRequest.Create(oUri)
-            oReq.Timeout = z3Tmo
+            oReq.Timeout = z1Tmo
             If oUri.Scheme = Uri.UriSchemeFtp Then
                 oReq.Credentials = New Net.NetworkCredential(qLgi, qPwd)
                 oReq.Method = Net.WebRequestMethods.Ftp.UploadFile

@@ -65,10 +65,10 @@ Public Class ErrorDialog
                 Dim oLbl As New Label With {.MaximumSize = New Size(480, 0), .Location = New Point(64, 20), .Text = qMsg}
                 .Controls.Add(oPic)
                 .Controls.Add(oLbl)
-                Dim sLbl As Size = oLbl.GetPreferredSize(New Size(480, 0))
-                oLbl.Size = sLbl                                'Mono の AutoSize は日本語を折り返さないため、測った大きさにする
-                Dim nTop As Integer = Math.Max(sLbl.Height + 20, 48) + 20
-                Dim nWid As Integer = Math.Max(64 + sLbl.Width + 24, qBtn.Length * 100 + 24)
+                Dim oSiz As Size = oLbl.GetPreferredSize(New Size(480, 0))
+                oLbl.Size = oSiz                                'Mono の AutoSize は日本語を折り返さないため、測った大きさにする
+                Dim nTop As Integer = Math.Max(oSiz.Height + 20, 48) + 20
+                Dim nWid As Integer = Math.Max(64 + oSiz.Width + 24, qBtn.Length * 100 + 24)
                 .ClientSize = New Size(nWid, nTop + 28 + 16)
 
                 For ii As Integer = 0 To qBtn.Length - 1

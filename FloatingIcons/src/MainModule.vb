@@ -50,7 +50,7 @@ Module MainModule
 
     Public Const FileHeader As String = "mcb6x"                       '拡張子なしデータファイル名（フォルダー＿バージョンアップ用、末尾アルファベット）
     Public Const z1FilSet As String = "mcb6xset.lcl"                '設定ファイル名
-    Public Const KeyFile As String = "mcb6xkye.lcl"                 '設定ファイル名
+    Public Const KeyFile As String = "mcb6xkye.lcl"                 'キー定義ファイル名
 
     Public Const AapFile As String = "mcb6xaap"                     '複数計画パターンファイル名（拡張子なし）
     Public Const AarFile As String = "mcb6xaar"                     '複数連打パターンファイル名（拡張子なし）
@@ -63,7 +63,7 @@ Module MainModule
 
     Public Const z1FilNew As String = "mcb6new.dat"                 '新規のデータファイルの初期版
 
-    Public Const DataFolder As String = "dat\"                      'データフォルダー名（サブフォルダー名）
+    Public Const z1FolDat As String = "dat\"                        'データフォルダー名（サブフォルダー名）
     Public Const z1FolTmp As String = "tmp\"                        '一時フォルダー名（サブフォルダー名）
 
     Public Const z1FreUseS As Integer = 3                           '無料版１日使用回数
@@ -128,7 +128,7 @@ Module MainModule
     Public EditColorOne As Color = Color.LightYellow
     Public EditColorTwo As Color = Color.FloralWhite
 
-    Public MfxLimit As Integer = 0          '登録ファンクションキー種類数
+    Public MfxLimit As Integer = 0          'マウスフォーム数（表の行数）
 
     Public AapPatternLimit As Integer = 0   '使用パターン数（複数計画)
     Public AarPatternLimit As Integer = 0   '使用パターン数（複数連打)
@@ -138,7 +138,7 @@ Module MainModule
     Public FreeTimeLimit As Integer = 0     '無料版使用可能時間
 
     Public n1WinBldH As Integer = 0         '対応最高ビルド番号
-    Public WindowsBuildLow As Integer = 0   '対応最低ビルド番号
+    Public n1WinBldL As Integer = 0         '対応最低ビルド番号
     Public j1WinVerH As Decimal = 0         '対応最高バージョン番号
     Public j1WinVerL As Decimal = 0         '対応最低バージョン番号
 
@@ -169,7 +169,7 @@ Module MainModule
                 aZza_RegGet()                                                                               'アカウント頂上整合性調査含む
                 b0Dmy = TryLoad("set", "", 0, "")
                 b0Dmy = TryLoad("kye", "", 0, "")                                                           'キー定義ファイル
-                SavePatternText()
+                FillPatternNames()
                 'スカイプ通信用
                 aSky_SetBas(FtpProductFolder, z1FtpMcb6Aco, z1FtpMcb6Log, z1FtpMcb6Aco, z1FtpMcb6Log, "<ftp-login>", "<ftp-password>", z1UrlMcb6Rot, z1UrlMcb6Aco, z1UrlMcb6Aco, FileHeader, "", False)
                 'スカイプ通信ファイル名
@@ -219,7 +219,7 @@ Module MainModule
                     If b_Upx3(UpdateFolderUrl, UpdateFileName, q_StrLft(z1AppVer, 8, 0), "mcb6.exe", z1AppNme, q0Msg, True) = True Then GoTo END_rtn
                 End If
 
-                If bSrt_WinVer(j1WinVerL, j1WinVerH, WindowsBuildLow, n1WinBldH, z1AppNme, q1WinOsx, True, QuestionUrl) = True Then
+                If bSrt_WinVer(j1WinVerL, j1WinVerH, n1WinBldL, n1WinBldH, z1AppNme, q1WinOsx, True, QuestionUrl) = True Then
                     If ActiveFunctions.IsKeyEnabled = True Then LoadKeyArray()
                     aZzc_FrmSet()
 MEN_rtn:
@@ -383,7 +383,7 @@ END_rtn:
             .nExtDat = 0
             .jExtDat = 0
             .qExtDat = ""
-            .qFolDatE = q_AppPth(True) & DataFolder
+            .qFolDatE = q_AppPth(True) & z1FolDat
             .qFolDatF = q_AppPth(True) & ""
             .qFolDatS = q_AppPth(True) & ""
             .qFolTpl = q_AppPth(True) & ""
@@ -442,7 +442,7 @@ END_rtn:
 
         j1WinVerL = "10.0"
         j1WinVerH = "11.0"
-        WindowsBuildLow = 10240
+        n1WinBldL = 10240
         n1WinBldH = 26101
         q1WinOsx = "日本語 Windows 11(大型アップデート考慮制限) / Windows 10"
 

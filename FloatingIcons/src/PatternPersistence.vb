@@ -160,8 +160,8 @@ Friend Module PatternPersistence
         If CommonUtil.b_Dir1(q1Fil, b2ex, nRetErr, qRetErr) = False Then
             Exit Function
         End If
-        ' With no settings file yet, o1Set keeps its current values, which start as 0, Nothing
-        ' and False.
+        ' With no settings file yet, o1Set keeps its current values, which start as aZza_Ini1's
+        ' defaults.
         If b2ex = False Then
             Return True
         End If
@@ -220,10 +220,9 @@ Friend Module PatternPersistence
                           "無視して、続行しますか？" & vbCrLf &
                           "（無視しない場合、エラー内容の確認と再試行を選べます）"
             CommonUtil.q0Ttl = "■ ファイルエラー ■"
-            Dim n1Ans As Integer = ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True)
             ' Only answer 2 turns the error into a failure that TryLoad can offer to retry.
             ' Any other answer ignores the error and returns True.
-            If n1Ans = 2 Then
+            If ErrorDialog.n_MsgBox(2, CommonUtil.q0Msg, CommonUtil.q0Ttl, 30, True) = 2 Then
                 With Err()
                     nRetErr = .Number
                     qRetErr = .Description

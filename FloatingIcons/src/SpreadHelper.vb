@@ -22,10 +22,10 @@ Module SpreadHelper
     '　フォント指定
     '---------------------------------------------------------
     Public Sub aXss_Fnt(sp As FarPoint.Win.Spread.FpSpread, nCol As Integer, nRow As Integer,
-                        nStyle As Integer, nSize As Single, qName As String)
+                        nStyle As Integer, sSize As Single, qName As String)
         Dim oTgt As Object = oXss_Tgt(sp, nCol, nRow)
         If oTgt Is Nothing Then Exit Sub
-        oTgt.Font = New Font(qName, nSize, CType(nStyle, FontStyle))
+        oTgt.Font = New Font(qName, sSize, CType(nStyle, FontStyle))
     End Sub
 
     '---------------------------------------------------------
@@ -47,13 +47,13 @@ Module SpreadHelper
     '---------------------------------------------------------
     Public Sub aXss_FmtNum(sp As FarPoint.Win.Spread.FpSpread, nCol As Integer, nRow As Integer,
                            b1 As Boolean, b2 As Boolean, b3 As Boolean, b4 As Boolean, nDec As Integer,
-                           b5 As Boolean, dMin As Double, dMax As Double, b6 As Boolean)
+                           b5 As Boolean, jMin As Double, jMax As Double, b6 As Boolean)
         Dim oTgt As Object = oXss_Tgt(sp, nCol, nRow)
         If oTgt Is Nothing Then Exit Sub
         Dim oNum As New FarPoint.Win.Spread.CellType.NumberCellType()
         oNum.DecimalPlaces = nDec
-        oNum.MinimumValue = dMin
-        oNum.MaximumValue = dMax
+        oNum.MinimumValue = jMin
+        oNum.MaximumValue = jMax
         oTgt.CellType = oNum
         oTgt.HorizontalAlignment = FarPoint.Win.Spread.CellHorizontalAlignment.Right
     End Sub
@@ -167,11 +167,11 @@ Module SpreadHelper
         Dim oSht As FarPoint.Win.Spread.SheetView = oXss_Rng(sp, nCol, nRow, nCol, nRow, nC1, nR1, nC2, nR2)
         If oSht Is Nothing Then Return 0
         Dim oVal As Object = oSht.GetValue(nR1, nC1)
-        Dim dVal As Double
+        Dim jVal As Double
         If oVal Is Nothing Then Return 0
         If TypeOf oVal Is String Then
             If Double.TryParse(Replace(Trim(oVal), ",", ""), Globalization.NumberStyles.Float,
-                               Globalization.CultureInfo.InvariantCulture, dVal) Then Return CInt(dVal)
+                               Globalization.CultureInfo.InvariantCulture, jVal) Then Return CInt(jVal)
             Return 0
         End If
         Return CInt(oVal)

@@ -469,15 +469,13 @@ Module ToolLauncher
     Private Sub aZzb_ExeClk()
         ' Starts the click-test tool as a separate process and does not wait for it. The argument
         ' z1AppId is passed on its command line.
-        Dim sArgv As String = ""
         '*************************
         Try                        '
             '*************************
-            sArgv = z1AppId
             ' The file name is appended directly to the q_AppPth(True) result, so that result must
             ' already end with a path separator. A missing executable or a refused start throws
             ' here and is handled below.
-            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + ClickExeName, sArgv)
+            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + ClickExeName, z1AppId)
             '*************************
         Catch ex As System.Exception
             '*************************
@@ -498,12 +496,10 @@ Module ToolLauncher
     Private Sub aZzb_ExeTme()
         ' Same flow as aZzb_ExeClk, for the time-sync tool. Only the executable name and the
         ' message text differ.
-        Dim sArgv As String = ""
         '*************************
         Try                        '
             '*************************
-            sArgv = z1AppId
-            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + TimeExeName, sArgv)
+            System.Diagnostics.Process.Start(CommonUtil.q_AppPth(True) + TimeExeName, z1AppId)
             '*************************
         Catch ex As System.Exception
             '*************************

@@ -9,13 +9,13 @@ Module VersionChecker
         Dim qUpx As String = "", qVer As String = ""
         Dim qFil As New List(Of String)
         Dim bytDat() As Byte = Nothing
-        Dim qApp As String = q_AppPth(True)
+        Dim qFol As String = q_AppPth(True)
         Dim qUpd As String = o0App.qFolTmp & "upd\"
         Dim nErr As Integer = 0, qErr As String = ""
 
         b_Upx3 = False
 
-        For Each qOld As String In IO.Directory.GetFiles(qApp, "*.old")      '前回更新の旧ファイル削除
+        For Each qOld As String In IO.Directory.GetFiles(qFol, "*.old")      '前回更新の旧ファイル削除
             Try
                 IO.File.Delete(qOld)
             Catch ex As Exception
@@ -43,8 +43,8 @@ Module VersionChecker
                 IO.File.WriteAllBytes(qUpd & qNme, bytDat)
             Next
             For Each qNme As String In qFil                                 '使用中（qExe 等）は .old に名前変更
-                If IO.File.Exists(qApp & qNme) Then IO.File.Move(qApp & qNme, qApp & qNme & ".old")
-                IO.File.Copy(qUpd & qNme, qApp & qNme)
+                If IO.File.Exists(qFol & qNme) Then IO.File.Move(qFol & qNme, qFol & qNme & ".old")
+                IO.File.Copy(qUpd & qNme, qFol & qNme)
             Next
         Catch ex As Exception
             If bMsg Then
