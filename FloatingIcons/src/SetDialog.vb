@@ -32,7 +32,7 @@ Public Class SetDialog
     End Sub
 
     Private Sub set1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        ' Event handling stays off until the end of Shown, so loading values into the grids does
+        ' Event handling stays off while the grids are filled, so loading values into them does
         ' not mark the dialog as changed.
         CommonUtil.b0Evt = False
         oDataModel1 = XssAas1.ActiveSheet.Models.Data
@@ -417,8 +417,7 @@ Public Class SetDialog
     ''' </summary>
     ''' <remarks></remarks>
     Private Sub aSet_SetCon()
-        ' aSet_Pay, called after this, sets b0Evt back to True on its own. Shown then sets it
-        ' again at the end.
+        ' Off while the values are loaded, and back on at the end.
         CommonUtil.b0Evt = False
         XssGen1.SuspendLayout()
         With PatternPersistence.o1Set
